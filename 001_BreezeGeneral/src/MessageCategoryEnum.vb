@@ -11,6 +11,8 @@ Public Enum MessageCategoryEnum
     ImportantMsgToUser = 36866
 
     CodeError = 65538
+    UnexpectedError = 196610
+    InvalidConditions = 262146
     ParseError = 131074
 
     IllegalFieldValue = 393218

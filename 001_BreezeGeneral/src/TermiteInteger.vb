@@ -18,7 +18,6 @@ Public Structure TermiteInteger
 
     <DebuggerStepThrough()> _
     Public Sub New(ByVal isNull As Boolean)
-        MyBase.New()
         mValue = 0
         If isNull Then
             SetToNull()
@@ -27,7 +26,6 @@ Public Structure TermiteInteger
 
     <DebuggerStepThrough()> _
     Public Sub New(ByVal newValue As Int32)
-        MyBase.New()
         Value = newValue
     End Sub
 
@@ -37,7 +35,6 @@ Public Structure TermiteInteger
     ''' </summary>
     <DebuggerStepThrough()> _
     Public Sub New(ByVal newValue As Object)
-        MyBase.New()
         If IsDBNull(newValue) Then
             SetToNull()
         Else

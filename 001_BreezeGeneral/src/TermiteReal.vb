@@ -17,7 +17,6 @@ Public Structure TermiteReal
 
     <DebuggerStepThrough()> _
     Public Sub New(ByVal isNull As Boolean)
-        MyBase.New()
         If isNull Then
             SetToNull()
         End If
@@ -25,13 +24,11 @@ Public Structure TermiteReal
 
     <DebuggerStepThrough()> _
     Public Sub New(ByVal newValue As Double)
-        MyBase.New()
         Value = newValue
     End Sub
 
     <DebuggerStepThrough()> _
     Public Sub New(ByVal newValue As Object)
-        MyBase.New()
         If IsDBNull(newValue) Then
             SetToNull()
         Else
