@@ -1,4 +1,4 @@
-Imports Lantarel.Common.General
+Imports Breeze.General
 Imports Privelin.IOS4
 
 Public Class MainForm
@@ -41,7 +41,7 @@ Public Class MainForm
 
     ' The handler is attached before the configuration is loaded, so messages raised while
     ' loading already reach the message window.
-    AddHandler Lantarel.Common.General.MessageRaising.LantarelMessage, _
+    AddHandler Breeze.General.MessageRaising.Message, _
           AddressOf BreezeMessageEventHandler
 
     Dim theXMLFile As String = GetXMLConfigFile()
@@ -125,20 +125,20 @@ Public Class MainForm
     End If
   End Sub
 
-  Private Sub BreezeMessageEventHandler(ByVal sender As System.Object, ByVal e As Lantarel.Common.General.MessageEventArgs)
+  Private Sub BreezeMessageEventHandler(ByVal sender As System.Object, ByVal e As Breeze.General.MessageEventArgs)
 
     With e
       Debug.WriteLine(.Text)
 
       ' Only the two low bits of the severity decide the color. Any nonzero value there is shown
       ' in red, and everything else uses the default color.
-      Dim theMsgType As Integer = CInt(.Severity) And 3
+      Dim theMsgType As Integer = CInt(.Category) And 3
       If theMsgType <> 0 Then
         'One of the "error" types
-        RaiseMsg(.TextAndSeverity, Color.Red)
+        RaiseMsg(.TextAndCategory, Color.Red)
       Else
         'Informational
-        RaiseMsg(.TextAndSeverity)
+        RaiseMsg(.TextAndCategory)
       End If
     End With
 
@@ -208,7 +208,7 @@ Public Class MainForm
     Catch ex As Exception
       ' This is raised through the same shared message event, so the failure shows up in the
       ' message window.
-      MessageRaising.RaiseMessage(SeverityLevel.Error, "RV-0000", ex.Message)
+      MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "RV-0000", ex.Message)
     End Try
 
   End Sub

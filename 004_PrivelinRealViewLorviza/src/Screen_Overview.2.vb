@@ -1,6 +1,6 @@
 Imports Privelin.Realview.HMIControls
 Imports Privelin.IOS4
-Imports ciscocems.Common.General
+Imports Breeze.General
 Imports System.ComponentModel
 
 Partial Public Class Screen_Overview
