@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 Imports System.Runtime.InteropServices
-Imports Lantarel.Common.General
+Imports Breeze.General
 
 
 ''' <summary>

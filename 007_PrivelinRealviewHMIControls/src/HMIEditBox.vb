@@ -117,9 +117,9 @@ Public Class HMIEditBox
         Else
             If Me.Visible Then
                 If strReadName = "" Then
-                    Lantarel.Common.General.MessageRaising.RaiseMessage(Lantarel.Common.General.SeverityLevel.Debug, "HMI-0046", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                    Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.InfoOnly, "HMI-0046", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                 Else
-                    Lantarel.Common.General.MessageRaising.RaiseMessage(Lantarel.Common.General.SeverityLevel.Warning, "HMI-0001", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & strReadName & " in " & Me.Name & ".")
+                    Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Warning, "HMI-0001", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & strReadName & " in " & Me.Name & ".")
                 End If
             End If
             mioTagToRead = Nothing
@@ -133,9 +133,9 @@ Public Class HMIEditBox
         Else
             If Me.Visible Then
                 If strWriteName = "" Then
-                    Lantarel.Common.General.MessageRaising.RaiseMessage(Lantarel.Common.General.SeverityLevel.Debug, "HMI-0047", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                    Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.InfoOnly, "HMI-0047", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                 Else
-                    Lantarel.Common.General.MessageRaising.RaiseMessage(Lantarel.Common.General.SeverityLevel.Warning, "HMI-0002", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & strWriteName & " in " & Me.Name & ".")
+                    Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Warning, "HMI-0002", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & strWriteName & " in " & Me.Name & ".")
                 End If
             End If
             mioTagToWrite = Nothing
@@ -209,9 +209,9 @@ Public Class HMIEditBox
             Else
                 If Me.Visible Then
                     If mstrTagToRead = "" Then
-                        Lantarel.Common.General.MessageRaising.RaiseMessage(Lantarel.Common.General.SeverityLevel.Debug, "HMI-0048", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                        Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.InfoOnly, "HMI-0048", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                     Else
-                        Lantarel.Common.General.MessageRaising.RaiseMessage(Lantarel.Common.General.SeverityLevel.Warning, "HMI-0003", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToRead & " in " & Me.Name & ".")
+                        Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Warning, "HMI-0003", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToRead & " in " & Me.Name & ".")
                     End If
                     mblnMsgRaised = True
                 End If
@@ -221,9 +221,9 @@ Public Class HMIEditBox
             Else
                 If Me.Visible Then
                     If mstrTagToWrite = "" Then
-                        Lantarel.Common.General.MessageRaising.RaiseMessage(Lantarel.Common.General.SeverityLevel.Debug, "HMI-0049", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                        Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.InfoOnly, "HMI-0049", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                     Else
-                        Lantarel.Common.General.MessageRaising.RaiseMessage(Lantarel.Common.General.SeverityLevel.Warning, "HMI-0004", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToWrite & " in " & Me.Name & ".")
+                        Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Warning, "HMI-0004", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToWrite & " in " & Me.Name & ".")
                     End If
                     mblnMsgRaised = True
                 End If
@@ -245,9 +245,9 @@ Public Class HMIEditBox
             Else
                 If Me.Visible Then
                     If Value = "" Then
-                        Lantarel.Common.General.MessageRaising.RaiseMessage(Lantarel.Common.General.SeverityLevel.Debug, "HMI-0050", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                        Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.InfoOnly, "HMI-0050", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                     Else
-                        Lantarel.Common.General.MessageRaising.RaiseMessage(Lantarel.Common.General.SeverityLevel.Warning, "HMI-0006", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
+                        Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Warning, "HMI-0006", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
                     End If
                     mioTagToRead = Nothing
                     mblnMsgRaised = True
@@ -270,9 +270,9 @@ Public Class HMIEditBox
             Else
                 If Me.Visible Then
                     If Value = "" Then
-                        Lantarel.Common.General.MessageRaising.RaiseMessage(Lantarel.Common.General.SeverityLevel.Debug, "HMI-0051", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                        Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.InfoOnly, "HMI-0051", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                     Else
-                        Lantarel.Common.General.MessageRaising.RaiseMessage(Lantarel.Common.General.SeverityLevel.Warning, "HMI-0007", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
+                        Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Warning, "HMI-0007", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
                     End If
                     mioTagToWrite = Nothing
                     mblnMsgRaised = True
@@ -434,9 +434,9 @@ Public Class HMIEditBox
             mioTagToRead.Read(IOS4.RWRequest.RWRequestPriorityEnum.Low)
         ElseIf Not mblnMsgRaised And Me.Visible Then
             If mstrTagToRead = "" Then
-                Lantarel.Common.General.MessageRaising.RaiseMessage(Lantarel.Common.General.SeverityLevel.Debug, "HMI-0052", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.InfoOnly, "HMI-0052", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
             Else
-                Lantarel.Common.General.MessageRaising.RaiseMessage(Lantarel.Common.General.SeverityLevel.Warning, "HMI-0053", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToRead & " in " & Me.Name & ".")
+                Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Warning, "HMI-0053", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToRead & " in " & Me.Name & ".")
             End If
             mblnMsgRaised = True
         End If

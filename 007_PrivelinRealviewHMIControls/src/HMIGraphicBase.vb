@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 Imports Privelin.IOS4
-Imports Ciscocems.Common.General
+Imports Breeze.General
 
 Public Class HMIGraphicBase
     Inherits Control
@@ -249,10 +249,10 @@ Public Class HMIGraphicBase
                                         ' same warnings repeat on every rebuild, such as a new IOS
                                         ' or a prefix change.
                                         If TagDefinition.TagToRead = "" Then
-                                            MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0072", _
+                                            MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0072", _
                                                          HMIControlUtilities.GetParentTab(Me) & "Tag in " & Name & " is blank.")
                                         Else
-                                            MessageRaising.RaiseMessage(SeverityLevel.Minor, "HMI-0036", _
+                                            MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0036", _
                                                          HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & TagDefinition.TagToRead & " in " & Name & ".")
                                         End If
                                     End If

@@ -539,9 +539,9 @@ System.ComponentModel.Description("Tag name to read from")> _
                         ' Unknown names are reported only while the control is visible.
                         If Me.Visible Then
                             If value = "" Then
-                                Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Warning, "HMI-0073", Privelin.Realview.HMIControls.HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                                Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Warning, "HMI-0073", Privelin.Realview.HMIControls.HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                             Else
-                                Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Serious, "HMI-0043", Privelin.Realview.HMIControls.HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & value & " in " & Me.Name & ".")
+                                Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Error, "HMI-0043", Privelin.Realview.HMIControls.HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & value & " in " & Me.Name & ".")
                             End If
                             mioTagToRead = Nothing
                         End If
@@ -571,9 +571,9 @@ System.ComponentModel.Description("Tag name to write to")> _
                 Else
                     If Me.Visible Then
                         If value = "" Then
-                            Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Warning, "HMI-0074", Privelin.Realview.HMIControls.HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                            Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Warning, "HMI-0074", Privelin.Realview.HMIControls.HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                         Else
-                            Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Serious, "HMI-0044", Privelin.Realview.HMIControls.HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & value & " in " & Me.Name & ".")
+                            Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Error, "HMI-0044", Privelin.Realview.HMIControls.HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & value & " in " & Me.Name & ".")
                         End If
                         mioTagToWrite = Nothing
                     End If
@@ -681,9 +681,9 @@ Public Property ValueToWrite() As String
                 Else
                     If Me.Visible Then
                         If mstrTagToRead = "" Then
-                            Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Warning, "HMI-0075", Privelin.Realview.HMIControls.HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                            Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Warning, "HMI-0075", Privelin.Realview.HMIControls.HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                         Else
-                            Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Serious, "HMI-0040", Privelin.Realview.HMIControls.HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToRead & " in " & Me.Name & ".")
+                            Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Error, "HMI-0040", Privelin.Realview.HMIControls.HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToRead & " in " & Me.Name & ".")
                         End If
                     End If
                 End If
@@ -693,9 +693,9 @@ Public Property ValueToWrite() As String
                 Else
                     If Me.Visible Then
                         If mstrTagToWrite = "" Then
-                            Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Warning, "HMI-0076", Privelin.Realview.HMIControls.HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                            Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Warning, "HMI-0076", Privelin.Realview.HMIControls.HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                         Else
-                            Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Serious, "HMI-0041", Privelin.Realview.HMIControls.HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToWrite & " in " & Me.Name & ".")
+                            Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Error, "HMI-0041", Privelin.Realview.HMIControls.HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToWrite & " in " & Me.Name & ".")
                         End If
                     End If
                 End If

@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports Privelin.IOS4
 Imports System.Drawing.Drawing2D
-Imports Lantarel.Common.General
+Imports Breeze.General
 
 Public Class HMIGraphicValve
     Inherits HMIGraphicBase
@@ -106,9 +106,9 @@ Public Class HMIGraphicValve
                     ' the reference is Nothing.
                     If Me.Visible Then
                         If mstrTagToWrite = "" Then
-                            MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0077", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0077", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                         Else
-                            MessageRaising.RaiseMessage(SeverityLevel.FIELDERROR, "HMI-0042", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Me.mstrTagToWrite & " in " & Me.Name & ".")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0042", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Me.mstrTagToWrite & " in " & Me.Name & ".")
                         End If
                     End If
                 End If
@@ -274,9 +274,9 @@ Public Class HMIGraphicValve
                     If Me.Visible Then
                         ' A blank name is only a warning. An unknown name is a field error.
                         If Value = "" Then
-                            MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0078", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0078", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                         Else
-                            MessageRaising.RaiseMessage(SeverityLevel.FIELDERROR, "HMI-0045", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0045", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
                         End If
                         mioTagToWrite = Nothing
                     End If

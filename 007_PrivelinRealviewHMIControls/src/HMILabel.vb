@@ -1,6 +1,6 @@
 Imports Privelin.IOS4
 Imports System.Windows.Forms
-Imports Lantarel.Common.General
+Imports Breeze.General
 ''' <summary>
 ''' Label that shows the live value of one controller tag. The tag name is looked up in the server's
 ''' tag collection whenever the server or the name changes, and a name that is not found leaves the
@@ -38,9 +38,9 @@ Public Class HMILabel
                     ' A blank name is only a warning, while a name the server does not know is an
                     ' error.
                     If strTagToRead = "" Then
-                        MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0054", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0054", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                     Else
-                        MessageRaising.RaiseMessage(SeverityLevel.Error, "HMI-0008", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & strTagToRead & " in " & Me.Name & ".")
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0008", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & strTagToRead & " in " & Me.Name & ".")
                     End If
                 End If
                 mioTagToRead = Nothing
@@ -70,9 +70,9 @@ Public Class HMILabel
                 Else
                     If Me.Visible Then
                         If mstrTagToRead = "" Then
-                            MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0055", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0055", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                         Else
-                            MessageRaising.RaiseMessage(SeverityLevel.Error, "HMI-0009", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToRead & " in " & Me.Name & ".")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0009", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToRead & " in " & Me.Name & ".")
                         End If
                         mblnMsgRaised = True
                     End If
@@ -95,9 +95,9 @@ Public Class HMILabel
                 Else
                     If Me.Visible Then
                         If Value = "" Then
-                            MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0056", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0056", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                         Else
-                            MessageRaising.RaiseMessage(SeverityLevel.Error, "HMI-0010", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0010", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
                         End If
                         mioTagToRead = Nothing
                         mblnMsgRaised = True
@@ -119,9 +119,9 @@ Public Class HMILabel
             ' this class clears it.
             If Not mblnMsgRaised And Me.Visible Then
                 If mstrTagToRead = "" Then
-                    MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0057", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                    MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0057", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                 Else
-                    MessageRaising.RaiseMessage(SeverityLevel.Error, "HMI-0037", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToRead & " in " & Me.Name & ".")
+                    MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0037", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToRead & " in " & Me.Name & ".")
                 End If
                 mblnMsgRaised = True
             End If

@@ -1,6 +1,6 @@
 Imports Privelin.IOS4
 Imports System.Windows.Forms
-Imports Lantarel.Common.General
+Imports Breeze.General
 
 
 ''' <summary>
@@ -66,9 +66,9 @@ Public Class HMILatchButton
             Else
                 If Me.Visible Then
                     If strReadTag = "" Then
-                        MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0058", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0058", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                     Else
-                        MessageRaising.RaiseMessage(SeverityLevel.Error, "HMI-0011", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & strReadTag & " in " & Me.Name & ".")
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0011", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & strReadTag & " in " & Me.Name & ".")
                     End If
                 End If
                 mioTagToRead = Nothing
@@ -82,9 +82,9 @@ Public Class HMILatchButton
             Else
                 If Me.Visible Then
                     If strWriteTag = "" Then
-                        MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0059", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0059", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                     Else
-                        MessageRaising.RaiseMessage(SeverityLevel.Error, "HMI-0012", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & strWriteTag & " in " & Me.Name & ".")
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0012", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & strWriteTag & " in " & Me.Name & ".")
                     End If
                 End If
                 mioTagToWrite = Nothing
@@ -125,9 +125,9 @@ Public Class HMILatchButton
                 Else
                     If Me.Visible Then
                         If mstrTagToRead = "" Then
-                            MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0060", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0060", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                         Else
-                            MessageRaising.RaiseMessage(SeverityLevel.Error, "HMI-0013", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToRead & " in " & Me.Name & ".")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0013", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToRead & " in " & Me.Name & ".")
                         End If
                         mblnMsgRaised = True
                     End If
@@ -139,9 +139,9 @@ Public Class HMILatchButton
                 Else
                     If Me.Visible Then
                         If mstrTagToWrite = "" Then
-                            MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0061", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0061", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                         Else
-                            MessageRaising.RaiseMessage(SeverityLevel.Error, "HMI-0014", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToWrite & " in " & Me.Name & ".")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0014", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToWrite & " in " & Me.Name & ".")
                         End If
                         mblnMsgRaised = True
                     End If
@@ -164,9 +164,9 @@ Public Class HMILatchButton
                 Else
                     If Me.Visible Then
                         If Value = "" Then
-                            MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0062", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0062", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                         Else
-                            MessageRaising.RaiseMessage(SeverityLevel.Error, "HMI-0016", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0016", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
                         End If
                         mioTagToRead = Nothing
                         mblnMsgRaised = True
@@ -190,9 +190,9 @@ Public Class HMILatchButton
                 Else
                     If Me.Visible Then
                         If Value = "" Then
-                            MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0063", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0063", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                         Else
-                            MessageRaising.RaiseMessage(SeverityLevel.Error, "HMI-0017", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0017", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
                         End If
                         mioTagToWrite = Nothing
                         mblnMsgRaised = True
@@ -330,9 +330,9 @@ Public Class HMILatchButton
         Else
             If Not mblnMsgRaised And Me.Visible Then
                 If mstrTagToRead = "" Then
-                    MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0064", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
+                    MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0064", HMIControlUtilities.GetParentTab(Me) & "Tag in " & Me.Name & " is blank.")
                 Else
-                    MessageRaising.RaiseMessage(SeverityLevel.Error, "HMI-0038", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToRead & " in " & Me.Name & ".")
+                    MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0038", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & mstrTagToRead & " in " & Me.Name & ".")
                 End If
                 mblnMsgRaised = True
             End If

@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 Imports Privelin.IOS4
-Imports Lantarel.Common.General
+Imports Breeze.General
 
 Public Class HMITimeLabel
     Inherits System.Windows.Forms.Label
@@ -92,7 +92,7 @@ Public Class HMITimeLabel
                     Else
                         'Catch if the VB user wants to use a non-existent tag
                         If mstrTagToRead(HMIControlTimeTagIndex) <> "" AndAlso Me.Visible Then
-                            MessageRaising.RaiseMessage(SeverityLevel.High, "HMI-0026", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(HMIControlTimeTagIndex) + " in " + Me.Name + ".")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0026", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(HMIControlTimeTagIndex) + " in " + Me.Name + ".")
                             mblnMsgRaised(HMIControlTimeTagIndex) = True
                         End If
                     End If
@@ -170,7 +170,7 @@ Public Class HMITimeLabel
                     Else
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
-                            MessageRaising.RaiseMessage(SeverityLevel.High, "HMI-0028", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(0) + " in " + Me.Name + ".")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0028", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(0) + " in " + Me.Name + ".")
                             mioTagToRead(HMIControlTimeTagIndices.Year) = Nothing
                             mblnMsgRaised(0) = True
                         End If
@@ -218,7 +218,7 @@ Public Class HMITimeLabel
                     Else
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
-                            MessageRaising.RaiseMessage(SeverityLevel.High, "HMI-0029", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(1) + " in " + Me.Name + ".")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0029", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(1) + " in " + Me.Name + ".")
                             mioTagToRead(HMIControlTimeTagIndices.Month) = Nothing
                             mblnMsgRaised(1) = True
                         End If
@@ -263,7 +263,7 @@ Public Class HMITimeLabel
                     Else
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
-                            MessageRaising.RaiseMessage(SeverityLevel.High, "HMI-0030", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(2) + " in " + Me.Name + ".")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0030", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(2) + " in " + Me.Name + ".")
                             mioTagToRead(HMIControlTimeTagIndices.Day) = Nothing
                             mblnMsgRaised(2) = True
                         End If
@@ -308,7 +308,7 @@ Public Class HMITimeLabel
                     Else
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
-                            MessageRaising.RaiseMessage(SeverityLevel.High, "HMI-0031", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(3) + " in " + Me.Name + ".")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0031", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(3) + " in " + Me.Name + ".")
                             mioTagToRead(HMIControlTimeTagIndices.Hour) = Nothing
                             mblnMsgRaised(3) = True
                         End If
@@ -353,7 +353,7 @@ Public Class HMITimeLabel
                     Else
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
-                            MessageRaising.RaiseMessage(SeverityLevel.High, "HMI-0032", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(4) + " in " + Me.Name + ".")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0032", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(4) + " in " + Me.Name + ".")
                             mioTagToRead(HMIControlTimeTagIndices.Minute) = Nothing
                             mblnMsgRaised(4) = True
                         End If
@@ -398,7 +398,7 @@ Public Class HMITimeLabel
                     Else
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
-                            MessageRaising.RaiseMessage(SeverityLevel.High, "HMI-0033", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(5) + " in " + Me.Name + ".")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0033", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(5) + " in " + Me.Name + ".")
                             mioTagToRead(HMIControlTimeTagIndices.Second) = Nothing
                             mblnMsgRaised(5) = True
                         End If
@@ -640,10 +640,10 @@ Public Class HMITimeLabel
                 ElseIf miosServer IsNot Nothing Then
                     If Not mblnMsgRaised(HMIControlTimeTagIndex) And Me.Visible Then
                         If mstrTagToRead(HMIControlTimeTagIndex) = "" Then
-                            MessageRaising.RaiseMessage(SeverityLevel.Low, "HMI-0079", HMIControlUtilities.GetParentTab(Me) + "Tag in " + Me.Name + "- " + CType(HMIControlTimeTagIndex, HMIControlTimeTagIndices).ToString + " field is blank.")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.InfoOnly, "HMI-0079", HMIControlUtilities.GetParentTab(Me) + "Tag in " + Me.Name + "- " + CType(HMIControlTimeTagIndex, HMIControlTimeTagIndices).ToString + " field is blank.")
                         Else
                             'Catch if the VB user wants to use a non-existent tag
-                            MessageRaising.RaiseMessage(SeverityLevel.High, "HMI-0039", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(HMIControlTimeTagIndex) + " in " + Me.Name + ".")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0039", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(HMIControlTimeTagIndex) + " in " + Me.Name + ".")
                         End If
                         mblnMsgRaised(HMIControlTimeTagIndex) = True
                     End If

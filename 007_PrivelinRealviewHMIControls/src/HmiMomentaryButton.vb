@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports Privelin.IOS4
 Imports System.ComponentModel
-Imports Lantarel.Common.General
+Imports Breeze.General
 
 ''' <summary>
 ''' Button that writes ValueToWrite to the write tag on each click and shows TextForTrueValue or
@@ -78,10 +78,10 @@ Public Class HMIMomentaryButton
                     If strReadTag = "" Then
                         ' A blank name is reported as Operational, and a name missing from the
                         ' server as a Warning.
-                        MessageRaising.RaiseMessage(SeverityLevel.Operational, "HMI-0065", HMIControlUtilities.GetParentTab(Me) & _
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.InfoOnly, "HMI-0065", HMIControlUtilities.GetParentTab(Me) & _
                                                     "Tag in " & Me.Name & " is blank.")
                     Else
-                        MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0019", HMIControlUtilities.GetParentTab(Me) & _
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0019", HMIControlUtilities.GetParentTab(Me) & _
                                                     "Attempting to use the undefined tag " & strReadTag & " in " & Me.Name & ".")
                     End If
                 End If
@@ -95,10 +95,10 @@ Public Class HMIMomentaryButton
             Else
                 If Me.Visible = True Then
                     If strWriteTag = "" Then
-                        MessageRaising.RaiseMessage(SeverityLevel.Operational, "HMI-0066", HMIControlUtilities.GetParentTab(Me) & _
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.InfoOnly, "HMI-0066", HMIControlUtilities.GetParentTab(Me) & _
                                                     "Tag in " & Me.Name & " is blank.")
                     Else
-                        MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0020", HMIControlUtilities.GetParentTab(Me) & _
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0020", HMIControlUtilities.GetParentTab(Me) & _
                                                     "Attempting to use the undefined tag " & strWriteTag & " in " & Me.Name & ".")
                     End If
                 End If
@@ -149,10 +149,10 @@ Public Class HMIMomentaryButton
                     mioTagToRead = miosServer.Tags.Item(mstrTagToRead)
                 ElseIf Me.Visible = True Then
                     If mstrTagToRead = "" Then
-                        MessageRaising.RaiseMessage(SeverityLevel.Operational, "HMI-0067", HMIControlUtilities.GetParentTab(Me) & _
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.InfoOnly, "HMI-0067", HMIControlUtilities.GetParentTab(Me) & _
                                                     "Tag in " & Me.Name & " is blank.")
                     Else
-                        MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0021", HMIControlUtilities.GetParentTab(Me) & _
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0021", HMIControlUtilities.GetParentTab(Me) & _
                                                     "Attempting to use the undefined tag " & mstrTagToRead & " in " & Me.Name & ".")
                     End If
                     mblnMsgRaised = True
@@ -162,10 +162,10 @@ Public Class HMIMomentaryButton
                     mioTagToWrite = miosServer.Tags.Item(mstrTagToWrite)
                 ElseIf Me.Visible = True Then
                     If mstrTagToWrite = "" Then
-                        MessageRaising.RaiseMessage(SeverityLevel.Operational, "HMI-0068", HMIControlUtilities.GetParentTab(Me) & _
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.InfoOnly, "HMI-0068", HMIControlUtilities.GetParentTab(Me) & _
                                                     "Tag in " & Me.Name & " is blank.")
                     Else
-                        MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0022", HMIControlUtilities.GetParentTab(Me) & _
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0022", HMIControlUtilities.GetParentTab(Me) & _
                                                     "Attempting to use the undefined tag " & mstrTagToWrite & " in " & Me.Name & ".")
                     End If
                     mblnMsgRaised = True
@@ -195,10 +195,10 @@ Public Class HMIMomentaryButton
                     mioTagToRead = miosServer.Tags.Item(Value)
                 ElseIf Me.Visible = True Then
                     If Value = "" Then
-                        MessageRaising.RaiseMessage(SeverityLevel.Operational, "HMI-0069", HMIControlUtilities.GetParentTab(Me) & _
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.InfoOnly, "HMI-0069", HMIControlUtilities.GetParentTab(Me) & _
                                                     "Tag in " & Me.Name & " is blank.")
                     Else
-                        MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0024", HMIControlUtilities.GetParentTab(Me) & _
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0024", HMIControlUtilities.GetParentTab(Me) & _
                                                     "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
                     End If
                     mioTagToRead = Nothing
@@ -229,10 +229,10 @@ Public Class HMIMomentaryButton
                     mioTagToWrite = miosServer.Tags.Item(Value)
                 ElseIf Me.Visible = True Then
                     If Value = "" Then
-                        MessageRaising.RaiseMessage(SeverityLevel.Operational, "HMI-0070", HMIControlUtilities.GetParentTab(Me) & _
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.InfoOnly, "HMI-0070", HMIControlUtilities.GetParentTab(Me) & _
                                                     "Tag in " & Me.Name & " is blank.")
                     Else
-                        MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0025", HMIControlUtilities.GetParentTab(Me) & _
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0025", HMIControlUtilities.GetParentTab(Me) & _
                                                     "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
                     End If
                     mioTagToWrite = Nothing
@@ -318,10 +318,10 @@ Public Class HMIMomentaryButton
             ' Reports a missing read tag at most once, and only while the control is visible.
             If mblnMsgRaised = False And Me.Visible = True Then
                 If mstrTagToRead = "" Then
-                    MessageRaising.RaiseMessage(SeverityLevel.Operational, "HMI-0071", HMIControlUtilities.GetParentTab(Me) & _
+                    MessageRaising.RaiseMessage(MessageCategoryEnum.InfoOnly, "HMI-0071", HMIControlUtilities.GetParentTab(Me) & _
                                                 "Tag in " & Me.Name & " is blank.")
                 Else
-                    MessageRaising.RaiseMessage(SeverityLevel.Warning, "HMI-0035", HMIControlUtilities.GetParentTab(Me) & _
+                    MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0035", HMIControlUtilities.GetParentTab(Me) & _
                                                 "Attempting to use the undefined tag " & mstrTagToRead & " in " & Me.Name & ".")
                 End If
                 mblnMsgRaised = True
