@@ -203,6 +203,28 @@ namespace ASGESRTPLib {
         [DispIdAttribute(-552)]
         [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         public virtual extern  void AboutBox();
+
+        // Properties (bound by name, see _DAsgesrtp)
+        public virtual extern string NodeAddress { get; set; }
+
+        public virtual extern short TimeoutConnect { get; set; }
+
+        public virtual extern short TimeoutTrans { get; set; }
+
+        public virtual extern enumAsgesrtpFunction Function { get; set; }
+
+        public virtual extern string MemStart { get; set; }
+
+        public virtual extern short MemQty { get; set; }
+
+        public virtual extern bool Busy { get; }
+
+        public virtual extern string ResultString { get; }
+
+        // Events
+        public virtual extern event _DAsgesrtpEvents_CompleteEventHandler Complete;
+
+        public virtual extern event _DAsgesrtpEvents_UnsolicitedMessageEventHandler UnsolicitedMessage;
     }
 
     /// <summary>
@@ -344,6 +366,24 @@ namespace ASGESRTPLib {
         [DispIdAttribute(-552)]
         [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         void AboutBox();
+
+        // Properties the driver sets and reads. Their DispIds are not in this library, so none is
+        // given and IDispatch binds them by name.
+        string NodeAddress { get; set; }
+
+        short TimeoutConnect { get; set; }
+
+        short TimeoutTrans { get; set; }
+
+        enumAsgesrtpFunction Function { get; set; }
+
+        string MemStart { get; set; }
+
+        short MemQty { get; set; }
+
+        bool Busy { get; }
+
+        string ResultString { get; }
     }
 
     /// <summary>
@@ -549,7 +589,7 @@ namespace ASGESRTPLib {
         }
 
         public void Dispose() {
-            this.Finalize();
+            GetType().GetMethod("Finalize", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic).Invoke(this, null);
             System.GC.SuppressFinalize(this);
         }
     }
@@ -580,5 +620,71 @@ namespace ASGESRTPLib {
         ASGESRTP_FUNC_WRITE_DISCRETE_BYTE = 17,
         
         ASGESRTP_FUNC_WRITE_DISCRETE_BIT = 18,
+
+        // The names the driver uses: block (register) and bit-mode transfers.
+        MADR_Func_BLOCK_RD = ASGESRTP_FUNC_READ_REGISTER,
+
+        MADR_Func_BLOCK_WR = ASGESRTP_FUNC_WRITE_REGISTER,
+
+        MADR_Func_BITS_RD = ASGESRTP_FUNC_READ_DISCRETE_BIT,
+
+        MADR_Func_BITS_WR = ASGESRTP_FUNC_WRITE_DISCRETE_BIT,
+    }
+
+    /// <summary>
+    /// The coclass interface: the dispatch interface together with the control's events.
+    /// </summary>
+    [ComImportAttribute()]
+    [GuidAttribute("FD6258B0-C6B6-4370-A189-B4812A6EA529")]
+    [CoClassAttribute(typeof(AsgesrtpClass))]
+    public interface Asgesrtp : _DAsgesrtp, _DAsgesrtpEvents_Event {
+    }
+
+    /// <summary>
+    /// The .NET view of _DAsgesrtpEvents; on a COM object the provider below connects the handlers.
+    /// </summary>
+    [ComEventInterfaceAttribute(typeof(_DAsgesrtpEvents), typeof(_DAsgesrtpEvents_EventProvider))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
+    public interface _DAsgesrtpEvents_Event {
+
+        event _DAsgesrtpEvents_CompleteEventHandler Complete;
+
+        event _DAsgesrtpEvents_UnsolicitedMessageEventHandler UnsolicitedMessage;
+    }
+
+    internal sealed partial class _DAsgesrtpEvents_EventProvider {
+
+        event _DAsgesrtpEvents_CompleteEventHandler _DAsgesrtpEvents_Event.Complete {
+            add { this.add_Complete(value); }
+            remove { this.remove_Complete(value); }
+        }
+
+        event _DAsgesrtpEvents_UnsolicitedMessageEventHandler _DAsgesrtpEvents_Event.UnsolicitedMessage {
+            add { this.add_UnsolicitedMessage(value); }
+            remove { this.remove_UnsolicitedMessage(value); }
+        }
+
+        /// <summary>
+        /// Detaches every sink still advised and releases the connection point.
+        /// </summary>
+        ~_DAsgesrtpEvents_EventProvider() {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((this.m_ConnectionPoint != null)) {
+                    foreach (_DAsgesrtpEvents_SinkHelper helper in this.m_aEventSinkHelpers) {
+                        this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                    this.m_ConnectionPoint = null;
+                    this.m_aEventSinkHelpers = null;
+                }
+            }
+            catch (System.Exception) {
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
     }
 }

@@ -163,6 +163,24 @@ namespace RalraNix
         [DispId(-552)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         void AboutBox();
+
+        // Properties the driver sets and reads. Their DispIds are not in this library, so none is
+        // given and IDispatch binds them by name.
+        string NodeAddress { get; set; }
+
+        short TimeoutConnect { get; set; }
+
+        short TimeoutTrans { get; set; }
+
+        enumFunction Function { get; set; }
+
+        string MemStart { get; set; }
+
+        short MemQty { get; set; }
+
+        string MemType { get; set; }
+
+        bool Busy { get; }
     }
     
     /// <summary>
@@ -372,6 +390,17 @@ namespace RalraNix
         FUNC_AB_LOGIX_WRITE_BIT = 34,
         
         FUNC_AB_PCCC_ECHO = 256,
+
+        // The names the driver uses (PLC5 functions serve SLC5 files too).
+        PLC5_READ = FUNC_AB_PLC5_READ_WORD,
+
+        PLC5_WRITE = FUNC_AB_PLC5_WRITE_WORD,
+
+        PLC5_BIT_WRITE = FUNC_AB_PLC5_WRITE_BIT,
+
+        CLX_READ = FUNC_AB_LOGIX_READ_ELEMENT,
+
+        CLX_WRITE = FUNC_AB_LOGIX_WRITE_ELEMENT,
     }
     
     /// <summary>

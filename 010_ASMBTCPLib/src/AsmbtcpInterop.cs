@@ -167,9 +167,49 @@ namespace ASMBTCPLib
             this.m_ConnectionPointContainer = (System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)container;
         }
 
+
+        event _DASMBTCPEvents_CompleteEventHandler _DASMBTCPEvents_Event.Complete
+        {
+            add { this.add_Complete(value); }
+            remove { this.remove_Complete(value); }
+        }
+
+        event _DASMBTCPEvents_UnsolicitedMessageEventHandler _DASMBTCPEvents_Event.UnsolicitedMessage
+        {
+            add { this.add_UnsolicitedMessage(value); }
+            remove { this.remove_UnsolicitedMessage(value); }
+        }
+
+        /// <summary>
+        /// Detaches every sink still advised and releases the connection point.
+        /// </summary>
+        ~_DASMBTCPEvents_EventProvider()
+        {
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                if (this.m_ConnectionPoint != null)
+                {
+                    foreach (_DASMBTCPEvents_SinkHelper helper in this.m_aEventSinkHelpers)
+                    {
+                        this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                    }
+                    Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                    this.m_ConnectionPoint = null;
+                    this.m_aEventSinkHelpers = null;
+                }
+            }
+            catch (Exception)
+            {
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
         public void Dispose()
         {
-            this.Finalize();
+            GetType().GetMethod("Finalize", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic).Invoke(this, null);
             GC.SuppressFinalize(this);
         }
     }
@@ -320,6 +360,19 @@ namespace ASMBTCPLib
         [DispId(-552)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall, MethodCodeType = System.Runtime.CompilerServices.MethodCodeType.Runtime)]
         public virtual extern void AboutBox();
+
+        // Properties (bound by name, see _DASMBTCP)
+        public virtual extern string NodeAddress { get; set; }
+        public virtual extern short TimeoutConnect { get; set; }
+        public virtual extern short TimeoutTrans { get; set; }
+        public virtual extern enumAsmbtcpAddressType AddressType { get; set; }
+        public virtual extern enumAsmbtcpFunction Function { get; set; }
+        public virtual extern string MemStart { get; set; }
+        public virtual extern short MemQty { get; set; }
+        public virtual extern bool Busy { get; }
+
+        public virtual extern event _DASMBTCPEvents_CompleteEventHandler Complete;
+        public virtual extern event _DASMBTCPEvents_UnsolicitedMessageEventHandler UnsolicitedMessage;
     }
 }
 #endif

@@ -248,6 +248,24 @@ namespace ASMBTCPLib
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=global::System.Runtime.CompilerServices.MethodCodeType.Runtime), global::System.Runtime.InteropServices.PreserveSig]
 		[global::System.Runtime.InteropServices.DispId(-552)]
 		void AboutBox();
+
+		// Properties the driver sets and reads. Their DispIds are not in this library, so none is
+		// given and IDispatch binds them by name.
+		string NodeAddress { get; set; }
+
+		short TimeoutConnect { get; set; }
+
+		short TimeoutTrans { get; set; }
+
+		enumAsmbtcpAddressType AddressType { get; set; }
+
+		enumAsmbtcpFunction Function { get; set; }
+
+		string MemStart { get; set; }
+
+		short MemQty { get; set; }
+
+		bool Busy { get; }
 	}
 
 	/// <summary>
@@ -292,6 +310,9 @@ namespace ASMBTCPLib
 	/// </summary>
 	public enum enumAsmbtcpAddressType
 	{
+		// The address type the driver uses: the Function (read/write coils, inputs or registers)
+		// selects the table, and MemStart gives the 5-digit address in it.
+		AHYWIRE_USE_SELECTORS = ADDR_TYPE_MODICON_5_DIGIT,
 		ADDR_TYPE_MODICON_5_DIGIT = 0,
 		ADDR_TYPE_ABSOLUTE_0_BASED = 1,
 		ADDR_TYPE_GENERIC_1_BASED = 2,
@@ -319,6 +340,14 @@ namespace ASMBTCPLib
 	/// </summary>
 	public enum enumAsmbtcpFunction
 	{
+		// The names the driver uses (Modbus function codes 1, 2, 3, 4, 5, 6, 16).
+		imbtcp_function_read_coilstatus = FUNC_MB_READ_COIL_STATUS,
+		imbtcp_function_read_in_status = FUNC_MB_READ_INPUT_STATUS,
+		imbtcp_function_read_holdingregs = FUNC_MB_READ_HOLDING_REGISTERS,
+		imbtcp_function_read_input_regs = FUNC_MB_READ_INPUT_REGISTERS,
+		imbtcp_function_set_one_coil = FUNC_MB_FORCE_SINGLE_COIL,
+		imbtcp_function_write_holdingreg = FUNC_MB_PRESET_SINGLE_REGISTER,
+		imbtcp_function_write_multholdingregs = FUNC_MB_PRESET_MULTIPLE_REGISTERS,
 		FUNC_MB_READ_COIL_STATUS = 1,
 		FUNC_MB_READ_INPUT_STATUS = 2,
 		FUNC_MB_READ_HOLDING_REGISTERS = 3,
@@ -334,5 +363,24 @@ namespace ASMBTCPLib
 		FUNC_MB_SCATTERED_READ = 100,
 		FUNC_MB_MASK_WRITE_4X = 22,
 		FUNC_MB_READ_WRITE_4X = 23
+	}
+
+	/// <summary>
+	/// The coclass interface: the dispatch interface together with the control's events.
+	/// </summary>
+	[global::System.Runtime.InteropServices.ComImport, global::System.Runtime.InteropServices.Guid("39323224-249E-11D3-9A83-00609778FE53"), global::System.Runtime.InteropServices.CoClass(typeof(ASMBTCPClass))]
+	public interface ASMBTCP : _DASMBTCP, _DASMBTCPEvents_Event
+	{
+	}
+
+	/// <summary>
+	/// The .NET view of _DASMBTCPEvents; on a COM object the event provider connects the handlers.
+	/// </summary>
+	[global::System.Runtime.InteropServices.ComEventInterface(typeof(_DASMBTCPEvents), typeof(_DASMBTCPEvents_EventProvider)), global::System.Runtime.InteropServices.TypeLibType(16), global::System.Runtime.InteropServices.ComVisible(false)]
+	public interface _DASMBTCPEvents_Event
+	{
+		event _DASMBTCPEvents_CompleteEventHandler Complete;
+
+		event _DASMBTCPEvents_UnsolicitedMessageEventHandler UnsolicitedMessage;
 	}
 }
