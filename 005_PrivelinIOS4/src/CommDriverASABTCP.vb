@@ -78,7 +78,7 @@ Partial Class CommDriverASABTCP
     ''' </summary>
     Public Sub CancelRWRequest() Implements ICommDriver.CancelRWRequest
         If mRWRequest IsNot Nothing Then
-            Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Verbose, "IOS4-0001", "Cancelled request", _
+            Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Info, "IOS4-0001", "Cancelled request", _
                 "Requestor=" & mRWRequest.Requestor, _
                 "Connection=""" & mRWRequest.Connection.ToString & """", _
                 "Address=""" & mRWRequest.DataAddress & """")
@@ -103,7 +103,7 @@ Partial Class CommDriverASABTCP
             'Check. Was this request really meant for me?
             If StrComp(cDriverName, request.DriverName, CompareMethod.Text) <> 0 Then
                 ' The name comparison ignores case (CompareMethod.Text).
-                Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0002", _
+                Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0002", _
                     "Comm driver name in request doesn't match the name of the comm driver that was called", _
                     "Requestor=" & request.Requestor, _
                     "RequestCommDriver=" & request.DriverName, _
@@ -114,7 +114,7 @@ Partial Class CommDriverASABTCP
 
             'Check. This driver can only read and write.  No invoke, etc...
             If (request.RequestType <> RWRequest.RWRequestTypeEnum.Read) AndAlso (request.RequestType <> RWRequest.RWRequestTypeEnum.Write) Then
-                Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0003", _
+                Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0003", _
                     "Only read and write requests are allowed", _
                     "Requestor=" & request.Requestor, _
                     "RequestType=" & request.RequestType.ToString, _
@@ -160,7 +160,7 @@ Partial Class CommDriverASABTCP
                     blnSetupIsGood = SetOCXProperties_CLX(request)
 
                 Case Else
-                    Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0004", _
+                    Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0004", _
                         "Comm driver does not support requested PLC type", _
                         "Requestor=" & request.Requestor, _
                         "PLCType=" & request.PLCType, _
@@ -198,11 +198,11 @@ Partial Class CommDriverASABTCP
 
         Catch ex As Exception
             If mRWRequest IsNot Nothing Then
-                Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Warning, "IOS4-0005", ex.Message, _
+                Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Warning, "IOS4-0005", ex.Message, _
                     "TargetSite=" & ex.TargetSite.Name, _
                     "Requestor=" & mRWRequest.Requestor)
             Else
-                Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Warning, "IOS4-0005", ex.Message, _
+                Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Warning, "IOS4-0005", ex.Message, _
                     "TargetSite=" & ex.TargetSite.Name)
             End If
             ' Any exception, including a conversion overflow during setup, ends the request as
@@ -219,10 +219,10 @@ Partial Class CommDriverASABTCP
         Dim blnDHAddressExists As Boolean
 
         'IP is NOT optional. Regardless, we must have an IP ... even though the OCX has another way of specifying the Network/Node/Dehex addresses.
-        If Ciscocems.Common.General.StringRoutines.IsStringNZ(request.Connection.IP) = True Then
+        If Breeze.General.StringRoutines.IsStringNZ(request.Connection.IP) = True Then
             ' IsStringNZ returning True is treated as no value given, here and for DHGateway
             ' below.
-            Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0008", _
+            Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0008", _
                 "IP is required in connection info", _
                 "Requestor=" & request.Requestor, _
                 "CommDriver=ASABTCP")
@@ -244,13 +244,13 @@ Partial Class CommDriverASABTCP
                 blnSlotExists = False
 
                 'DH Address is optional, used to redirect a link to a PLC5 port.
-                If Ciscocems.Common.General.StringRoutines.IsStringNZ(request.Connection.DHGateway) = False Then
+                If Breeze.General.StringRoutines.IsStringNZ(request.Connection.DHGateway) = False Then
                     blnDHAddressExists = True
                 End If
 
                 ' Any nonzero slot, negative included, is rejected for PLC5 and SLC5.
                 If request.Connection.Slot <> 0 Then
-                    Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0009", _
+                    Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0009", _
                         "SLOT= not allowed for " & request.PLCType, _
                         "Requestor=" & request.Requestor, _
                         "Connection=" & request.Connection.ToString, _
@@ -276,8 +276,8 @@ Partial Class CommDriverASABTCP
                 blnDHAddressExists = False
                 ' A DH gateway is rejected for CLX, and a slot is rejected for PLC5 and SLC5,
                 ' so the address never carries both.
-                If Ciscocems.Common.General.StringRoutines.IsStringNZ(request.Connection.DHGateway) = False Then
-                    Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0011", _
+                If Breeze.General.StringRoutines.IsStringNZ(request.Connection.DHGateway) = False Then
+                    Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0011", _
                         "DHGateway option is not allowed for CLX", _
                         "Requestor=" & request.Requestor, _
                         "CommDriver=ASABTCP")
@@ -326,7 +326,7 @@ Partial Class CommDriverASABTCP
         Select Case strFileType
             Case "B", "N", "S"  'Binary, Integer, Status
                 If request.Data.DataTypeID <> IOS4DataTypeIDEnum.INT16 AndAlso request.Data.DataTypeID <> IOS4DataTypeIDEnum.BIT Then
-                    Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0063", _
+                    Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0063", _
                         "Data type is incompatible with file type.", _
                         "Requestor=" & request.Requestor, _
                         "DataType=" & request.Data.DataTypeName, _
@@ -336,7 +336,7 @@ Partial Class CommDriverASABTCP
                     Return False
                 End If
                 If request.Data.ArraySize > 120 Then
-                    Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0064", _
+                    Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0064", _
                         "Too many words were requested for one transaction; max " & 120 & " words can be read from a SLC5 in one transaction.", _
                         "Requestor=" & request.Requestor, _
                         "Words=" & request.Data.ArraySize, _
@@ -346,7 +346,7 @@ Partial Class CommDriverASABTCP
                 End If
             Case "F"  'Float
                 If request.Data.DataTypeID <> IOS4DataTypeIDEnum.REAL Then
-                    Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0065", _
+                    Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0065", _
                         "Data type is incompatible with file type.", _
                         "Requestor=" & request.Requestor, _
                         "DataType=" & request.Data.DataTypeName, _
@@ -356,7 +356,7 @@ Partial Class CommDriverASABTCP
                     Return False
                 End If
                 If request.Data.ArraySize > 60 Then
-                    Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0066", _
+                    Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0066", _
                         "Too many floats/reals were requested for one transaction; max " & 60 & " floats/reals can be read from a SLC5 in one transaction.", _
                         "Requestor=" & request.Requestor, _
                         "Floats/reals=" & request.Data.ArraySize, _
@@ -365,7 +365,7 @@ Partial Class CommDriverASABTCP
                     Return False
                 End If
             Case Else
-                Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0067", _
+                Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0067", _
                     "File type is not supported.", _
                     "Requestor=" & request.Requestor, _
                     "FileType=" & strFileType, _
@@ -416,7 +416,7 @@ Partial Class CommDriverASABTCP
                         intBitNumber = CInt(ABAddressFunctions.GetABAddressPart(request.DataAddress, ABAddressFunctions.ABAddressPartEnum.Bit))
                         ' A negative bit number is taken as no bit in the address.
                         If intBitNumber < 0 Then
-                            Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0068", _
+                            Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0068", _
                                 "A bit write was requested, but no bit is specified in the address.", _
                                 "Requestor=" & request.Requestor, _
                                 "Address=" & request.DataAddress, _
@@ -435,7 +435,7 @@ Partial Class CommDriverASABTCP
                             'Bit 15 ... sign problem...
                             shthexMask = Short.MinValue
                         Else
-                            Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0069", _
+                            Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0069", _
                                 "Cannot write to bit.", _
                                 "Requestor=" & request.Requestor, _
                                 "Address=" & request.DataAddress, _
@@ -471,7 +471,7 @@ Partial Class CommDriverASABTCP
                 Select Case request.Data.DataTypeID
                     Case IOS4DataTypeIDEnum.BIT
                         'This doesn't appear to be necessary at this time...just code it if and when demand arises.
-                        Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0070", _
+                        Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0070", _
                             "Multiple SLC5 bit writes are not supported.", _
                             "Requestor=" & request.Requestor, _
                             "Address=" & request.DataAddress, _
@@ -500,7 +500,7 @@ Partial Class CommDriverASABTCP
         If request.Data.DataTypeID = IOS4DataTypeIDEnum.BIT Then
             ' BIT is rejected for reads and writes alike. BOOL is a separate type, handled
             ' further down.
-            Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0012", _
+            Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0012", _
                 "Bit read/write is not supported", _
                 "Requestor=" & request.Requestor, _
                 "Address=" & request.DataAddress, _
@@ -525,13 +525,13 @@ Partial Class CommDriverASABTCP
                 ' IOS4-0014. The write still proceeds.
                 Static g_CemsInfoTagWriteWarningCount As Integer
                 If g_CemsInfoTagWriteWarningCount < 30 Then
-                    Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Information, "IOS4-0013", _
+                    Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Info, "IOS4-0013", _
                         "Writing to a CemsInfo tag is *VERY* unusual and probably incorrect", _
                         "Requestor=" & request.Requestor, _
                         "Address=" & request.DataAddress)
                     g_CemsInfoTagWriteWarningCount += 1
                     If g_CemsInfoTagWriteWarningCount = 30 Then
-                        Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Information, "IOS4-0014", _
+                        Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Info, "IOS4-0014", _
                             "No more warnings about writing to CemsInfo tags will be generated", _
                             "CommDriver=ASABTCP")
                     End If
@@ -543,8 +543,8 @@ Partial Class CommDriverASABTCP
         strMemType = request.Data.GetAutomatedSolutionsCLXMemType()
         ' IsStringNZ returning True means the data type has no memory type for this control,
         ' so the request is rejected.
-        If Ciscocems.Common.General.StringRoutines.IsStringNZ(strMemType) Then
-            Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0015", _
+        If Breeze.General.StringRoutines.IsStringNZ(strMemType) Then
+            Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0015", _
                 "Data type is not supported", _
                 "Requestor=" & request.Requestor, _
                 "Address=" & request.DataAddress, _
@@ -558,10 +558,9 @@ Partial Class CommDriverASABTCP
 
         With request.Data
             If .IsString = True Then
-                ' For string reads, MemQty scales ArraySize by the length of the memory type
-                ' text. For string writes, it is replaced below by the fixed length of the
-                ' string type.
-                mDevice.MemQty = CShort(CInt(.ArraySize) * Len(.GetAutomatedSolutionsCLXMemType))
+                ' For strings, MemQty is ArraySize times the character count of the type
+                ' (LOGIXSTRINGnn), as the writes below set it.
+                mDevice.MemQty = CShort(CInt(.ArraySize) * CInt(Mid(.DataTypeName, Len("LOGIXSTRING") + 1)))
             Else
                 mDevice.MemQty = CShort(.ArraySize)
             End If
@@ -693,7 +692,7 @@ Partial Class CommDriverASABTCP
             ' A request cleared by CancelRWRequest ends up here, because its reference is
             ' already gone.
             If mRWRequest Is Nothing Then
-                Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Warning, "IOS4-0022", _
+                Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Warning, "IOS4-0022", _
                     "Complete() event dropped; RWRequest is Nothing", _
                     "CommDriver=ASABTCP")
                 Exit Try
@@ -701,7 +700,7 @@ Partial Class CommDriverASABTCP
             ' Only a request in WaitingForResponse is completed. Any other request is released
             ' without changing its state.
             If mRWRequest.State <> RWRequest.RWRequestStateEnum.WaitingForResponse Then
-                Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Warning, "IOS4-0023", _
+                Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Warning, "IOS4-0023", _
                     "Complete() event dropped; request is in an unexpected state", _
                     "State=" & mRWRequest.State.ToString, _
                     "CommDriver=ASABTCP")
@@ -713,7 +712,7 @@ Partial Class CommDriverASABTCP
             If intResult <> 0 Then
                 ' The device's comm status changes only for result codes that indicate a
                 ' connection failure. Other failures leave it as it was.
-                Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Warning, "IOS4-0024", _
+                Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Warning, "IOS4-0024", _
                     ASErrors.CvtResultCodeToString_ASABTCP(intResult, mRWRequest.PLCType), _
                     "Requestor=" & mRWRequest.Requestor, _
                     "Connection=" & mRWRequest.Connection.ToString, _
@@ -748,11 +747,11 @@ Partial Class CommDriverASABTCP
             End If
         Catch ex As Exception
             If mRWRequest Is Nothing Then
-                Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Warning, "IOS4-0025", ex.Message)
+                Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Warning, "IOS4-0025", ex.Message)
             Else
                 ' The failure state overwrites any state already set, Done_Success included if
                 ' the comm status update threw.
-                Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Warning, "IOS4-0026", ex.Message, _
+                Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Warning, "IOS4-0026", ex.Message, _
                     "Requestor=" & mRWRequest.Requestor, _
                     "Connection=" & mRWRequest.Connection.ToString, _
                     "Address=" & mRWRequest.DataAddress)

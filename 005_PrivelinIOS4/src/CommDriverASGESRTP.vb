@@ -1,5 +1,5 @@
 Imports System.Runtime.InteropServices
-Imports Ciscocems.Common.General
+Imports Breeze.General
 
 Partial Friend Class CommDriverASGESRTP
     Implements System.IDisposable, ICommDriver
@@ -52,7 +52,7 @@ Partial Friend Class CommDriverASGESRTP
     ''' </summary>
     Public Sub CancelRWRequest() Implements ICommDriver.CancelRWRequest
         If mRWRequest IsNot Nothing And mMain IsNot Nothing Then
-            MessageRaising.RaiseMessage(SeverityLevel.Warning, "IOS4-0334", "Cancelled request (Requestor=" & mRWRequest.Requestor & "; Connection=""" & mRWRequest.Connection.ToString & """; Address=""" & mRWRequest.DataAddress & """)")
+            MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0334", "Cancelled request (Requestor=" & mRWRequest.Requestor & "; Connection=""" & mRWRequest.Connection.ToString & """; Address=""" & mRWRequest.DataAddress & """)")
         End If
         mRWRequest = Nothing
     End Sub
@@ -88,13 +88,13 @@ Partial Friend Class CommDriverASGESRTP
 
         ' vbTextCompare makes the name check case-insensitive, so "asgesrtp" is accepted.
         If StrComp(CommDriverASGESRTP.cDriverName, request.DriverName, vbTextCompare) <> 0 Then
-            MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0335", "Comm driver name '" & request.DriverName & "' in request doesn't match the name of the comm driver that was called ('ASGESRTP') (Requestor=" & request.Requestor & ")")
+            MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0335", "Comm driver name '" & request.DriverName & "' in request doesn't match the name of the comm driver that was called ('ASGESRTP') (Requestor=" & request.Requestor & ")")
             request.SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
             Exit Sub
         End If
 
         If request.RequestType <> RWRequest.RWRequestTypeEnum.Read And request.RequestType <> RWRequest.RWRequestTypeEnum.Write Then
-            MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0336", "Request type " & request.RequestType & " is invalid (Requestor=" & request.Requestor & ")")
+            MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0336", "Request type " & request.RequestType & " is invalid (Requestor=" & request.Requestor & ")")
             request.SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
             Exit Sub
         End If
@@ -114,7 +114,7 @@ Partial Friend Class CommDriverASGESRTP
             Case "GE"
                 bDeviceConfigured = SetOCXProperties_GE(request)
             Case Else
-                MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0337", "PLC type '" & request.PLCType & "' is not supported by comm driver 'ASGESRTP' (Requestor=" & request.Requestor & ")")
+                MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0337", "PLC type '" & request.PLCType & "' is not supported by comm driver 'ASGESRTP' (Requestor=" & request.Requestor & ")")
                 request.SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                 bDeviceConfigured = False
         End Select
@@ -136,9 +136,11 @@ ExitProcedure:
         Exit Sub
 
 HandleUnexpectedError:
-        MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0338", "Error " & Err.Number & ", " & Err.Description & " (Requestor=" & request.Requestor & ")")
-        ' The pending request is released, so IsProcessingRequest reports False.
+        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0338", "Error " & Err.Number & ", " & Err.Description & " (Requestor=" & request.Requestor & ")")
+        ' The pending request is released, so IsProcessingRequest reports False, and ended, so the
+        ' queue goes on with the next.
         mRWRequest = Nothing
+        If Not request.StateIsDone Then request.SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
         Resume ExitProcedure
     End Sub
 
@@ -178,7 +180,7 @@ HandleUnexpectedError:
                 strPropertyValue = UCase(Trim(Mid(strItem, intEqualsSign + 1)))
             Else
                 ' Parsing continues. The empty name then also raises IOS4-0340 under Case Else.
-                MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0339", "Can't parse substring """ & strItem & """ in connection string """ & strConnection & """ (Requestor=" & strRequestor & ")")
+                MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0339", "Can't parse substring """ & strItem & """ in connection string """ & strConnection & """ (Requestor=" & strRequestor & ")")
             End If
 
             Select Case strPropertyName
@@ -193,12 +195,12 @@ HandleUnexpectedError:
                 Case "TRANSACTIONTIMEOUT"
                     transactionTimeout = CInt(strPropertyValue)
                 Case Else
-                    MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0340", "Connection string item """ & strPropertyName & """ does not apply to comm driver 'ASGESRTP' (Requestor=" & strRequestor & ")")
+                    MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0340", "Connection string item """ & strPropertyName & """ does not apply to comm driver 'ASGESRTP' (Requestor=" & strRequestor & ")")
             End Select
         Next i
 
         If Not bGotNodeAddress Then
-            MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0341", "IP= missing in connection string """ & strConnection & """. (Requestor=" & strRequestor & ")")
+            MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0341", "IP= missing in connection string """ & strConnection & """. (Requestor=" & strRequestor & ")")
             Return False
         Else
             strNodeAddress = strIPAddress
@@ -213,7 +215,7 @@ ExitProcedure:
         Exit Function
 
 HandleUnexpectedError:
-        MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0342", "Error " & Err.Number & ", " & Err.Description & " (Requestor=" & strRequestor & "; connection string = """ & strConnection & """)")
+        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0342", "Error " & Err.Number & ", " & Err.Description & " (Requestor=" & strRequestor & "; connection string = """ & strConnection & """)")
         ParseConnectionString = False
         Resume ExitProcedure
     End Function
@@ -243,7 +245,7 @@ HandleUnexpectedError:
                     ' A BIT request names one bit inside a %R word written as a 16-bit word, so
                     ' the bit number must be 0 to 15.
                     If lngBit < 0 Or lngBit > 15 Then
-                        MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0343a", "Address does not specify a valid bit number (Requestor=" & .Requestor & "; Address=""" & .DataAddress & """)")
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0343a", "Address does not specify a valid bit number (Requestor=" & .Requestor & "; Address=""" & .DataAddress & """)")
                         .SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                         Return False
                     End If
@@ -251,7 +253,7 @@ HandleUnexpectedError:
                     ' Size limits per type: BIT and INT16 up to MODBUS_MAXREAD, INT32 and REAL up
                     ' to twice that, INT8 up to 16 times that.
                     If .Data.ArraySize > MODBUS_MAXREAD Then
-                        MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0343b", "Maximum " & MODBUS_MAXREAD & " words can be read in one transaction; " & .Data.ArraySize & " is too large (Requestor=" & .Requestor & "; Address=""" & .DataAddress & """)")
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0343b", "Maximum " & MODBUS_MAXREAD & " words can be read in one transaction; " & .Data.ArraySize & " is too large (Requestor=" & .Requestor & "; Address=""" & .DataAddress & """)")
                         .SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                         Return False
                     End If
@@ -260,14 +262,14 @@ HandleUnexpectedError:
                         Case "%R"
                                 'OK
                         Case Else
-                            MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0343c", "'" & strRegisterType & "' is not supported by comm driver 'ASGESRTP' for " & NameMapping.GetDataTypeNameForDataTypeID(.Data.DataTypeID) & " data (Requestor=" & .Requestor & ")")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0343c", "'" & strRegisterType & "' is not supported by comm driver 'ASGESRTP' for " & NameMapping.GetDataTypeNameForDataTypeID(.Data.DataTypeID) & " data (Requestor=" & .Requestor & ")")
                             .SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                             Return False
                     End Select
 
                 Case IOS4DataTypeIDEnum.INT16
                     If objRequest.Data.ArraySize > MODBUS_MAXREAD Then
-                        MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0343", "Maximum " & MODBUS_MAXREAD & " words can be read in one transaction; " & objRequest.Data.ArraySize & " is too large (Requestor=" & objRequest.Requestor & "; Address=""" & objRequest.DataAddress & """)")
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0343", "Maximum " & MODBUS_MAXREAD & " words can be read in one transaction; " & objRequest.Data.ArraySize & " is too large (Requestor=" & objRequest.Requestor & "; Address=""" & objRequest.DataAddress & """)")
                         objRequest.SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                         Return False
                     End If
@@ -276,14 +278,14 @@ HandleUnexpectedError:
                         Case "%R"
                                 'OK
                         Case Else
-                            MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0344", "'" & strRegisterType & "' is not supported by comm driver 'ASGESRTP' for " & NameMapping.GetDataTypeNameForDataTypeID(objRequest.Data.DataTypeID) & " data (Requestor=" & objRequest.Requestor & ")")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0344", "'" & strRegisterType & "' is not supported by comm driver 'ASGESRTP' for " & NameMapping.GetDataTypeNameForDataTypeID(objRequest.Data.DataTypeID) & " data (Requestor=" & objRequest.Requestor & ")")
                             objRequest.SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                             Return False
                     End Select
 
                 Case IOS4DataTypeIDEnum.INT32, IOS4DataTypeIDEnum.REAL
                     If .Data.ArraySize > MODBUS_MAXREAD * 2 Then
-                        MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0345", "maximum " & (MODBUS_MAXREAD * 2) & " dwords can be read in one transaction; " & .Data.ArraySize & " is too large (Requestor=" & .Requestor & "; Address=""" & .DataAddress & """)")
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0345", "maximum " & (MODBUS_MAXREAD * 2) & " dwords can be read in one transaction; " & .Data.ArraySize & " is too large (Requestor=" & .Requestor & "; Address=""" & .DataAddress & """)")
                         .SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                         Return False
                     End If
@@ -292,7 +294,7 @@ HandleUnexpectedError:
                         Case "%R"
                                 'OK
                         Case Else
-                            MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS2-0346", "register type '" & strRegisterType & "' is not supported by comm driver 'ASGESRTP' for " & NameMapping.GetDataTypeNameForDataTypeID(.Data.DataTypeID) & " data (Requestor=" & objRequest.Requestor & ")")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS2-0346", "register type '" & strRegisterType & "' is not supported by comm driver 'ASGESRTP' for " & NameMapping.GetDataTypeNameForDataTypeID(.Data.DataTypeID) & " data (Requestor=" & objRequest.Requestor & ")")
                             .SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                             Return False
                     End Select
@@ -301,7 +303,7 @@ HandleUnexpectedError:
                     ' INT8 is the only type accepted for %M and %T. Its values are packed as
                     ' single bits, 16 to a word, when written.
                     If .Data.ArraySize > MODBUS_MAXREAD * 16 Then
-                        MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0347", "maximum " & (MODBUS_MAXREAD * 16) & " bits can be read in one transaction; " & .Data.ArraySize & " is too large (Requestor=" & .Requestor & "; Address=""" & .DataAddress & """)")
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0347", "maximum " & (MODBUS_MAXREAD * 16) & " bits can be read in one transaction; " & .Data.ArraySize & " is too large (Requestor=" & .Requestor & "; Address=""" & .DataAddress & """)")
                         .SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                         Return False
                     End If
@@ -310,13 +312,13 @@ HandleUnexpectedError:
                         Case "%M", "%T"
                                 'OK
                         Case Else
-                            MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS2-0348", "register type '" & strRegisterType & "' is not supported by comm driver 'ASGESRTP' for " & NameMapping.GetDataTypeNameForDataTypeID(.Data.DataTypeID) & "data (Requestor=" & objRequest.Requestor & ")")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS2-0348", "register type '" & strRegisterType & "' is not supported by comm driver 'ASGESRTP' for " & NameMapping.GetDataTypeNameForDataTypeID(.Data.DataTypeID) & "data (Requestor=" & objRequest.Requestor & ")")
                             .SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                             Return False
                     End Select
 
                 Case Else
-                    MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS2-0349", "data type '" & NameMapping.GetDataTypeNameForDataTypeID(.Data.DataTypeID) & "' is not supported by comm driver 'ASGESRTP' (Requestor=" & .Requestor & ")")
+                    MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS2-0349", "data type '" & NameMapping.GetDataTypeNameForDataTypeID(.Data.DataTypeID) & "' is not supported by comm driver 'ASGESRTP' (Requestor=" & .Requestor & ")")
                     .SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                     Return False
             End Select
@@ -337,8 +339,8 @@ HandleUnexpectedError:
                     End If
             End Select
 
-            'Set MemStart property
-            mDevice.MemStart = .DataAddress
+            'Set MemStart property (without the " BitNN" part of a BIT address, as for its write)
+            mDevice.MemStart = strRegisterType & lngElement
 
             'Set MemQty property
             If Not .Data.IsArray Then
@@ -364,7 +366,7 @@ HandleUnexpectedError:
                     If mDevice.MemQty = 1 Then
                         mDevice.MemStart = strRegisterType & (lngElement - intReadMisalignment)
                     Else
-                        MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS2-0350", "Requests to read " & strRegisterType & " registers must begin on a byte boundary. Try reading at " & strRegisterType & (lngElement - intReadMisalignment) & " instead of " & .DataAddress & ". (Requestor=" & .Requestor & ")")
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS2-0350", "Requests to read " & strRegisterType & " registers must begin on a byte boundary. Try reading at " & strRegisterType & (lngElement - intReadMisalignment) & " instead of " & .DataAddress & ". (Requestor=" & .Requestor & ")")
                         .SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                         Return False
                     End If
@@ -457,7 +459,8 @@ HandleUnexpectedError:
         End With
 
 HandleUnexpectedError:
-        MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0351", "Error " & Err.Number & ", " & Err.Description & " (Requestor=" & objRequest.Requestor & "; Connection=" & objRequest.Connection.ToString & "; Address=""" & objRequest.DataAddress & """)")
+        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0351", "Error " & Err.Number & ", " & Err.Description & " (Requestor=" & objRequest.Requestor & "; Connection=" & objRequest.Connection.ToString & "; Address=""" & objRequest.DataAddress & """)")
+        objRequest.SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
         Return False
     End Function
 
@@ -468,13 +471,13 @@ HandleUnexpectedError:
     Private Sub mDevice_Complete(ByVal sender As Object, ByVal e As AxASGESRTPLib._DAsgesrtpEvents_CompleteEvent) Handles mDevice.Complete
         Try
             If mRWRequest Is Nothing Then
-                MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0353", "Complete() event dropped; RWRequest is Nothing", New String() {"CommDriver=ASGESRTP"})
+                MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0353", "Complete() event dropped; RWRequest is Nothing", New String() {"CommDriver=ASGESRTP"})
                 Exit Sub
             End If
 
             ' A request that is no longer waiting is released without changing its state.
             If mRWRequest.State <> RWRequest.RWRequestStateEnum.WaitingForResponse Then
-                MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0354", "Complete() event dropped; request is in an unexpected state", New String() {"State=" & mRWRequest.State.ToString, "CommDriver=ASGESRTP"})
+                MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0354", "Complete() event dropped; request is in an unexpected state", New String() {"State=" & mRWRequest.State.ToString, "CommDriver=ASGESRTP"})
                 mRWRequest = Nothing
                 Exit Sub
             End If
@@ -483,7 +486,7 @@ HandleUnexpectedError:
             If e.nResult <> 0 Then
                 ' Any nonzero result fails the request. Comm status changes only for codes classed
                 ' as connection failures, so other errors leave the device status as it was.
-                MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0355", ASErrors.ProcessResultCodeAndString(e.nResult, mDevice.ResultString), New String() {"Requestor=" & mRWRequest.Requestor, "Connection=" & mRWRequest.Connection.ToString, "Address=" & mRWRequest.DataAddress})
+                MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0355", ASErrors.ProcessResultCodeAndString(e.nResult, mDevice.ResultString), New String() {"Requestor=" & mRWRequest.Requestor, "Connection=" & mRWRequest.Connection.ToString, "Address=" & mRWRequest.DataAddress})
                 mRWRequest.SetState(RWRequest.RWRequestStateEnum.Done_IOFailed)
                 If Not mRWRequest.Device Is Nothing Then
                     If ASErrors.DoesResultCodeIndicateConnectionFailure_ASGESRTP(e.nResult) Then
@@ -511,9 +514,9 @@ HandleUnexpectedError:
         Catch ex As Exception
             ' Exceptions are reported, not rethrown, since this runs inside the control's event.
             If mRWRequest Is Nothing Then
-                MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0356", ex.Message)
+                MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0356", ex.Message)
             Else
-                MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0356", ex.Message, New String() {"Requestor=" & mRWRequest.Requestor, "Connection=" & mRWRequest.Connection.ToString, "Address=" & mRWRequest.DataAddress})
+                MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0356", ex.Message, New String() {"Requestor=" & mRWRequest.Requestor, "Connection=" & mRWRequest.Connection.ToString, "Address=" & mRWRequest.DataAddress})
                 mRWRequest.SetState(RWRequest.RWRequestStateEnum.Done_IOFailed)
             End If
         Finally

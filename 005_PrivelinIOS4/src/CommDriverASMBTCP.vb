@@ -2,7 +2,7 @@ Option Explicit On
 Imports Privelin.IOS4.RWRequest.RWRequestStateEnum
 Imports Privelin.IOS4.RWRequest.RWRequestTypeEnum
 Imports Privelin.IOS4.ASErrors
-Imports Lantarel.Common.General
+Imports Breeze.General
 Imports Privelin.IOS4.Const_IOS4
 
 Partial Friend Class CommDriverASMBTCP : Implements IDisposable, ICommDriver
@@ -58,7 +58,7 @@ Partial Friend Class CommDriverASMBTCP : Implements IDisposable, ICommDriver
         ' The message is logged only when a request is pending; the request reference is cleared
         ' either way.
         If Not (mRWRequest Is Nothing) And Not (mMain Is Nothing) Then
-            RaiseMessage(SeverityLevel.MsgDebug, "IOS4-0333", "Cancelled request (Requestor=" & mRWRequest.Requestor & "; Connection=""" & mRWRequest.Connection.ToString() & """; Address=""" & mRWRequest.DataAddress & """)")
+            RaiseMessage(MessageCategoryEnum.IOS4Info, "IOS4-0333", "Cancelled request (Requestor=" & mRWRequest.Requestor & "; Connection=""" & mRWRequest.Connection.ToString() & """; Address=""" & mRWRequest.DataAddress & """)")
         End If
         mRWRequest = Nothing
 
@@ -109,7 +109,7 @@ Partial Friend Class CommDriverASMBTCP : Implements IDisposable, ICommDriver
         If (StrComp(CommDriverASMBTCP.cDriverName, request.DriverName, CompareMethod.Text)) Then
             ' StrComp returns 0 on a match, so any nonzero result means the names differ; case is
             ' ignored.
-            RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0264", "Comm driver name '" & request.DriverName & "' in request doesn't match the name of the comm driver that was called ('ASMBTCP') " & "(Requestor=" & request.Requestor & ")")
+            RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0264", "Comm driver name '" & request.DriverName & "' in request doesn't match the name of the comm driver that was called ('ASMBTCP') " & "(Requestor=" & request.Requestor & ")")
             request.SetState(Done_BadSetup)
             Exit Sub
         End If
@@ -123,7 +123,7 @@ Partial Friend Class CommDriverASMBTCP : Implements IDisposable, ICommDriver
             Case RWRequest.RWRequestTypeEnum.Read        ' implemented; do nothing
             Case RWRequest.RWRequestTypeEnum.Write        ' " "
             Case Else
-                RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0265", "Request type " & request.RequestType & " is invalid " & "(Requestor=" & request.Requestor & ")")
+                RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0265", "Request type " & request.RequestType & " is invalid " & "(Requestor=" & request.Requestor & ")")
                 request.SetState(Done_BadSetup)
                 Exit Sub
         End Select
@@ -163,7 +163,7 @@ Partial Friend Class CommDriverASMBTCP : Implements IDisposable, ICommDriver
                 bOK = SetOCXProperties_MODBUS(request, strFunction)
 
             Case Else
-                RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0272", "PLC type '" & request.PLCType & "' is not supported by comm driver 'ASMBTCP'" & " (Requestor=" & request.Requestor & ")")
+                RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0272", "PLC type '" & request.PLCType & "' is not supported by comm driver 'ASMBTCP'" & " (Requestor=" & request.Requestor & ")")
                 request.SetState(Done_BadSetup)
                 bOK = False
         End Select
@@ -194,10 +194,11 @@ ExitHandler:
         Exit Sub
 
 ErrorHandler:
-        RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0273", "Error " & Err.Number & ", " & Err.Description & " (Requestor=" & request.Requestor & ")")
+        RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0273", "Error " & Err.Number & ", " & Err.Description & " (Requestor=" & request.Requestor & ")")
         ' Clearing the request makes IsProcessingRequest False and makes a late Complete event be
-        ' dropped.
+        ' dropped. Ending the request lets the queue go on with the next.
         mRWRequest = Nothing
+        If Not request.StateIsDone Then request.SetState(Done_BadSetup)
         Resume ExitHandler
 
     End Sub
@@ -255,7 +256,7 @@ ErrorHandler:
             Else
                 ' Without "=" the name stays empty, so Case Else below also warns; the item is
                 ' skipped and parsing goes on. A trailing ";" produces such an empty item.
-                RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0266", "Can't parse substring """ & str & """ in connection string """ & strConnection & """ " & "(Requestor=" & strRequestor & ")")
+                RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0266", "Can't parse substring """ & str & """ in connection string """ & strConnection & """ " & "(Requestor=" & strRequestor & ")")
             End If
 
             Select Case strConnectionType
@@ -282,7 +283,7 @@ ErrorHandler:
                     lngTransactionTimeout = strParamValue
 
                 Case Else
-                    RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0267", "Connection string item """ & strConnectionType & """ does not apply to comm driver 'ASMBTCP' " & "(Requestor=" & strRequestor & ")")
+                    RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0267", "Connection string item """ & strConnectionType & """ does not apply to comm driver 'ASMBTCP' " & "(Requestor=" & strRequestor & ")")
 
             End Select
         Next i
@@ -292,19 +293,19 @@ ErrorHandler:
         '   ------------------------------------------------------
 
         If Not bIP Then
-            RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0271", "IP= missing in connection string """ & strConnection & """. " & "(Requestor=" & strRequestor & ")")
+            RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0271", "IP= missing in connection string """ & strConnection & """. " & "(Requestor=" & strRequestor & ")")
             Exit Function
         End If
 
         If Not bFN Then
-            RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0268", "FUNCTION= missing in connection string """ & strConnection & """ " & " (Requestor=" & strRequestor & ")")
+            RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0268", "FUNCTION= missing in connection string """ & strConnection & """ " & " (Requestor=" & strRequestor & ")")
             Exit Function
         End If
 
         ' Only these four values pass; they are compared after uppercasing, so "HoldingRegister"
         ' is accepted.
         If strFunction <> "HOLDINGREGISTER" And strFunction <> "INPUTREGISTER" And strFunction <> "OUTPUTCOIL" And strFunction <> "INPUTCOIL" Then
-            RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0269", "FUNCTION=" & strFunction & " is not valid " & " (Requestor=" & strRequestor & "; Connection=""" & strConnection & """)")
+            RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0269", "FUNCTION=" & strFunction & " is not valid " & " (Requestor=" & strRequestor & "; Connection=""" & strConnection & """)")
             Exit Function
         End If
 
@@ -338,7 +339,7 @@ ExitHandler:
         Exit Function
 
 ErrorHandler:
-        RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0270", "Error " & Err.Number & ", " & Err.Description & " (Requestor=" & strRequestor & "; connection string = """ & strConnection & """)")
+        RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0270", "Error " & Err.Number & ", " & Err.Description & " (Requestor=" & strRequestor & "; connection string = """ & strConnection & """)")
         ParseConnectionString = False
         Resume ExitHandler
 
@@ -357,7 +358,7 @@ ErrorHandler:
             Case IOS4DataTypeIDEnum.INT16
                 ' 100 words pass and 101 are rejected; BIT requests have no size limit here.
                 If objRequest.Data.ArraySize > 100 Then
-                    RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0079", "Maximum " & 100 & " words can be read in one transaction; " & objRequest.Data.ArraySize & " is too large " & "(Requestor=" & objRequest.Requestor & "; Address=""" & objRequest.DataAddress & """)")
+                    RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0079", "Maximum " & 100 & " words can be read in one transaction; " & objRequest.Data.ArraySize & " is too large " & "(Requestor=" & objRequest.Requestor & "; Address=""" & objRequest.DataAddress & """)")
                     objRequest.SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                     Exit Function
                 End If
@@ -366,7 +367,7 @@ ErrorHandler:
                 '   nothing else to check here
 
             Case Else
-                RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0080", "Data type '" & NameMapping.GetDataTypeNameForDataTypeID(objRequest.Data.DataTypeID) & "' is not supported by comm driver 'ASMBTCP' " & "(Requestor=" & objRequest.Requestor & ")")
+                RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0080", "Data type '" & NameMapping.GetDataTypeNameForDataTypeID(objRequest.Data.DataTypeID) & "' is not supported by comm driver 'ASMBTCP' " & "(Requestor=" & objRequest.Requestor & ")")
                 objRequest.SetState(Done_BadSetup)
                 Exit Function
 
@@ -426,12 +427,12 @@ ErrorHandler:
             ' refused. A refused write returns before Refresh, so the properties set above never
             ' start a transaction.
             If objRequest.DataAddress.Contains("Bit") Then
-                RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0085", "Can not write single bits to word address(" & objRequest.DataAddress & ").")
+                RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0085", "Can not write single bits to word address(" & objRequest.DataAddress & ").")
                 objRequest.SetState(Done_BadSetup)
                 Return False
             End If
             If (strFunction = "INPUTCOIL") Then
-                RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0096", "Can not write to input registers(" & objRequest.DataAddress & ").")
+                RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0096", "Can not write to input registers(" & objRequest.DataAddress & ").")
                 objRequest.SetState(Done_BadSetup)
                 Return False
             End If
@@ -478,12 +479,12 @@ ErrorHandler:
             '   ------------------------------------------------------
 
             If mRWRequest Is Nothing Then
-                RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0022", "Complete() event dropped; RWRequest is Nothing", New String() {"CommDriver=ASMBTCP"})
+                RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0022", "Complete() event dropped; RWRequest is Nothing", New String() {"CommDriver=ASMBTCP"})
                 Exit Sub
             End If
 
             If mRWRequest.State <> WaitingForResponse Then
-                RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0023", "Complete() event dropped; request is in an unexpected state", New String() {"State=" & mRWRequest.State.ToString(), "CommDriver=ASMBTCP"})
+                RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0023", "Complete() event dropped; request is in an unexpected state", New String() {"State=" & mRWRequest.State.ToString(), "CommDriver=ASMBTCP"})
                 mRWRequest = Nothing
                 Exit Sub
             End If
@@ -495,7 +496,7 @@ ErrorHandler:
             If nResult Then
                 ' Connection-failure codes also mark the device; other errors only fail the
                 ' request.
-                RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0024", ASErrors.CvtResultCodeToString_ASABTCP(nResult, mRWRequest.PLCType), New String() {"Requestor=" & mRWRequest.Requestor, "Connection=" & mRWRequest.Connection.ToString(), "Address=" & mRWRequest.DataAddress})
+                RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0024", ASErrors.CvtResultCodeToString_ASABTCP(nResult, mRWRequest.PLCType), New String() {"Requestor=" & mRWRequest.Requestor, "Connection=" & mRWRequest.Connection.ToString(), "Address=" & mRWRequest.DataAddress})
                 mRWRequest.SetState(Done_IOFailed)
 
                 '   If there was a communication problem, save the device DeviceCommStatus (if any)
@@ -536,9 +537,9 @@ ErrorHandler:
         Catch ex As Exception
 
             If mRWRequest Is Nothing Then
-                RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0025", ex.Message)
+                RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0025", ex.Message)
             Else
-                RaiseMessage(SeverityLevel.MsgWarning, "IOS4-0026", ex.Message, New String() {"Requestor=" & mRWRequest.Requestor, "Connection=" & mRWRequest.Connection.ToString(), "Address=" & mRWRequest.DataAddress})
+                RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0026", ex.Message, New String() {"Requestor=" & mRWRequest.Requestor, "Connection=" & mRWRequest.Connection.ToString(), "Address=" & mRWRequest.DataAddress})
                 mRWRequest.SetState(Done_IOFailed)
             End If
 

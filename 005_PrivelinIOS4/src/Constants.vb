@@ -1,4 +1,4 @@
-Public Module Constants
+Public Module Const_IOS4
 
    '---------------------------------------------------------
    '
@@ -36,6 +36,7 @@ Public Module Constants
    'Actual manual says Max Datacount is 1968 for a 90/70 PLC (TCP), but for now we will go
    '500(word). The (byte)divisor for LanguageIdenfier Int16 is 1.984 -> 1015 53eee_ch10.pdf)
    Public Const clngASGESTRP_Int16_MaxQty As Integer = 500
+   Public Const MODBUS_MAXREAD As Integer = clngASGESTRP_Int16_MaxQty
    ''' <summary>
    ''' Each limit fills 1000 bytes: 500 x 2, 250 x 4 and 8000 bits / 8.
    ''' </summary>

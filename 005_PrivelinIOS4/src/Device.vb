@@ -197,6 +197,22 @@ Public Class DataObject
 
     End Property
 
+    ''' <summary>
+    ''' The default member: Data(i) is ValueString(i).
+    ''' </summary>
+    Default Public Property Item(ByVal lngArrayIndex As Integer) As String
+        Get
+            Return ValueString(lngArrayIndex)
+        End Get
+        Set(ByVal value As String)
+            ValueString(lngArrayIndex) = value
+        End Set
+    End Property
+
+    Public Function GetString(ByVal lngArrayIndex As Integer) As String
+        Return ValueString(lngArrayIndex)
+    End Function
+
     Public Property ValueString(Optional ByVal lngArrayIndex As Integer = 0, Optional ByVal strMemberName As String = "") As String
         Get
 
@@ -272,9 +288,9 @@ Public Class DataObject
                         ' CBool turns any nonzero number into True, which converts to -1 as a
                         ' number. Math.Abs makes that 1, so the stored value is always 0 or 1.
                         ' For example, "5" stores 1 and "0" stores 0.
-                        mlngInteger = Math.Abs(CBool(value))
+                        mlngInteger = Math.Abs(CInt(CBool(value)))
                     Case IOS4DataTypeIDEnum.BOOL
-                        mlngInteger = Math.Abs(CBool(value))
+                        mlngInteger = Math.Abs(CInt(CBool(value)))
 
                     ' CShort runs first, so text outside the Int16 range fails with an
                     ' overflow before the INT8 check. The value is stored before the -128 to
@@ -364,9 +380,9 @@ Public Class DataObject
                 Select Case mlngDataTypeID
 
                     Case IOS4DataTypeIDEnum.BIT
-                        malngInteger(lngArrayIndex) = Math.Abs(CBool(value))
+                        malngInteger(lngArrayIndex) = Math.Abs(CInt(CBool(value)))
                     Case IOS4DataTypeIDEnum.BOOL
-                        malngInteger(lngArrayIndex) = Math.Abs(CBool(value))
+                        malngInteger(lngArrayIndex) = Math.Abs(CInt(CBool(value)))
 
                     Case IOS4DataTypeIDEnum.INT8
                         ' As in the single-value case, the element already holds the value
@@ -513,7 +529,14 @@ End Class
 
 Public Module NameMapping
 
+    ''' <summary>
+    ''' The inverse of GetDataTypeNameForDataTypeID, ignoring case: "REAL32" gives REAL. A name
+    ''' it does not give, "(none)" included, returns Unknown.
+    ''' </summary>
     Public Function GetDataTypeIDForDataTypeName(ByVal strDataTypeName As String) As IOS4DataTypeIDEnum
+        For Each id As IOS4DataTypeIDEnum In [Enum].GetValues(GetType(IOS4DataTypeIDEnum))
+            If id <> IOS4DataTypeIDEnum.Unknown AndAlso String.Equals(GetDataTypeNameForDataTypeID(id), strDataTypeName, StringComparison.OrdinalIgnoreCase) Then Return id
+        Next
         Return IOS4DataTypeIDEnum.Unknown
     End Function
 
@@ -765,7 +788,7 @@ Public Class DeviceConnection
         Dim sbWork As New System.Text.StringBuilder
 
         With sbWork
-            If Not Ciscocems.Common.General.StringRoutines.IsStringNZ(IP) Then
+            If Not Breeze.General.StringRoutines.IsStringNZ(IP) Then
                 .Append("IP=")
                 .Append(IP)
             End If
@@ -790,12 +813,12 @@ Public Class DeviceConnection
                 .Append("TransactionTimeout=")
                 .Append(TransactionTimeout)
             End If
-            If Not Ciscocems.Common.General.StringRoutines.IsStringNZ(DHGateway) Then
+            If Not Breeze.General.StringRoutines.IsStringNZ(DHGateway) Then
                 If .Length > 0 Then .Append("; ")
                 .Append("DHGateway=")
                 .Append(DHGateway)
             End If
-            If Not Ciscocems.Common.General.StringRoutines.IsStringNZ(Funct) Then
+            If Not Breeze.General.StringRoutines.IsStringNZ(Funct) Then
                 If .Length > 0 Then .Append("; ")
                 .Append("FUNCTION=")
                 .Append(Funct.ToUpper)

@@ -1,9 +1,9 @@
 Imports System.Xml
 Imports System.Xml.XmlNodeType
 
-Imports CiscoCEMS.Common.General.StringRoutines
-Imports CiscoCEMS.Common.General.MessageRaising
-Imports CiscoCEMS.Common.General.SeverityLevel
+Imports Breeze.General.StringRoutines
+Imports Breeze.General.MessageRaising
+Imports Breeze.General.MessageCategoryEnum
 
 
 '------------------------------------------------------------------------------      
@@ -158,7 +158,7 @@ Public Class DeviceDictionary
             End While
 
         Catch ex As Exception
-            RaiseMessage(Warning2, "IOS4-0049", ex.Message)
+            RaiseMessage(IOS4Warning, "IOS4-0049", ex.Message)
             strName = Nothing
 
         End Try
@@ -174,7 +174,7 @@ Public Class DeviceDictionary
                 Add(d) ' if this fails, must be designed to succeed
 
             Catch ex As Exception
-                RaiseMessage(Warning3, "IOS4-0050", ex.Message, New String() {"DeviceName=" + strName})
+                RaiseMessage(IOS4Warning, "IOS4-0050", ex.Message, New String() {"DeviceName=" + strName})
 
             End Try
 

@@ -20,4 +20,14 @@ Public Enum IOS4DataTypeIDEnum
   ''' is a member. A type added after LOGIXSTRING82 needs MaxIndex moved to it.
   ''' </summary>
   MaxIndex = LOGIXSTRING82
+  ''' <summary>
+  ''' Names the HMI controls use for the types above: a 24 and a 48 character string, free text,
+  ''' a byte, a word, and no type.
+  ''' </summary>
+  StringAnsi24 = LOGIXSTRING24
+  StringAnsi24LSBComp = LOGIXSTRING48
+  FreeFormText = [STRING]
+  SintByte1 = INT8
+  IntWord2 = INT16
+  NoiDataTypeID = Unknown
 End Enum

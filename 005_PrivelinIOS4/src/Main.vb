@@ -1,8 +1,8 @@
 Imports System.IO
 Imports System.Xml
 
-Imports CiscoCEMS.Common.General.MessageRaising
-Imports CiscoCEMS.Common.General.SeverityLevel
+Imports Breeze.General.MessageRaising
+Imports Breeze.General.MessageCategoryEnum
 
 '------------------------------------------------------------------------------      
 ' Class Name:	Configuration.Main
@@ -50,7 +50,7 @@ Public Class Main
             filestrm = File.Open(configFile, FileMode.Open, FileAccess.Read, FileShare.Read)
         Catch ex As Exception
             ' An unreadable file is only reported, and the collections stay empty.
-            RaiseMessage(Warning3, "IOS4-0039", "Can't read config file. " & ex.Message, New String() {"FileName=" + configFile})
+            RaiseMessage(IOS4Warning, "IOS4-0039", "Can't read config file. " & ex.Message, New String() {"FileName=" + configFile})
             filestrm = Nothing
         End Try
         If (Not IsNothing(filestrm)) Then
@@ -73,7 +73,7 @@ Public Class Main
 
     Private Sub LoadDevicesFromXML(ByVal xmlStream As Stream)
         'Purpose:   Loads the configuration from the given xml stream.
-        RaiseMessage(Information, "IOS4-0048", "Loading devices from IOS4 XML configuration...")
+        RaiseMessage(IOS4Info, "IOS4-0048", "Loading devices from IOS4 XML configuration...")
         Dim xmlReader As New XmlTextReader(xmlStream)
         xmlReader.WhitespaceHandling = WhitespaceHandling.None
         ' Stops the reader from resolving external resources that the document references.
@@ -92,13 +92,13 @@ Public Class Main
             ' After a parse error ReadState is no longer Interactive, so the loop ends and the
             ' rest of the file is not read.
             If xmlReader.ReadState = ReadState.Error Then
-                RaiseMessage(Warning3, "IOS4-0054", "Error encountered while reading XML config file.", New String() {"LineNumber=" & CStr(xmlReader.LineNumber)})
+                RaiseMessage(IOS4Warning, "IOS4-0054", "Error encountered while reading XML config file.", New String() {"LineNumber=" & CStr(xmlReader.LineNumber)})
             End If
         End While
     End Sub
 
     Private Sub LoadTagsFromXML(ByVal xmlStream As Stream)
-        RaiseMessage(Information, "IOS4-0055", "Loading tags from IOS4 XML configuration...")
+        RaiseMessage(IOS4Info, "IOS4-0055", "Loading tags from IOS4 XML configuration...")
         Dim xmlReader As New XmlTextReader(xmlStream)
         xmlReader.WhitespaceHandling = WhitespaceHandling.None
         xmlReader.XmlResolver = Nothing
@@ -112,13 +112,13 @@ Public Class Main
                 If xmlReader.IsStartElement AndAlso xmlReader.Depth > 0 Then xmlReader.Skip() Else xmlReader.Read()
             End If
             If xmlReader.ReadState = ReadState.Error Then
-                RaiseMessage(Warning3, "IOS4-0056", "Error encountered while reading XML config file.", New String() {"LineNumber=" & CStr(xmlReader.LineNumber)})
+                RaiseMessage(IOS4Warning, "IOS4-0056", "Error encountered while reading XML config file.", New String() {"LineNumber=" & CStr(xmlReader.LineNumber)})
             End If
         End While
     End Sub
 
     Private Sub LoadDeviceTagDuplicationFromXML(ByVal xmlStream As Stream)
-        RaiseMessage(Information, "IOS4-0057", "Loading tag duplication from IOS4 XML configuration...")
+        RaiseMessage(IOS4Info, "IOS4-0057", "Loading tag duplication from IOS4 XML configuration...")
         Dim xmlReader As New XmlTextReader(xmlStream)
         xmlReader.WhitespaceHandling = WhitespaceHandling.None
         xmlReader.XmlResolver = Nothing
@@ -132,7 +132,7 @@ Public Class Main
                 If xmlReader.IsStartElement AndAlso xmlReader.Depth > 0 Then xmlReader.Skip() Else xmlReader.Read()
             End If
             If xmlReader.ReadState = ReadState.Error Then
-                RaiseMessage(Warning3, "IOS4-0058", "Error encountered while reading XML config file.", _
+                RaiseMessage(IOS4Warning, "IOS4-0058", "Error encountered while reading XML config file.", _
                  New String() {"LineNumber=" & CStr(xmlReader.LineNumber)})
             End If
         End While

@@ -1,4 +1,4 @@
-Imports Ciscocems.Common.General
+Imports Breeze.General
 
 Partial Public Class PLCTag
     Implements ITag
@@ -188,7 +188,7 @@ Partial Public Class PLCTag
         ' Set up and start the read
         If mDevice Is Nothing Then
             ' Handle failure condition
-            MessageRaising.RaiseMessage(SeverityLevel.Error, "IOS4-0043", "Can't process read request; device is Nothing", "Tag=" & Name)
+            MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0043", "Can't process read request; device is Nothing", "Tag=" & Name)
 
             ' ReadComplete is still raised, so listeners always get a completion, even when
             ' nothing is queued.
@@ -199,7 +199,7 @@ Partial Public Class PLCTag
             Try
                 RaiseEvent ReadComplete(Me, New EventArgs)
             Catch ex As Exception
-                MessageRaising.RaiseMessage(SeverityLevel.Warning, "IOS4-0076", ex.Message, "Tag=" & Name)
+                MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0076", ex.Message, "Tag=" & Name)
             End Try
 
         ElseIf StringRoutines.IsStringNZ(mAddress) Then
@@ -211,7 +211,7 @@ Partial Public Class PLCTag
             Try
                 RaiseEvent ReadComplete(Me, New EventArgs)
             Catch ex As Exception
-                MessageRaising.RaiseMessage(SeverityLevel.Warning, "IOS4-0078", ex.Message, "Tag=" & Name)
+                MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0078", ex.Message, "Tag=" & Name)
             End Try
         Else
             ' The request is built once and reused, so only the priority of the first Read
@@ -292,7 +292,7 @@ Partial Public Class PLCTag
             ' tell them apart.
             RaiseEvent ReadComplete(Me, New EventArgs)
         Catch ex As Exception
-            MessageRaising.RaiseMessage(SeverityLevel.Warning, "IOS4-0073", ex.Message, "Tag=" & Name)
+            MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0073", ex.Message, "Tag=" & Name)
         End Try
     End Sub
 
@@ -319,7 +319,28 @@ Partial Public Class PLCTag
         End If
 
         ' Pass through to raw write method
-        WriteRaw(result, RWRequest.RWRequestPriorityEnum.TimeSensitive)
+        WriteRaw(result, priority)
+    End Sub
+
+    ''' <summary>
+    ''' Queues a write of the raw value on the tag's device, as Read does for a read. Without a
+    ''' device or address, WriteComplete is raised at once with HasWriteError set.
+    ''' </summary>
+    Public Sub WriteRaw(ByVal value As String, Optional ByVal priority As RWRequest.RWRequestPriorityEnum = RWRequest.RWRequestPriorityEnum.TimeSensitive) Implements ITag.WriteRaw
+        If mDevice Is Nothing OrElse StringRoutines.IsStringNZ(mAddress) Then
+            MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0042", "Can't process write request; device or address is missing", "Tag=" & Name)
+            mHasWriteError = True
+            Try
+                RaiseEvent WriteComplete(Me, New EventArgs)
+            Catch ex As Exception
+                MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0075", ex.Message, "Tag=" & Name)
+            End Try
+            Return
+        End If
+        Dim data As New DataObject(Me.RawDataType, False, 1)
+        data(0) = value
+        mWriteRequest = New RWRequest(Me.Name, mDevice, Me.Address, data, priority, RWRequest.RWRequestTypeEnum.Write)
+        mDevice.RequestQueue.AddRequestToQueue(mWriteRequest)
     End Sub
 
     Public ReadOnly Property IsWritePending() As Boolean Implements ITag.IsWritePending
@@ -344,7 +365,7 @@ Partial Public Class PLCTag
         Try
             RaiseEvent WriteComplete(Me, New EventArgs)
         Catch ex As Exception
-            MessageRaising.RaiseMessage(SeverityLevel.Warning, "IOS4-0075", ex.Message, "Tag=" & Name)
+            MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0075", ex.Message, "Tag=" & Name)
         End Try
 
 

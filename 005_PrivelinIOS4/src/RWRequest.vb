@@ -1,4 +1,4 @@
-Imports Ciscocems.Common.General
+Imports Breeze.General
 
 Public Class RWRequest
 
@@ -14,6 +14,16 @@ Public Class RWRequest
         Scheduled = 1
         HMI = 2
         TimeSensitive = 3
+        ''' <summary>
+        ''' Names the HMI controls use for the four levels above.
+        ''' </summary>
+        Low = Unscheduled
+        Normal = Scheduled
+        mediumPriority = HMI
+        Selected = HMI
+        High = TimeSensitive
+        highPriority = TimeSensitive
+        Emergency = TimeSensitive
     End Enum
 
     ''' <summary>
@@ -261,7 +271,7 @@ Public Class RWRequest
                 Catch ex As Exception
                     ' Raising the event failed --> probably a problem with one of the recipient's code
                     ' Just log the problem at a soft level for the record
-                    MessageRaising.RaiseMessage(SeverityLevel.Warning, "IOS4-0071", ex.Message, "Requestor=" & Requestor, "Connection=" & Connection.ToString, "Address=" & DataAddress)
+                    MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0071", ex.Message, "Requestor=" & Requestor, "Connection=" & Connection.ToString, "Address=" & DataAddress)
                 End Try
 
             Case RWRequestStateEnum.Done_IOFailed, _
@@ -277,7 +287,7 @@ Public Class RWRequest
                 Catch ex As Exception
                     ' Raising the event failed --> probably a problem with one of the recipient's code
                     ' Just log the problem at a soft level for the record
-                    MessageRaising.RaiseMessage(SeverityLevel.Warning, "IOS4-0072", ex.Message, "Requestor=" & Requestor, "Connection=" & Connection.ToString, "Address=" & DataAddress)
+                    MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0072", ex.Message, "Requestor=" & Requestor, "Connection=" & Connection.ToString, "Address=" & DataAddress)
                 End Try
 
         End Select

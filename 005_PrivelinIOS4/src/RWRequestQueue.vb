@@ -137,12 +137,12 @@ Public Class RWRequestQueue
         ' With no driver, every request later picked from this queue finishes as
         ' Done_UnknownDriver.
         Case Else
-          Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Warning, "IOS4-0028", "Comm driver name is not known", "QueueName=" + QueueName, "DriverName=" + DriverName, "PortName=" + PortName)
+          Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Warning, "IOS4-0028", "Comm driver name is not known", "QueueName=" + QueueName, "DriverName=" + DriverName, "PortName=" + PortName)
           mCommDriver = Nothing
       End Select
       '
     Catch ex As Exception
-      Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0029", "Can't load comm driver. " + ex.Message, "QueueName=" + QueueName, "DriverName=" + DriverName, "PortName=" + PortName)
+      Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0029", "Can't load comm driver. " + ex.Message, "QueueName=" + QueueName, "DriverName=" + DriverName, "PortName=" + PortName)
       mCommDriver = Nothing
     End Try
     '
@@ -197,10 +197,10 @@ Public Class RWRequestQueue
   Public Sub AddRequestToQueue(ByVal request As RWRequest)
     '---------------------------------------------------------
     '
-    If request.State <> RWRequest.RWRequestStateEnum.NotInQ Then
+    If request.State <> RWRequest.RWRequestStateEnum.Setup Then
       ' A request that is already queued, active or done is rejected. This also stops the same
       ' request from being queued twice.
-      Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0035", "Can't add read/write request to queue; request state is incorrect", "QueueName=" + QueueName, "Requestor=" + request.Requestor, "Address=" + request.DataAddress, "State=" + request.State.ToString)
+      Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0035", "Can't add read/write request to queue; request state is incorrect", "QueueName=" + QueueName, "Requestor=" + request.Requestor, "Address=" + request.DataAddress, "State=" + request.State.ToString)
       Exit Sub
     End If
     '
@@ -263,7 +263,7 @@ Public Class RWRequestQueue
     Try
       RaiseEvent Updated(Me, New EventArgs)
     Catch ex As Exception
-      Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0077", ex.Message, "Queue=" + QueueName)
+      Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0077", ex.Message, "Queue=" + QueueName)
     End Try
   End Sub
 
@@ -279,7 +279,7 @@ Public Class RWRequestQueue
         CheckQ_ChooseAndInitiateARequest()
       End If
     Catch ex As Exception
-      Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0030", ex.Message, "QueueName=" + QueueName)
+      Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0030", ex.Message, "QueueName=" + QueueName)
       '
       'Will no longer bail!
       'A single write error should not kill everything!!!!
@@ -359,7 +359,7 @@ Public Class RWRequestQueue
         End If
       End If
     Catch ex As Exception
-      Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0034", "Can't choose read/write request. " + ex.Message, "QueueName=" + Me.QueueName)
+      Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0034", "Can't choose read/write request. " + ex.Message, "QueueName=" + Me.QueueName)
       request = Nothing
     End Try
     '
@@ -386,7 +386,7 @@ Public Class RWRequestQueue
       'If the comm driver object is Nothing, then alarm and don't
       'execute the request
       '
-      Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Warning, "IOS4-0032", "Comm driver is Nothing; can't initiate read/write request.", "QueueName=" + QueueName, "Requestor=" + request.Requestor, "Address=" + request.DataAddress)
+      Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Warning, "IOS4-0032", "Comm driver is Nothing; can't initiate read/write request.", "QueueName=" + QueueName, "Requestor=" + request.Requestor, "Address=" + request.DataAddress)
       request.SetState(RWRequest.RWRequestStateEnum.Done_UnknownDriver)
       '
     Else
@@ -425,7 +425,7 @@ Public Class RWRequestQueue
     '---------------------------------------------------------
     '
     'Log the start.
-    Ciscocems.Common.General.MessageRaising.RaiseMessage(Ciscocems.Common.General.SeverityLevel.Error, "IOS4-0033", "Cancelling all unstarted read/write requests.", "QueueName=" + QueueName)
+    Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0033", "Cancelling all unstarted read/write requests.", "QueueName=" + QueueName)
     '
     'Cancel requests in each subqueue
     CancelAllUnstartedRequestsInSubqueue(mQ_Unscheduled)

@@ -1,4 +1,4 @@
-Imports Ciscocems.Common.General
+Imports Breeze.General
 
 Public Class RWRequestQueueDictionary
     Inherits DictionaryBase
@@ -11,8 +11,8 @@ Public Class RWRequestQueueDictionary
 
         ' Load the available port parsers
         With mPortNameParsers
-            ' The keys must match device driver names exactly. Any other driver name sends its
-            ' requests to the fault queue.
+            ' The keys are the upper-case driver names. Any other driver name sends its requests
+            ' to the fault queue.
             .Add("UNKNOWN", New PortNameParserUNKNOWN)
             .Add("ASABTCP", New PortNameParserASABTCP)
             .Add("ASMBTCP", New PortNameParserASMBTCP)
@@ -90,6 +90,8 @@ Public Class RWRequestQueueDictionary
     Friend ReadOnly Property ItemForNames(ByVal requestor As String, ByVal driverName As String, ByVal connection As DeviceConnection) As RWRequestQueue
         Get
             Dim queueName As String
+            ' Driver names ignore case, as in the drivers and queues.
+            driverName = UCase(driverName)
 
             ' Figure out this requests queue's name
             Dim portName As String = Me.GetPortName(requestor, driverName, connection)
@@ -139,7 +141,7 @@ Public Class RWRequestQueueDictionary
         Dim portNameParser As IParsePortName = Me.mPortNameParsers.ItemOrNothing(driverName)
         If portNameParser Is Nothing Then
             ' Raise message
-            MessageRaising.RaiseMessage(SeverityLevel.Warning, "IOS4-0044", "Can't parse port name.", _
+            MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0044", "Can't parse port name.", _
                 "Requestor=" & requestor, "DriverName=" & driverName, "Connection=" & connection.ToString)
 
             ' Have to return something, though this won't work in any useful way

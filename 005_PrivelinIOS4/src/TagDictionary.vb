@@ -1,9 +1,9 @@
 Imports System.Xml
 Imports System.XMl.XmlNodeType
 
-Imports CiscoCEMS.Common.General.StringRoutines
-Imports CiscoCEMS.Common.General.MessageRaising
-Imports CiscoCEMS.Common.General.SeverityLevel
+Imports Breeze.General.StringRoutines
+Imports Breeze.General.MessageRaising
+Imports Breeze.General.MessageCategoryEnum
 
 '------------------------------------------------------------------------------      
 ' Class Name:	TagDictionary
@@ -83,10 +83,12 @@ Public Class TagDictionary
         Return Me.Dictionary.Contains(tagname.ToUpper())
     End Function
 
-    Public Function Item(ByVal tagname As String) As ITag
-        ' will throw if value doesn't exist
-        Return CType(Me.Dictionary(tagname.ToUpper()), ITag)
-    End Function
+    Default Public ReadOnly Property Item(ByVal tagname As String) As ITag
+        Get
+            ' will throw if value doesn't exist
+            Return CType(Me.Dictionary(tagname.ToUpper()), ITag)
+        End Get
+    End Property
 
 
     Friend Sub Remove(ByVal tagname As String)
@@ -148,7 +150,7 @@ Public Class TagDictionary
                 End Select
             End While
         Catch ex As Exception
-            RaiseMessage(Warning3, "IOS4-0051", ex.Message)
+            RaiseMessage(IOS4Warning, "IOS4-0051", ex.Message)
             strName = Nothing
         End Try
 
@@ -160,7 +162,7 @@ Public Class TagDictionary
                 ' skips the tag, as it also does for a type whose enum value is 0.
                 iRawType = CType([Enum].Parse(GetType(IOS4DataTypeIDEnum), strRawType, True), IOS4DataTypeIDEnum)
             Catch ex As Exception
-                RaiseMessage(Warning3, "IOS4-0052", "Raw data type is unknown.", _
+                RaiseMessage(IOS4Warning, "IOS4-0052", "Raw data type is unknown.", _
                  New String() {"Tagname=" + strName, "RawDataType=" + strRawType, "Exception=" + ex.Message})
                 strName = Nothing
             End Try
@@ -170,7 +172,7 @@ Public Class TagDictionary
                      sngResultMin, sngResultMax, sngRawMin, sngRawMax)
                     Add(pt)
                 Catch ex As Exception
-                    RaiseMessage(Warning3, "IOS4-0053", ex.Message, New String() {"Tagname=" + strName})
+                    RaiseMessage(IOS4Warning, "IOS4-0053", ex.Message, New String() {"Tagname=" + strName})
                 End Try
             End If
         End If
@@ -183,12 +185,12 @@ Public Class TagDictionary
 
         ' testing for the existence of the device also tests for a null argument
         If Not mDevices.Contains(sourceDeviceName) Then
-            RaiseMessage(Warning2, "IOS4-0059", "Can't duplicate tags; device is not defined.", _
+            RaiseMessage(IOS4Warning, "IOS4-0059", "Can't duplicate tags; device is not defined.", _
              New String() {"SourceDevice=" & sourceDeviceName})
             Exit Sub
         End If
         If Not mDevices.Contains(targetDeviceName) Then
-            RaiseMessage(Warning2, "IOS4-0060", "Can't duplicate tags; device is not defined.", _
+            RaiseMessage(IOS4Warning, "IOS4-0060", "Can't duplicate tags; device is not defined.", _
              New String() {"TargetDevice=" & targetDeviceName})
             Exit Sub
         End If
@@ -217,7 +219,7 @@ Public Class TagDictionary
             Add(st)
         Next
 
-        RaiseMessage(Information, "IOS4-0061", "Duplicated " & CStr(tagsToDup.Count) & " tags from """ & sourceDeviceName & """ to """ & targetDeviceName & """.")
+        RaiseMessage(IOS4Info, "IOS4-0061", "Duplicated " & CStr(tagsToDup.Count) & " tags from """ & sourceDeviceName & """ to """ & targetDeviceName & """.")
     End Sub
 
     Friend Sub DuplicateTags(ByVal reader As XmlTextReader)
@@ -246,7 +248,7 @@ Public Class TagDictionary
                 End Select
             End While
         Catch ex As Exception
-            RaiseMessage(Warning3, "IOS4-0062", ex.Message)
+            RaiseMessage(IOS4Warning, "IOS4-0062", ex.Message)
             strSourceDevice = Nothing ' indicate error
         End Try
 
