@@ -51,7 +51,7 @@ Public Class HMIGraphicBase
         MyBase.BackColor = Color.Transparent
         miosServer = Nothing
         mdicActiveConditions = New Dictionary(Of String, List(Of HMIActiveConditionDefinition))
-        mdicIOTagHandling = New Dictionary(Of String, IOTagHandling)
+        mdicIOTagHandling = New Dictionary(Of String, IOTagHandling)(StringComparer.OrdinalIgnoreCase)
         mblnResetIOTagHandling = True
         mblnRefreshInProgress = False
 
@@ -132,7 +132,7 @@ Public Class HMIGraphicBase
         End Get
     End Property
 
-    Public Sub ChangeTagnamePrefixes(ByVal sourcePrefix As String, ByVal targetPrefix As String) Implements IHMIControl.ChangeTagnamePrefixes
+    Public Overridable Sub ChangeTagnamePrefixes(ByVal sourcePrefix As String, ByVal targetPrefix As String) Implements IHMIControl.ChangeTagnamePrefixes
         For Each activeList As List(Of HMIActiveConditionDefinition) In mdicActiveConditions.Values
             If activeList IsNot Nothing Then
                 For Each Condition As HMIActiveConditionDefinition In activeList
@@ -284,8 +284,8 @@ Public Class HMIGraphicBase
 
         ' Reads finishing outside a refresh cycle are ignored.
         If mblnRefreshInProgress Then
-            ' Completions are matched by the tag's Name against the TagToRead keys. Dictionary
-            ' keys are case-sensitive, so a name spelled differently is not counted.
+            ' Completions are matched by the tag's Name against the TagToRead keys, ignoring case
+            ' as Tags.Contains does.
             If mdicIOTagHandling.ContainsKey(IOTagUpdate.Name) Then
                 mdicIOTagHandling(IOTagUpdate.Name).ReadComplete = True
             End If

@@ -704,6 +704,12 @@ Public Property ValueToWrite() As String
         End Set
     End Property
 
+    Public Overrides Sub ChangeTagnamePrefixes(ByVal sourcePrefix As String, ByVal targetPrefix As String)
+        MyBase.ChangeTagnamePrefixes(sourcePrefix, targetPrefix)
+        TagNameToRead = HMIControlUtilities.SwapTagPrefix(sourcePrefix, targetPrefix, TagNameToRead)
+        TagNameToWrite = HMIControlUtilities.SwapTagPrefix(sourcePrefix, targetPrefix, TagNameToWrite)
+    End Sub
+
     Private Sub HMIGraphicBottle_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
         ' The click does nothing until the write tag has been resolved through IOS. The value is
         ' written as the configured string, which is "1" unless ValueToWrite changes it.

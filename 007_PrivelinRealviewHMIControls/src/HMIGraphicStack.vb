@@ -330,7 +330,7 @@ Public Class HMIGraphicStack
         ' without repainting.
         If Not mIntFlashIncrement = newFlashIncrement Then
             mIntFlashIncrement = newFlashIncrement
-            SetSmokePaths()
+            SetPaths()
             Invalidate()
         End If
     End Sub

@@ -1053,6 +1053,11 @@ Public Class HMIGraphicValve
         If blnColorChange Then Me.Invalidate()
     End Sub
 
+    Public Overrides Sub ChangeTagnamePrefixes(ByVal sourcePrefix As String, ByVal targetPrefix As String)
+        MyBase.ChangeTagnamePrefixes(sourcePrefix, targetPrefix)
+        TagNameToWrite = HMIControlUtilities.SwapTagPrefix(sourcePrefix, targetPrefix, TagNameToWrite)
+    End Sub
+
     Private Sub HMIGraphicValve_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
         ' Writes ValueToWrite with Selected priority. With no resolved tag the click is ignored.
         If mioTagToWrite IsNot Nothing Then mioTagToWrite.Write(Me.mstrButtonClickWriteValue, RWRequest.RWRequestPriorityEnum.Selected)

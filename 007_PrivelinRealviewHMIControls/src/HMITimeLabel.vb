@@ -516,14 +516,14 @@ Public Class HMITimeLabel
         'Clean up year
         If mstrTagToRead(HMIControlTimeTagIndices.Year) = "" Then
             'Delete the "/"
-            If UsedDisplayFormat.IndexOf("/y") > 0 Then
+            If UsedDisplayFormat.IndexOf("/y") >= 0 Then
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.IndexOf("/y"), 1)
-            ElseIf UsedDisplayFormat.IndexOf("y/") > 0 Then
+            ElseIf UsedDisplayFormat.IndexOf("y/") >= 0 Then
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.IndexOf("y/") + 1, 1)
             End If
 
             'Delete all "y"
-            While UsedDisplayFormat.IndexOf("y") > 0
+            While UsedDisplayFormat.IndexOf("y") >= 0
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.IndexOf("y"), 1)
             End While
         End If
@@ -531,14 +531,14 @@ Public Class HMITimeLabel
         'Clean up month
         If mstrTagToRead(HMIControlTimeTagIndices.Month) = "" Then
             'Delete the "/"
-            If UsedDisplayFormat.IndexOf("/M") > 0 Then
+            If UsedDisplayFormat.IndexOf("/M") >= 0 Then
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.IndexOf("/M"), 1)
-            ElseIf UsedDisplayFormat.IndexOf("M/") > 0 Then
+            ElseIf UsedDisplayFormat.IndexOf("M/") >= 0 Then
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.IndexOf("M/") + 1, 1)
             End If
 
             'Delete all "MM" or "M"
-            While UsedDisplayFormat.IndexOf("M") > 0
+            While UsedDisplayFormat.IndexOf("M") >= 0
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.IndexOf("M"), 1)
             End While
         End If
@@ -546,14 +546,14 @@ Public Class HMITimeLabel
         'Clean up day
         If mstrTagToRead(HMIControlTimeTagIndices.Day) = "" Then
             'Delete the "/"
-            If UsedDisplayFormat.IndexOf("/d") > 0 Then
+            If UsedDisplayFormat.IndexOf("/d") >= 0 Then
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.IndexOf("/d"), 1)
-            ElseIf UsedDisplayFormat.IndexOf("d/") > 0 Then
+            ElseIf UsedDisplayFormat.IndexOf("d/") >= 0 Then
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.IndexOf("d/") + 1, 1)
             End If
 
             'Delete all "dd" or "d"
-            While UsedDisplayFormat.IndexOf("d") > 0
+            While UsedDisplayFormat.IndexOf("d") >= 0
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.IndexOf("d"), 1)
             End While
         End If
@@ -561,16 +561,16 @@ Public Class HMITimeLabel
         'Clean up Hour
         If mstrTagToRead(HMIControlTimeTagIndices.Hour) = "" Then
             'Delete the ":"
-            If UsedDisplayFormat.ToUpper.IndexOf("h:".ToUpper) > 0 Then
+            If UsedDisplayFormat.ToUpper.IndexOf("h:".ToUpper) >= 0 Then
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.ToUpper.IndexOf("h:".ToUpper) + 1, 1)
             End If
 
             'Truncate "HH" or "H" or "t"
-            While UsedDisplayFormat.ToUpper.IndexOf("h".ToUpper) > 0
+            While UsedDisplayFormat.ToUpper.IndexOf("h".ToUpper) >= 0
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.ToUpper.IndexOf("h".ToUpper), 1)
             End While
 
-            While UsedDisplayFormat.IndexOf("t") > 0
+            While UsedDisplayFormat.IndexOf("t") >= 0
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.IndexOf("t"), 1)
             End While
         End If
@@ -578,14 +578,14 @@ Public Class HMITimeLabel
         'Clean up Minute
         If mstrTagToRead(HMIControlTimeTagIndices.Minute) = "" Then
             'Delete the ":"
-            If UsedDisplayFormat.IndexOf(":m") > 0 Then
+            If UsedDisplayFormat.IndexOf(":m") >= 0 Then
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.IndexOf(":m"), 1)
-            ElseIf UsedDisplayFormat.IndexOf("m:") > 0 Then
+            ElseIf UsedDisplayFormat.IndexOf("m:") >= 0 Then
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.IndexOf("m:") + 1, 1)
             End If
 
             'Truncate "mm" or "m"
-            While UsedDisplayFormat.IndexOf("m") > 0
+            While UsedDisplayFormat.IndexOf("m") >= 0
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.IndexOf("m"), 1)
             End While
         End If
@@ -593,14 +593,14 @@ Public Class HMITimeLabel
         'Clean up second
         If mstrTagToRead(HMIControlTimeTagIndices.Second) = "" Then
             'Delete the ":"
-            If UsedDisplayFormat.IndexOf(":s") > 0 Then
+            If UsedDisplayFormat.IndexOf(":s") >= 0 Then
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.IndexOf(":s"), 1)
-            ElseIf UsedDisplayFormat.IndexOf("s:") > 0 Then
+            ElseIf UsedDisplayFormat.IndexOf("s:") >= 0 Then
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.IndexOf("s:") + 1, 1)
             End If
 
             'Truncate "ss" or "s"
-            While UsedDisplayFormat.IndexOf("s") > 0
+            While UsedDisplayFormat.IndexOf("s") >= 0
                 UsedDisplayFormat = UsedDisplayFormat.Remove(UsedDisplayFormat.IndexOf("s"), 1)
             End While
         End If

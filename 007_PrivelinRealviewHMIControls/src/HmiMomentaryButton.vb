@@ -373,7 +373,7 @@ Public Class HMIMomentaryButton
             ' does not restart the delay. With a 500 ms delay and clicks at 0 and 300 ms, the
             ' reset is written at about 500 ms.
             If mlngResetDelay >= 0 And Len(mstrResetWriteValue) > 0 And mResetTimer.Enabled = False Then
-                mResetTimer.Interval = mlngResetDelay
+                mResetTimer.Interval = Math.Max(1, mlngResetDelay)
                 mResetTimer.Enabled = True
             End If
 
