@@ -78,6 +78,7 @@ Public Class Main
         xmlReader.WhitespaceHandling = WhitespaceHandling.None
         ' Stops the reader from resolving external resources that the document references.
         xmlReader.XmlResolver = Nothing
+        Try
         xmlReader.MoveToContent() ' move to the root container element before trying to read
         While xmlReader.ReadState = ReadState.Interactive
             ' Only CDevice elements that are direct children of the root are loaded. Any other
@@ -89,12 +90,16 @@ Public Class Main
                 'at the end of its recursion, reader can never be in a start state
                 If xmlReader.IsStartElement AndAlso xmlReader.Depth > 0 Then xmlReader.Skip() Else xmlReader.Read()
             End If
-            ' After a parse error ReadState is no longer Interactive, so the loop ends and the
-            ' rest of the file is not read.
-            If xmlReader.ReadState = ReadState.Error Then
-                RaiseMessage(IOS4Warning, "IOS4-0054", "Error encountered while reading XML config file.", New String() {"LineNumber=" & CStr(xmlReader.LineNumber)})
-            End If
         End While
+        Catch ex As XmlException
+            ' XmlTextReader throws on a parse error (outside a CDevice, CTag or duplication
+            ' element, which catch it themselves) and leaves ReadState at Error.
+        End Try
+        ' After a parse error ReadState is no longer Interactive, so the loop ends and the
+        ' rest of the file is not read.
+        If xmlReader.ReadState = ReadState.Error Then
+            RaiseMessage(IOS4Warning, "IOS4-0054", "Error encountered while reading XML config file.", New String() {"LineNumber=" & CStr(xmlReader.LineNumber)})
+        End If
     End Sub
 
     Private Sub LoadTagsFromXML(ByVal xmlStream As Stream)
@@ -102,6 +107,7 @@ Public Class Main
         Dim xmlReader As New XmlTextReader(xmlStream)
         xmlReader.WhitespaceHandling = WhitespaceHandling.None
         xmlReader.XmlResolver = Nothing
+        Try
         xmlReader.MoveToContent() ' move to the root container element before trying to read
         While xmlReader.ReadState = ReadState.Interactive
             ' Same walk as the device pass, so CTag must also be a direct child of the root.
@@ -111,10 +117,12 @@ Public Class Main
                 'at the end of its recursion, reader can never be in a start state
                 If xmlReader.IsStartElement AndAlso xmlReader.Depth > 0 Then xmlReader.Skip() Else xmlReader.Read()
             End If
-            If xmlReader.ReadState = ReadState.Error Then
-                RaiseMessage(IOS4Warning, "IOS4-0056", "Error encountered while reading XML config file.", New String() {"LineNumber=" & CStr(xmlReader.LineNumber)})
-            End If
         End While
+        Catch ex As XmlException
+        End Try
+        If xmlReader.ReadState = ReadState.Error Then
+            RaiseMessage(IOS4Warning, "IOS4-0056", "Error encountered while reading XML config file.", New String() {"LineNumber=" & CStr(xmlReader.LineNumber)})
+        End If
     End Sub
 
     Private Sub LoadDeviceTagDuplicationFromXML(ByVal xmlStream As Stream)
@@ -122,6 +130,7 @@ Public Class Main
         Dim xmlReader As New XmlTextReader(xmlStream)
         xmlReader.WhitespaceHandling = WhitespaceHandling.None
         xmlReader.XmlResolver = Nothing
+        Try
         xmlReader.MoveToContent() ' move to the root container element before trying to read
         While xmlReader.ReadState = ReadState.Interactive
             ' CDeviceTagDuplication must also be a direct child of the root to be found.
@@ -131,11 +140,13 @@ Public Class Main
                 'at the end of its recursion, reader can never be in a start state
                 If xmlReader.IsStartElement AndAlso xmlReader.Depth > 0 Then xmlReader.Skip() Else xmlReader.Read()
             End If
-            If xmlReader.ReadState = ReadState.Error Then
-                RaiseMessage(IOS4Warning, "IOS4-0058", "Error encountered while reading XML config file.", _
-                 New String() {"LineNumber=" & CStr(xmlReader.LineNumber)})
-            End If
         End While
+        Catch ex As XmlException
+        End Try
+        If xmlReader.ReadState = ReadState.Error Then
+            RaiseMessage(IOS4Warning, "IOS4-0058", "Error encountered while reading XML config file.", _
+             New String() {"LineNumber=" & CStr(xmlReader.LineNumber)})
+        End If
     End Sub
 
 #End Region
