@@ -1661,9 +1661,6 @@ Public Class DataValueArray
                                             mIsChangeTrackingEnabled)
         CloneToInteger.FormatString = mFormatString
 
-        ' Copy flag that indicates whether values and MCs are the same.
-        CloneToInteger.mAreAllValuesTheSame = mAreAllValuesTheSame
-
         If Not (mMCs Is Nothing) Then CloneToInteger.mMCs = CType(mMCs.Clone, MCEnum())
 
         'copy integer values to new dva
@@ -1677,6 +1674,9 @@ Public Class DataValueArray
         ' The SetValue calls above flag every slot as changed. Clearing here drops those
         ' flags, so the copy's change flags come only from the source's flags copied below.
         CloneToInteger.ClearAllChangeFlags()
+
+        ' Copy flag that indicates whether values and MCs are the same (after the SetValue calls, which clear it).
+        CloneToInteger.mAreAllValuesTheSame = mAreAllValuesTheSame
 
         ' Copy change array if changes have been made.
         If Not (mChangeFlags Is Nothing) Then
