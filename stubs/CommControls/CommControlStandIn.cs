@@ -25,11 +25,6 @@ namespace CommControls
 
         private short pendingResult;
 
-        protected CommControlStandIn()
-        {
-            PlcPreload.EnsureLoaded();
-        }
-
         public string NodeAddress { get; set; }
 
         public short TimeoutConnect { get; set; }
@@ -111,6 +106,7 @@ namespace CommControls
         private void Start()
         {
             if (Busy) throw new InvalidOperationException("A transaction is already in progress.");
+            PlcPreload.EnsureLoaded();
             string host = PlcPreload.HostOf(NodeAddress);
             string text;
             short result;
@@ -210,8 +206,8 @@ namespace CommControls
     /// <summary>
     /// The PLC memory's preload file and the nodes that can be reached: this machine
     /// (127.0.0.1, localhost) and every node the preload file names.
-    /// Each line of the file: &lt;node address&gt; &lt;address&gt; &lt;value&gt;; empty lines and lines
-    /// starting with # are skipped. The address form picks the control: %R1, %M1 ... GE SRTP;
+    /// Each line of the file: &lt;node address&gt; &lt;address&gt; &lt;value&gt;; # starts a comment (outside a
+    /// "quoted" value), empty lines are skipped. The address form picks the control: %R1, %M1 ... GE SRTP;
     /// a Modbus reference (00001 coil, 10001 input, 30001 input register, 40001 holding register);
     /// an Allen-Bradley file address (N7:0, B3:0, B3:0/5, F8:1); anything else is a Logix tag name.
     /// </summary>
@@ -241,7 +237,6 @@ namespace CommControls
             lock (Sync)
             {
                 if (loaded) return;
-                loaded = true;
                 string path = Environment.GetEnvironmentVariable(EnvironmentVariable);
                 if (string.IsNullOrEmpty(path)) return;
                 int lineNumber = 0;
@@ -254,7 +249,9 @@ namespace CommControls
                     bool done = false;
                     if (parts.Length == 3)
                     {
-                        string host = HostOf(parts[0]), address = parts[1], value = parts[2].Trim();
+                        string host = HostOf(parts[0]), address = parts[1], value = parts[2];
+                        if (!value.StartsWith("\"") && value.IndexOf('#') >= 0) value = value.Substring(0, value.IndexOf('#'));
+                        value = value.Trim();
                         if (address.StartsWith("%")) done = AsgesrtpStandIn.Preload(host, address, value);
                         else if (char.IsDigit(address[0])) done = AsmbtcpStandIn.Preload(host, address, value);
                         else done = AsabtcpStandIn.Preload(host, address, value);
@@ -262,6 +259,7 @@ namespace CommControls
                     }
                     if (!done) throw new InvalidDataException(string.Format("{0} ({1}), line {2}: cannot use \"{3}\"", path, EnvironmentVariable, lineNumber, rawLine));
                 }
+                loaded = true;
             }
         }
 
