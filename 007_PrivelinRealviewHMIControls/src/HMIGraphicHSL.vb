@@ -189,7 +189,6 @@ Public Class HMIGraphicHSL
 
 
         RoundedRectPath.Dispose()
-        RoundedRegion.Dispose()
 
 
         vPen.Dispose()

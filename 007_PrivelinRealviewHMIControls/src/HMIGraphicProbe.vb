@@ -195,7 +195,6 @@ Public Class HMIGraphicProbe
 
         Me.Region = region
         path.Dispose()
-        region.Dispose()
 
     End Sub
 
