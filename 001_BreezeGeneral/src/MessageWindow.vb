@@ -5,36 +5,43 @@
 Public Class MessageWindow
     Inherits System.Windows.Forms.Form
 
-    Private mText As New RichTextBox
+    ''' <summary>One item per entry: its text and its colour.</summary>
+    Private mList As New ListBox
 
     Public Sub New()
         Me.Text = "Messages"
         Me.ClientSize = New Size(600, 300)
         Me.ShowInTaskbar = False
-        mText.Dock = DockStyle.Fill
-        mText.ReadOnly = True
-        mText.WordWrap = False
-        Me.Controls.Add(mText)
+        mList.Dock = DockStyle.Fill
+        mList.DrawMode = DrawMode.OwnerDrawFixed
+        mList.HorizontalScrollbar = True
+        mList.IntegralHeight = False
+        AddHandler mList.DrawItem, AddressOf DrawEntry
+        Me.Controls.Add(mList)
     End Sub
 
     Public Sub AddEntry(ByVal msg As String)
-        AddEntry(msg, mText.ForeColor)
+        AddEntry(msg, SystemColors.WindowText)
     End Sub
 
     Public Sub AddEntry(ByVal msg As String, ByVal textColor As Color)
-        If mText.InvokeRequired Then
-            mText.BeginInvoke(New Action(Of String, Color)(AddressOf AddEntry), msg, textColor)
+        If mList.InvokeRequired Then
+            mList.BeginInvoke(New Action(Of String, Color)(AddressOf AddEntry), msg, textColor)
             Return
         End If
-        mText.SelectionStart = mText.TextLength
-        mText.SelectionLength = 0
-        mText.SelectionColor = textColor
-        mText.AppendText(Now.ToString("HH:mm:ss") & "  " & msg & vbLf)
-        mText.ScrollToCaret()
+        Dim entry As New KeyValuePair(Of String, Color)(Now.ToString("HH:mm:ss") & "  " & msg, textColor)
+        mList.TopIndex = mList.Items.Add(entry)
     End Sub
 
     Public Sub ClearEntries()
-        mText.Clear()
+        mList.Items.Clear()
+    End Sub
+
+    Private Sub DrawEntry(ByVal sender As Object, ByVal e As DrawItemEventArgs)
+        e.DrawBackground()
+        If e.Index < 0 Then Return
+        Dim entry As KeyValuePair(Of String, Color) = CType(mList.Items(e.Index), KeyValuePair(Of String, Color))
+        TextRenderer.DrawText(e.Graphics, entry.Key, e.Font, e.Bounds.Location, entry.Value)
     End Sub
 
     ''' <summary>
