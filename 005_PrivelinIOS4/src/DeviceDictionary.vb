@@ -144,8 +144,8 @@ Public Class DeviceDictionary
                             Case "DHGateway" : If bConnected Then strDH = reader.ReadString()
                             Case "Function" : strFunction = reader.ReadString()
                             ' Unrecognized elements are passed over together with everything
-                            ' they contain.
-                            Case Else : reader.Skip() ' skip unrecognized element
+                            ' they contain, up to their end tag, so the next Read gets the node after it.
+                            Case Else : reader.ReadSubtree().Close() ' skip unrecognized element
                         End Select
                     Case XmlNodeType.EndElement
                         Select Case reader.LocalName

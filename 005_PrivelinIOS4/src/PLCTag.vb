@@ -311,9 +311,8 @@ Partial Public Class PLCTag
             ' 2047.5.
             Dim raw As Double = ((v - mResultMin) / (mResultMax - mResultMin) * (mRawMax - mRawMin)) + mRawMin
 
-            ' Limit in range
-            If raw < mRawMin Then raw = mRawMin
-            If raw > mRawMax Then raw = mRawMax
+            ' Limit in range (RawMin may be the larger end)
+            raw = Math.Min(Math.Max(raw, Math.Min(mRawMin, mRawMax)), Math.Max(mRawMin, mRawMax))
 
             result = CStr(raw)
         End If
