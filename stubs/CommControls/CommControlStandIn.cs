@@ -8,6 +8,7 @@ using System;
 using System.Collections.Generic;
 using System.Globalization;
 using System.IO;
+using System.Threading;
 using System.Windows.Forms;
 
 namespace CommControls
@@ -21,7 +22,6 @@ namespace CommControls
 
         private readonly byte[] data = new byte[BufferBytes];
 
-        private Timer completionTimer;
 
         private short pendingResult;
 
@@ -130,20 +130,11 @@ namespace CommControls
             ResultText = text;
             pendingResult = result;
             Busy = true;
-            if (completionTimer == null)
+            SynchronizationContext.Current.Post(delegate
             {
-                completionTimer = new Timer();
-                completionTimer.Interval = 1;
-                completionTimer.Tick += CompletionTimer_Tick;
-            }
-            completionTimer.Start();
-        }
-
-        private void CompletionTimer_Tick(object sender, EventArgs e)
-        {
-            completionTimer.Stop();
-            Busy = false;
-            RaiseComplete(pendingResult);
+                Busy = false;
+                RaiseComplete(pendingResult);
+            }, null);
         }
 
         /// <summary>Reads or writes the node's memory; returns the result code and its text.</summary>
