@@ -1,5 +1,5 @@
 Imports System.ComponentModel
-Imports Lantarel.Common.General
+Imports Breeze.General
 
 Imports Privelin.Realview.HMIControls
 Imports Privelin.Realview.Screens
@@ -7,7 +7,7 @@ Imports Privelin.Realview.Screens
 Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private mMsgWindow As New Lantarel.Common.General.MessageWindow
+    Private mMsgWindow As New Breeze.General.MessageWindow
 
     Private mActiveScreen As Control
 
@@ -39,7 +39,7 @@ Public Class MainForm
         mIsInitializing = True
 
         mMsgWindow = New MessageWindow
-        AddHandler MessageRaising.LantarelMessage, AddressOf mMsgWindow.AddCiscoEventMessage
+        AddHandler MessageRaising.Message, AddressOf mMsgWindow.AddCiscoEventMessage
 
 
         strFileName = GetXMLConfigFile()
@@ -95,7 +95,7 @@ Public Class MainForm
         ' KeyPreview is set in the designer, so the form sees Ctrl+M even when a screen control
         ' has focus.
         If (e.Control AndAlso e.KeyCode = Keys.M) Then
-            ' The window created in Load is the one that receives LantarelMessage events, so it is
+            ' The window created in Load is the one that receives Message events, so it is
             ' shown again rather than recreated.
             mMsgWindow.Show()
             mMsgWindow.BringToFront()

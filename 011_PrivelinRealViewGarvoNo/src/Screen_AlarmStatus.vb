@@ -1,10 +1,10 @@
 Public Class Screen_AlarmStatus
-    Implements Privelin.Realview.HMIControls.IHMIControl
+    Implements Privelin.Realview.HMIControls.IHMIControl, Privelin.Realview.Screens.IHMIScreen
 
     ''' <summary>
     ''' Property to change or retrieve the text of the screen title
     ''' </summary>
-    Public Overrides Property Text() As String
+    Public Overrides Property Text() As String Implements Privelin.Realview.Screens.IHMIScreen.Text
         Get
             Return Me.ScreenTitle.Text
         End Get
@@ -22,7 +22,7 @@ Public Class Screen_AlarmStatus
     ''' The text displayed on the page's tab. Returns the Text property 
     ''' value if TabText is not set.
     ''' </summary>
-    Public Property TabText() As String
+    Public Property TabText() As String Implements Privelin.Realview.Screens.IHMIScreen.TabText
         Get
             If UtilityMethods.IsStringNZ(mTabText) Then
                 Return Me.Text
@@ -32,6 +32,15 @@ Public Class Screen_AlarmStatus
         End Get
         Set(ByVal Value As String)
             mTabText = Value
+        End Set
+    End Property
+
+    Private Property IHMIScreen_Location() As System.Drawing.Point Implements Privelin.Realview.Screens.IHMIScreen.Location
+        Get
+            Return Location
+        End Get
+        Set(ByVal value As System.Drawing.Point)
+            Location = value
         End Set
     End Property
 

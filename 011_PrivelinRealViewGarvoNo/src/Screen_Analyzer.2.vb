@@ -4,7 +4,7 @@ Imports Privelin.Realview.HMIControls
 
 Partial Public Class Screen_Analyzer
     Inherits System.Windows.Forms.UserControl
-    Implements IHMIControl
+    Implements IHMIControl, Privelin.Realview.Screens.IHMIScreen
 
 
     ''' <summary>
@@ -19,7 +19,7 @@ Partial Public Class Screen_Analyzer
 
 #Region " ---------- IHMIControl members ---------- "
 
-    Public Overrides Property Text() As String
+    Public Overrides Property Text() As String Implements Privelin.Realview.Screens.IHMIScreen.Text
         Get
             Return ScreenTitle.Text
         End Get
@@ -30,7 +30,7 @@ Partial Public Class Screen_Analyzer
         End Set
     End Property
 
-    Public Property TabText() As String
+    Public Property TabText() As String Implements Privelin.Realview.Screens.IHMIScreen.TabText
         Get
             ' When IsStringNZ(mTabText) is true, the screen title is returned instead of the
             ' stored value.
@@ -38,6 +38,15 @@ Partial Public Class Screen_Analyzer
         End Get
         Set(ByVal value As String)
             mTabText = value
+        End Set
+    End Property
+
+    Private Property IHMIScreen_Location() As System.Drawing.Point Implements Privelin.Realview.Screens.IHMIScreen.Location
+        Get
+            Return Location
+        End Get
+        Set(ByVal value As System.Drawing.Point)
+            Location = value
         End Set
     End Property
 

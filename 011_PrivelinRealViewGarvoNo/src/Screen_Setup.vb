@@ -9,7 +9,7 @@ Imports Privelin.IOS4.IOS4Methods
 ''' IHMIControl it holds.
 ''' </summary>
 Public Class Screen_Setup
-    Implements IHMIControl
+    Implements IHMIControl, Privelin.Realview.Screens.IHMIScreen
 
     Private mIOS As Privelin.IOS4.Main
     Private mTabText As String
@@ -25,7 +25,7 @@ Public Class Screen_Setup
     ''' Text is stored in the title label, so setting Text also changes the heading shown on the
     ''' screen.
     ''' </summary>
-    Public Overrides Property Text() As String
+    Public Overrides Property Text() As String Implements Privelin.Realview.Screens.IHMIScreen.Text
         Get
             Return ScreenTitle.Text
         End Get
@@ -34,7 +34,7 @@ Public Class Screen_Setup
         End Set
     End Property
 
-    Public Property TabText() As String
+    Public Property TabText() As String Implements Privelin.Realview.Screens.IHMIScreen.TabText
         Get
             ' When IsStringNZ(mTabText) holds, the tab shows the screen title rather than
             ' mTabText.
@@ -46,6 +46,15 @@ Public Class Screen_Setup
         End Get
         Set(ByVal Value As String)
             mTabText = Value
+        End Set
+    End Property
+
+    Private Property IHMIScreen_Location() As System.Drawing.Point Implements Privelin.Realview.Screens.IHMIScreen.Location
+        Get
+            Return Location
+        End Get
+        Set(ByVal value As System.Drawing.Point)
+            Location = value
         End Set
     End Property
 
