@@ -161,7 +161,7 @@ Public Class ProgramJobs
             Dim scrNOx As Control = ShowTab(f, "SCR Inlet NOx")
             Assert.True(PumpUntil(Function() Find(Of HMILabel)(scrNOx, "HmiLabel7").Text = "7.25"))
 
-            ' A new PLC value shows at the next 1 s refresh, with no other action.
+            ' A new PLC value shows at a following refresh of the 1 s timer, with no other action.
             overview = ShowTab(f, "Overview")
             Pump(300)
             WritePlc("T.Stack.NOx.ValueO2Corr", "33.5")
