@@ -7,12 +7,14 @@ Imports Privelin.RealView.Lorviza
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' The jobs of 004 as a user does them: the program's MainForm with the shipped IOS4Config.xml, against
+''' The jobs of 004 as a user does them: the program's MainForm with the shipped IOS4Config.xml named on its command line, against
 ''' the PLC stand-in (stubs/CommControls) whose memory is preloaded from a file.
 ''' </summary>
 Public Class ProgramTests
 
     Private Const NonPublic As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+    Private Shared ReadOnly ArgConfigPath As String = IO.Path.GetFullPath(Environment.GetCommandLineArgs()(1))
+    Private Shared ReadOnly ShippedConfig As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "IOS4Config.xml")
     Private Shared ReadOnly Messages As New List(Of MessageEventArgs)
 
     Shared Sub New()
@@ -24,35 +26,18 @@ Public Class ProgramTests
     End Sub
 
     ''' <summary>
-    ''' MainForm shown and built as its Load does with a config file: Load takes the file from the first
-    ''' command-line argument, which in a test host is the host's own, so its steps run here with the shipped file.
+    ''' The program started as a user starts it: MainForm is shown and its Load takes the config from the first
+    ''' command-line argument. In the test host that is the host's own first option, so the shipped file is put
+    ''' under that name for the run and deleted afterwards.
     ''' </summary>
     Private Class Program
         Implements IDisposable
         Public ReadOnly Form As New MainForm
-        Private ReadOnly mHandler As MessageEventHandler
 
         Public Sub New()
-            GetType(Form).GetEvent("Load").RemoveEventHandler(Form, [Delegate].CreateDelegate(GetType(EventHandler), Form, "MainForm_Load"))
+            IO.File.Copy(ShippedConfig, ArgConfigPath, True)
             Form.Show()
-            mHandler = CType([Delegate].CreateDelegate(GetType(MessageEventHandler), Form, "BreezeMessageEventHandler"), MessageEventHandler)
-            AddHandler MessageRaising.Message, mHandler
-            SetField("mIsInitializing", True)
-            Form.IOS = New Main
-            Form.IOS.LoadFromXML(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "IOS4Config.xml"))
-            GetType(MainForm).GetMethod("LoadViewMenu", NonPublic).Invoke(Form, Nothing)
-            SetField("mIsInitializing", False)
         End Sub
-
-        Private Sub SetField(ByVal name As String, ByVal value As Object)
-            GetType(MainForm).GetField(name, NonPublic).SetValue(Form, value)
-        End Sub
-
-        Public ReadOnly Property MessageWindow As MessageWindow
-            Get
-                Return CType(GetType(MainForm).GetField("mMsgWindow", NonPublic).GetValue(Form), MessageWindow)
-            End Get
-        End Property
 
         Public Function Screen(Of T As Control)(ByVal tabText As String) As T
             For Each page As TabPage In Form.ScreenTabControl.TabPages
@@ -62,9 +47,8 @@ Public Class ProgramTests
         End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
-            RemoveHandler MessageRaising.Message, mHandler
-            MessageWindow.Dispose()
-            Form.Dispose()
+            Form.Close()
+            IO.File.Delete(ArgConfigPath)
         End Sub
     End Class
 
@@ -96,7 +80,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub StartsWithAllTabsTitledForTheUnit()
+    Public Sub StartsWithTheConfigNamedOnTheCommandLineAndAllTabsTitledForTheUnit()
         Dim before As Integer = Messages.Count
         Using p As New Program
             Assert.DoesNotContain(Messages.Skip(before), Function(m) m.SourceLocation.StartsWith("IOS4") AndAlso (CInt(m.Category) And 3) <> 0)
@@ -122,9 +106,10 @@ Public Class ProgramTests
                                      f.DialogResult = DialogResult.OK
                                  Next
                              End Sub
+        IO.File.Delete(ArgConfigPath)
         tmr.Start()
         Dim form As New MainForm
-        form.Show() ' the test host's first argument names no file
+        form.Show()
         tmr.Dispose()
         Assert.Equal({"MessageBoxForm"}, boxes)
         Assert.True(form.IsDisposed)
@@ -182,15 +167,16 @@ Public Class ProgramTests
         Using p As New Program
             Dim ctrlM As New KeyEventArgs(Keys.Control Or Keys.M)
             Invoke(p.Form, "OnKeyUp", ctrlM)
-            Assert.True(p.MessageWindow.Visible)
-            Dim entries = p.MessageWindow.Controls.OfType(Of ListBox).Single().Items.Cast(Of KeyValuePair(Of String, Color)).ToList()
+            Dim w As MessageWindow = Application.OpenForms.OfType(Of MessageWindow)().Single(Function(x) x.Visible)
+            Dim entries = w.Controls.OfType(Of ListBox).Single().Items.Cast(Of KeyValuePair(Of String, Color)).ToList()
             Assert.Contains(entries, Function(x) x.Key.Contains("[IOS4-0048]") AndAlso x.Value <> Color.Red)
             Assert.Contains(entries, Function(x) x.Key.Contains("<Warning>") AndAlso x.Key.Contains("[HMI-") AndAlso x.Value = Color.Red)
 
-            p.MessageWindow.Close()
-            Assert.False(p.MessageWindow.Visible)
+            w.Close()
+            Assert.False(w.Visible)
             Invoke(p.Form, "OnKeyUp", ctrlM)
-            Assert.True(p.MessageWindow.Visible)
+            Assert.True(w.Visible)
+            w.Close()
         End Using
     End Sub
 
