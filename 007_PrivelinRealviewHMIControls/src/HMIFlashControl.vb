@@ -66,8 +66,8 @@ Public Class HMIFlashControl
         Set(ByVal value As Boolean)
             FlashTimer.Enabled = value
             If (Not FlashTimer.Enabled) Then
-                'Turn the flash to ON State and send notifications to the Flash controls
-                mFlashIsOn = True
+                'Turn the flash to ON State (the tick toggles it) and send notifications to the Flash controls
+                mFlashIsOn = False
                 FlashTimer_Tick(FlashTimer, New System.EventArgs)
             End If
         End Set

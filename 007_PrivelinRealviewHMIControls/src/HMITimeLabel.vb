@@ -238,6 +238,7 @@ Public Class HMITimeLabel
             Else
                 mblnUseMMDD = False
             End If
+            mblnUseYYYYMMDD = UseYYYYMMDD() 'Year-Month-Day stays combined whichever of its names is set last
 
             SetHandlers()
 
@@ -283,6 +284,7 @@ Public Class HMITimeLabel
             Else
                 mblnUseMMDD = False
             End If
+            mblnUseYYYYMMDD = UseYYYYMMDD() 'Year-Month-Day stays combined whichever of its names is set last
 
             SetHandlers()
 
