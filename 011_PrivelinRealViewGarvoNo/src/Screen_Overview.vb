@@ -144,18 +144,7 @@ Partial Public Class Screen_Overview
     End Property
 
     Public Sub ChangeTagnamePrefixes(ByVal sourcePrefix As String, ByVal targetPrefix As String) Implements IHMIControl.ChangeTagnamePrefixes
-        ChangeTagnamePrefixesForChildControls(Controls, sourcePrefix, targetPrefix)
-    End Sub
-
-    Private Sub ChangeTagnamePrefixesForChildControls(ByVal col As Control.ControlCollection, ByVal sourcePrefix As String, ByVal targetPrefix As String)
-        If col Is Nothing Then Exit Sub
-        For Each c As Control In col
-            If c.GetType().GetInterface(GetType(IHMIControl).ToString, True) IsNot Nothing Then
-                CType(c, IHMIControl).ChangeTagnamePrefixes(sourcePrefix, targetPrefix)
-            Else
-                ChangeTagnamePrefixesForChildControls(c.Controls, sourcePrefix, targetPrefix)
-            End If
-        Next
+        HMIControlUtilities.ChangeTagnamePrefixesForChildControls(Controls, sourcePrefix, targetPrefix)
     End Sub
 
     Public Property IOS() As Main Implements IHMIControl.IOS
@@ -164,34 +153,12 @@ Partial Public Class Screen_Overview
         End Get
         Set(ByVal newValue As Main)
             mIOS = newValue
-            SetIOSForChildControls(Me.Controls)
+            HMIControlUtilities.SetIOSForChildControls(Controls, mIOS)
         End Set
     End Property
 
-    Private Sub SetIOSForChildControls(ByVal col As Control.ControlCollection)
-        If col Is Nothing Then Exit Sub
-        For Each c As Control In col
-            If c.GetType().GetInterface(GetType(IHMIControl).ToString, True) IsNot Nothing Then
-                CType(c, IHMIControl).IOS = mIOS
-            Else
-                SetIOSForChildControls(c.Controls)
-            End If
-        Next
-    End Sub
-
     Public Sub RefreshData() Implements IHMIControl.RefreshData
-        RefreshDataForChildControls(Controls)
-    End Sub
-
-    Private Sub RefreshDataForChildControls(ByVal col As Control.ControlCollection)
-        If col Is Nothing Then Exit Sub
-        For Each c As Control In col
-            If c.GetType().GetInterface(GetType(IHMIControl).ToString, True) IsNot Nothing Then
-                CType(c, IHMIControl).RefreshData()
-            Else
-                RefreshDataForChildControls(c.Controls)
-            End If
-        Next
+        HMIControlUtilities.RefreshDataForChildControls(Controls)
     End Sub
 
 End Class

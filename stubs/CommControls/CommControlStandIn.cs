@@ -9,7 +9,6 @@ using System.Collections.Generic;
 using System.Globalization;
 using System.IO;
 using System.Threading;
-using System.Windows.Forms;
 
 namespace CommControls
 {
@@ -21,7 +20,6 @@ namespace CommControls
         private const int BufferBytes = 4096;
 
         private readonly byte[] data = new byte[BufferBytes];
-
 
         private short pendingResult;
 
