@@ -661,7 +661,7 @@ Partial Class CommDriverASABTCP
                         mDevice.SetDataBitM(CShort(0), CBool(request.Data(0)))
 
                     Case IOS4DataTypeIDEnum.INT8
-                        mDevice.SetDataByteM(CShort(0), CShort(CByte(request.Data(0))))
+                        mDevice.SetDataByteM(CShort(0), CShort(CInt(request.Data(0)) And &HFF))
 
                     Case IOS4DataTypeIDEnum.INT16
                         mDevice.SetDataWordM(CShort(0), CShort(request.Data(0)))

@@ -72,9 +72,10 @@ Public Class IOS4JobTests
                                         IOS4Run.Tag("B", "SLC", "B3:0/5", "BIT"), IOS4Run.Tag("Run", "CLX", "Run", "BOOL"),
                                         IOS4Run.Tag("Count", "CLX", "Count", "INT32"), IOS4Run.Tag("Level", "CLX", "Level", "REAL"),
                                         IOS4Run.Tag("Text", "CLX", "Text", "LOGIXSTRING24"), IOS4Run.Tag("PN", "SLC", "N7:40", "INT16"),
-                                        IOS4Run.Tag("PB", "SLC", "B3:4/2", "BIT"), IOS4Run.Tag("PS", "CLX", "Msg", "LOGIXSTRING24")))
+                                        IOS4Run.Tag("PB", "SLC", "B3:4/2", "BIT"), IOS4Run.Tag("PS", "CLX", "Msg", "LOGIXSTRING24"),
+                                        IOS4Run.Tag("Small", "CLX", "Small", "INT8")))
             ReadEach(run, {{"PS", "Hello IOS4"}, {"PN", "5"}, {"PB", "1"}})
-            WriteAndReadBack(run, {{"N", "4321"}, {"F", "-1.5"}, {"B", "1"}, {"Run", "1"}, {"Count", "-70000"}, {"Level", "12.25"}, {"Text", "Stack 2 purge"}})
+            WriteAndReadBack(run, {{"N", "4321"}, {"F", "-1.5"}, {"B", "1"}, {"Run", "1"}, {"Count", "-70000"}, {"Level", "12.25"}, {"Text", "Stack 2 purge"}, {"Small", "-100"}})
         End Using
     End Sub
 
