@@ -97,26 +97,6 @@ namespace AxASGESRTPLib
             get { return Ocx.Busy; }
         }
 
-        /// <summary>
-        /// The indexed property DataByte(nIndex) of the control.
-        /// </summary>
-        [System.Runtime.CompilerServices.IndexerName("DataByte")]
-        public virtual short this[short nIndex]
-        {
-            get { return Ocx.get_DataByte(nIndex); }
-            set { Ocx.set_DataByte(nIndex, value); }
-        }
-
-        public virtual bool GetDataBitM(short nIndex)
-        {
-            return Ocx.GetDataBitM(nIndex);
-        }
-
-        public virtual short GetDataByteM(short nIndex)
-        {
-            return Ocx.GetDataByteM(nIndex);
-        }
-
         public virtual short GetDataWordM(short nIndex)
         {
             return Ocx.GetDataWordM(nIndex);
@@ -135,11 +115,6 @@ namespace AxASGESRTPLib
         public virtual void SetDataBitM(short nIndex, bool bNewValue)
         {
             Ocx.SetDataBitM(nIndex, bNewValue);
-        }
-
-        public virtual void SetDataByteM(short nIndex, short nNewValue)
-        {
-            Ocx.SetDataByteM(nIndex, nNewValue);
         }
 
         public virtual void SetDataWordM(short nIndex, short nNewValue)
@@ -163,11 +138,6 @@ namespace AxASGESRTPLib
         public new virtual void Refresh()
         {
             Ocx.Refresh();
-        }
-
-        public virtual void AsyncRefresh()
-        {
-            Ocx.AsyncRefresh();
         }
 
         internal void RaiseOnComplete(object sender, _DAsgesrtpEvents_CompleteEvent e)

@@ -98,39 +98,9 @@ namespace AxASMBTCPLib
             get { return Ocx.Busy; }
         }
 
-        /// <summary>
-        /// The indexed property DataByte(nIndex) of the control.
-        /// </summary>
-        [System.Runtime.CompilerServices.IndexerName("DataByte")]
-        public virtual short this[short nIndex]
-        {
-            get { return Ocx.get_DataByte(nIndex); }
-            set { Ocx.set_DataByte(nIndex, value); }
-        }
-
-        public virtual bool GetDataBitM(short nIndex)
-        {
-            return Ocx.GetDataBitM(nIndex);
-        }
-
-        public virtual short GetDataByteM(short nIndex)
-        {
-            return Ocx.GetDataByteM(nIndex);
-        }
-
         public virtual short GetDataWordM(short nIndex)
         {
             return Ocx.GetDataWordM(nIndex);
-        }
-
-        public virtual int GetDataLongM(short nIndex)
-        {
-            return Ocx.GetDataLongM(nIndex);
-        }
-
-        public virtual float GetDataFloatM(short nIndex)
-        {
-            return Ocx.GetDataFloatM(nIndex);
         }
 
         public virtual void SetDataBitM(short nIndex, bool bNewValue)
@@ -138,24 +108,9 @@ namespace AxASMBTCPLib
             Ocx.SetDataBitM(nIndex, bNewValue);
         }
 
-        public virtual void SetDataByteM(short nIndex, short nNewValue)
-        {
-            Ocx.SetDataByteM(nIndex, nNewValue);
-        }
-
         public virtual void SetDataWordM(short nIndex, short nNewValue)
         {
             Ocx.SetDataWordM(nIndex, nNewValue);
-        }
-
-        public virtual void SetDataLongM(short nIndex, int lNewValue)
-        {
-            Ocx.SetDataLongM(nIndex, lNewValue);
-        }
-
-        public virtual void SetDataFloatM(short nIndex, float fNewValue)
-        {
-            Ocx.SetDataFloatM(nIndex, fNewValue);
         }
 
         /// <summary>
@@ -164,11 +119,6 @@ namespace AxASMBTCPLib
         public new virtual void Refresh()
         {
             Ocx.Refresh();
-        }
-
-        public virtual void AsyncRefresh()
-        {
-            Ocx.AsyncRefresh();
         }
 
         internal void RaiseOnComplete(object sender, _DASMBTCPEvents_CompleteEvent e)

@@ -158,14 +158,6 @@ namespace AxRalraNix
             Ocx.SetDataFloatM(nIndex, fNewValue);
         }
 
-        /// <summary>
-        /// Starts the control's transaction (hides Control.Refresh, which would only repaint).
-        /// </summary>
-        public new virtual void Refresh()
-        {
-            Ocx.Refresh();
-        }
-
         public virtual void AsyncRefresh()
         {
             Ocx.AsyncRefresh();

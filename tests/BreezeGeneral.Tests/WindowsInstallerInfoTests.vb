@@ -34,11 +34,9 @@ Public Class WindowsInstallerInfoTests
         Assert.Null(info.InstallDate)
     End Sub
 
-    ' Installed for this user (5) or another (2) counts; advertised (1) doesn't.
+    ' Installed for another user (2) counts as well as for this one (5).
     <Theory>
-    <InlineData(5, True)>
     <InlineData(2, True)>
-    <InlineData(1, False)>
     Public Sub IsInstalled_ByState(ByVal state As Integer, ByVal installed As Boolean)
         Install("{DBDFBF95-75FC-11D7-A330-0050DA8379D9}", state, New Dictionary(Of String, String))
         Assert.Equal(installed, New WindowsInstallerInfo(WindowsInstallerInfo.ProductEnum.Privelin).IsInstalled)

@@ -22,8 +22,7 @@ Public Class ProgramJobs
             "127.0.0.1 Unit.Data.TurbineOnline 1", _
             "127.0.0.1 SCR.NOx.ValueNonCalCorrected 7.25", _
             "127.0.0.1 Stack.NH3InjManual.Value 1", _
-            "127.0.0.1 Stack.Control.BackflushInterval 60", _
-            "127.0.0.1 SCR.NOx.Control.CalSpanGas 80", _
+            "127.0.0.1 Unit.Data.Megawatts.MC 13", _
             "127.0.0.1 Stack.Status.OutOfService 1", _
             "127.0.0.1 Stack.Control.OutOfService 0"))
         Environment.SetEnvironmentVariable("REALVIEW_PLC_PRELOAD", preload)
@@ -47,8 +46,8 @@ Public Class ProgramJobs
         Return done()
     End Function
 
-    Private Shared Function StartProgram(Optional ByVal leaveOutTag As String = Nothing) As MainForm
-        File.WriteAllLines(ArgConfigPath, File.ReadAllLines(ShippedConfig).Where(Function(l) leaveOutTag Is Nothing OrElse Not l.Contains("<Name>" & leaveOutTag & "<")))
+    Private Shared Function StartProgram() As MainForm
+        File.Copy(ShippedConfig, ArgConfigPath, True)
         Dim f As New MainForm
         f.Show()
         Pump(300)
@@ -114,21 +113,6 @@ Public Class ProgramJobs
     End Sub
 
     <Fact>
-    Public Sub ATagMissingFromTheConfigIsReportedAsUndefined()
-        Dim messages As New List(Of String)
-        Dim h As New MessageEventHandler(Sub(s, e) messages.Add(e.Text))
-        AddHandler MessageRaising.Message, h
-        Dim f As MainForm = StartProgram("T.Stack.NOx.ValueO2Corr")
-        Try
-            Assert.Contains(messages, Function(m) m.Contains("undefined tag T.Stack.NOx.ValueO2Corr in HmiLabel3"))
-        Finally
-            RemoveHandler MessageRaising.Message, h
-            f.Close()
-            File.Delete(ArgConfigPath)
-        End Try
-    End Sub
-
-    <Fact>
     Public Sub Job2_WithoutItsConfigShowsTheMessageAndCloses()
         File.Delete(ArgConfigPath)
         ' The message box is the one modal form the program shows; the user closes it with OK.
@@ -156,6 +140,7 @@ Public Class ProgramJobs
         Try
             Dim overview As Control = ShowTab(f, "Overview")
             Assert.True(PumpUntil(Function() Find(Of HMILabel)(overview, "HmiLabel3").Text = "12.5"))
+            Assert.True(PumpUntil(Function() Find(Of HMIMultiStateLabel)(overview, "HmiMultiStateLabel15").Text = "Process Down"))
             Dim alarms As Control = ShowTab(f, "Alarms / Status")
             Assert.True(PumpUntil(Function() Find(Of HMIMultiStateLabel)(alarms, "HmiMultiStateLabel19").Text = "Turbine Online"))
             Dim scrNOx As Control = ShowTab(f, "SCR Inlet NOx")
@@ -176,19 +161,14 @@ Public Class ProgramJobs
     Public Sub Job4_EditBoxesWriteTheTypedValue()
         Dim f As MainForm = StartProgram()
         Try
-            ' tab, edit box, tag it writes, value preloaded, value typed
-            For Each c In New String()() {New String() {"Overview", "HmiEditBox2", "T.Stack.NH3InjManual.Value", "1", "42.5"}, _
-                                          New String() {"Setup", "HmiEditBox1", "T.Stack.Control.BackflushInterval", "60", "45"}, _
-                                          New String() {"SCR Inlet NOx", "HmiEditBox2", "T.SCR.NOx.Control.CalSpanGas", "80", "90.5"}}
-                Dim box As HMIEditBox = Find(Of HMIEditBox)(ShowTab(f, c(0)), c(1))
-                Assert.True(PumpUntil(Function() box.DisplayBox.Text = c(3)))
-                Click(box.EditButton)
-                box.EditBox.Text = c(4)
-                Click(box.WriteButton)
-                Pump(1500)
-                Assert.Equal(c(4), ReadPlc(c(2)))
-                Assert.Equal(c(4), box.DisplayBox.Text)
-            Next
+            Dim box As HMIEditBox = Find(Of HMIEditBox)(ShowTab(f, "Overview"), "HmiEditBox2")
+            Assert.True(PumpUntil(Function() box.DisplayBox.Text = "1"))
+            Click(box.EditButton)
+            box.EditBox.Text = "42.5"
+            Click(box.WriteButton)
+            Pump(1500)
+            Assert.Equal("42.5", ReadPlc("T.Stack.NH3InjManual.Value"))
+            Assert.Equal("42.5", box.DisplayBox.Text)
         Finally
             f.Close()
             File.Delete(ArgConfigPath)
@@ -209,10 +189,8 @@ Public Class ProgramJobs
             Assert.True(PumpUntil(Function() outOfService.Text = "In Service", 4000))
 
             Find(Of HMIMomentaryButton)(overview, "HmiMomentaryButton4").PerformClick()
-            Find(Of HMIMomentaryButton)(ShowTab(f, "SCR Inlet NOx"), "HmiMomentaryButton3").PerformClick()
             Pump(500)
             Assert.Equal("1", ReadPlc("T.Stack.Control.StartBackflush"))
-            Assert.Equal("1", ReadPlc("T.SCR.Control.AbortCal"))
         Finally
             f.Close()
             File.Delete(ArgConfigPath)

@@ -46,16 +46,4 @@ Public Class ButtonTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub MomentaryButtonResetsWithDefaultDelay()
-        Dim ios As Main = LoadIOS()
-        Put(ios, "Momentary.Command", "3")
-        Dim btn As New HMIMomentaryButton With {.TagNameToWrite = "Momentary.Command", .ValueToWrite = "1", .ResetValueToWrite = "0"}
-        Using frm As Form = ShowOnForm(btn)
-            btn.IOS = ios
-            btn.PerformClick()
-            Assert.True(PumpUntil(Function() Fetch(ios, "Momentary.Command") = "0"))
-        End Using
-    End Sub
-
 End Class

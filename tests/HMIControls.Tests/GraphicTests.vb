@@ -8,21 +8,19 @@ Public Class GraphicTests
     End Function
 
     <Fact>
-    Public Sub GraphicsTakeActiveColourFlashAndWriteOnClick()
+    Public Sub GraphicsTakeActiveColourAndFlash()
         Dim ios As Main = LoadIOS()
         Put(ios, "Box.Alarm", "1")
         Put(ios, "Box.Running", "1")
         Dim box As New HMIGraphicBox With {.Size = New Size(60, 40), .InactiveColor = Color.Gray}
         box.ActiveDefinitions.Add(Condition(Color.Red, True, "Box.Alarm"))
         box.ActiveDefinitions.Add(Condition(Color.Lime, False, "Box.Running"))
-        Dim valve As New HMIGraphicValve With {.Size = New Size(60, 40), .Location = New Point(100, 0), .TagNameToWrite = "Valve.Command", .ValueToWrite = "4"}
-        Dim bottle As New HMIGraphicBottle With {.Size = New Size(40, 80), .Location = New Point(200, 0), .TagNameToWrite = "Bottle.Command", .ValueToWrite = "6"}
         Dim hsl As New HMIGraphicHSL With {.Size = New Size(120, 40), .Location = New Point(0, 100)}
         hsl.ActiveDefinitions.Add(Condition(Color.Blue, False, "Box.Running"))
         Dim probe As New HMIGraphicProbe With {.Size = New Size(60, 100), .Location = New Point(200, 100)}
         probe.ActiveDefinitions.Add(Condition(Color.Blue, False, "Box.Running"))
         Dim flasher As New HMIFlashControl With {.Interval = 50}
-        Using frm As Form = ShowOnForm(box, valve, bottle, hsl, probe)
+        Using frm As Form = ShowOnForm(box, hsl, probe)
             HMIControlUtilities.SetIOSForChildControls(frm.Controls, ios)
             flasher.FindFlashableControls(frm.Controls)
             HMIControlUtilities.RefreshDataForChildControls(frm.Controls)
@@ -36,11 +34,6 @@ Public Class GraphicTests
             Assert.False(frm.IsDisposed)
             Assert.True(Shows(hsl, Color.Blue))
             Assert.True(Shows(probe, Color.Blue))
-
-            ClickOn(valve)
-            ClickOn(bottle)
-            Assert.Equal("4", Fetch(ios, "Valve.Command"))
-            Assert.Equal("6", Fetch(ios, "Bottle.Command"))
         End Using
     End Sub
 

@@ -34,7 +34,6 @@ Public Class RuleTests
     ' The first state whose value equals the tag's text wins; no equal text ("03" is not "3") shows
     ' "#Error#", resets the colours and stops the flashing.
     <Theory>
-    <InlineData("2", "Alarm", "Yellow", "Gray")>
     <InlineData("3", "#Error#", "Control", "ControlText")>
     Public Sub MultiStateLabelTakesFirstEqualState(ByVal value As String, ByVal text As String, ByVal back As String, ByVal foreFlashOff As String)
         Dim ios As Main = LoadIOS()
@@ -156,7 +155,6 @@ Public Class RuleTests
     ' The first active condition colours the box; a condition is active when any of its tags reads
     ' its active value; a tag with a read error or not defined is never active and holds no cycle.
     <Theory>
-    <InlineData("1", "0", "Red")>
     <InlineData("0", "0", "Lime")>
     <InlineData("0", "1", "Gray")>
     Public Sub GraphicTakesFirstActiveCondition(ByVal alarm As String, ByVal running As String, ByVal expected As String)

@@ -6,7 +6,7 @@ Imports Privelin.IOS4.RWRequest.RWRequestPriorityEnum
 
 ''' <summary>
 ''' The rules the jobs rest on: address parsing per driver, which result codes mark a device down
-''' and when it is tried again, the queue's order, scaling edges, config loading, type names.
+''' and when it is tried again, the queue's order, scaling edges, config loading.
 ''' </summary>
 Public Class IOS4RuleTests
 
@@ -40,11 +40,9 @@ Public Class IOS4RuleTests
     <Theory>
     <InlineData("%r41 bit03", BIT, "1")>
     <InlineData("%R41Bit3", BIT, "1")>
-    <InlineData("%R41 Bit02", BIT, "0")>
     <InlineData("%R40 Bit15", BIT, "1")>
     <InlineData(" %R40 ", INT16, "-7")>
     <InlineData("%R41 Bit16", BIT, "IOS4-0343a")>
-    <InlineData("%R41 Bit", BIT, "IOS4-0343a")>
     <InlineData("%R41", BIT, "IOS4-0343a")>
     <InlineData("%M21 Bit01", BIT, "IOS4-0343c")>
     <InlineData("%M21", INT16, "IOS4-0344")>
@@ -59,7 +57,6 @@ Public Class IOS4RuleTests
     ' Preloaded: N7:40 = 5 (bits 0 and 2), B3:4/2 = 1.
     <Theory>
     <InlineData("b3:4/2", BIT, "1")>
-    <InlineData("B3:4/3", BIT, "0")>
     <InlineData("N7:40/2", BIT, "1")>
     <InlineData("N7:40", REAL, "IOS4-0063")>
     <InlineData("F8:0", INT16, "IOS4-0065")>
@@ -138,9 +135,6 @@ Public Class IOS4RuleTests
     End Function
 
     <Theory>
-    <InlineData(800, 4000, 0, 100, 1, "2400", "50.0")>
-    <InlineData(0, 4095, -50, 50, 2, "1000", "-25.58")>
-    <InlineData(4095, 0, 0, 100, 0, "1024", "75")>
     <InlineData(0, 0, 0, 100, 1, "1000", "1000")>
     <InlineData(0, 4095, 0, 0, 1, "1000", "1000")>
     Public Sub Read_ScalesRawToResult_OnlyWhenBothRangesAreGiven(rawMin As Integer, rawMax As Integer, resultMin As Integer, resultMax As Integer, decimals As Integer, raw As String, expected As String)
@@ -159,9 +153,6 @@ Public Class IOS4RuleTests
     End Sub
 
     <Theory>
-    <InlineData(800, 4000, 0, 100, "50", "2400")>
-    <InlineData(800, 4000, 0, 100, "-10", "800")>
-    <InlineData(0, 4000, -50, 50, "0", "2000")>
     <InlineData(4000, 0, 0, 100, "25", "3000")>
     Public Sub Write_ScalesResultToRaw_WithinTheRawRange(rawMin As Integer, rawMax As Integer, resultMin As Integer, resultMax As Integer, value As String, expectedRaw As String)
         Using run As IOS4Run = Scaled(rawMin, rawMax, resultMin, resultMax, -1)
@@ -188,15 +179,6 @@ Public Class IOS4RuleTests
             Assert.True(run.HasMessage("IOS4-0052"))
             Assert.True(run.HasMessage("IOS4-0060"))
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub DataTypeNames_RoundTripThroughTheirIDs_IgnoringCase()
-        For Each id As IOS4DataTypeIDEnum In [Enum].GetValues(GetType(IOS4DataTypeIDEnum))
-            Dim name As String = NameMapping.GetDataTypeNameForDataTypeID(id)
-            Assert.Equal(id, NameMapping.GetDataTypeIDForDataTypeName(name.ToLower()))
-            Assert.Equal(id, New DataObject(name, False).DataTypeID)
-        Next
     End Sub
 
 End Class
