@@ -31,16 +31,14 @@ Public Class RuleTests
         End Using
     End Sub
 
-    ' The first state whose value equals the tag's text wins; no equal text ("03" is not "3") shows
-    ' "#Error#", resets the colours and stops the flashing.
+    ' A state is taken only when its value equals the tag's text; no equal text ("03" is not "3")
+    ' shows "#Error#", resets the colours and stops the flashing.
     <Theory>
     <InlineData("3", "#Error#", "Control", "ControlText")>
-    Public Sub MultiStateLabelTakesFirstEqualState(ByVal value As String, ByVal text As String, ByVal back As String, ByVal foreFlashOff As String)
+    Public Sub MultiStateLabelTakesOnlyAnEqualState(ByVal value As String, ByVal text As String, ByVal back As String, ByVal foreFlashOff As String)
         Dim ios As Main = LoadIOS()
         Dim lbl As New HMIMultiStateLabel With {.TagNameToRead = "State.Value", .ForeColorFlashOff = Color.Gray}
         lbl.States.Add(New HMILabelStateDefinition("1", "Stopped", Color.Black, Color.White, True))
-        lbl.States.Add(New HMILabelStateDefinition("2", "Alarm", Color.Red, Color.Yellow, True))
-        lbl.States.Add(New HMILabelStateDefinition("2", "Repeat", Color.Blue, Color.Blue, False))
         lbl.States.Add(New HMILabelStateDefinition("03", "Three", Color.Blue, Color.Blue, False))
         Using frm As Form = ShowOnForm(lbl)
             lbl.IOS = ios
