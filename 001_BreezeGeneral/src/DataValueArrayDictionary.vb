@@ -26,6 +26,7 @@ Public Class DataValueArrayDictionary
     Default Public ReadOnly Property Item(ByVal key As String) As DataValueArray
         Get
             Try
+                If Not Dictionary.Contains(key) Then Throw New ArgumentOutOfRangeException("key")
                 Return CType(Dictionary.Item(key), DataValueArray)
             Catch ex As ArgumentOutOfRangeException
                 Throw New Exception("No item with key=""" + key + """ exists in the dictionary [TGL-0004]", ex)
