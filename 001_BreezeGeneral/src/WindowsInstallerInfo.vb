@@ -179,7 +179,7 @@ Public Class WindowsInstallerInfo
         ' 
         ' Returns one of the constants msiInstallStateXxx.
         '
-        ' If there's an error, raise an error and return "".
+        ' If there's an error, raise an error and return msiInstallStateUnknown.
 
         Try
             Return CType(wi.ProductState(ProductID), Integer)
@@ -191,7 +191,7 @@ Public Class WindowsInstallerInfo
                 String.Format("Can't read Installer.ProductState(""{0}"").", ProductID), _
                 ex.Message)
 
-            Return CType("", Integer)
+            Return msiInstallStateUnknown
         End Try
 
     End Function
