@@ -293,12 +293,12 @@ Public Class DataObject
                         mlngInteger = Math.Abs(CInt(CBool(value)))
 
                     ' CShort runs first, so text outside the Int16 range fails with an
-                    ' overflow before the INT8 check. The value is stored before the -128 to
-                    ' 127 check, so when InvalidCastException is thrown the field already
-                    ' holds the rejected number, such as 200.
+                    ' overflow before the INT8 check. The -128 to 127 check runs before the
+                    ' value is stored, so when InvalidCastException is thrown the field keeps
+                    ' its old value.
                     Case IOS4DataTypeIDEnum.INT8
+                        If CShort(value) < -128 Or CShort(value) > 127 Then Throw New InvalidCastException("[IOS4-0019]")
                         mlngInteger = CShort(value)
-                        If mlngInteger < -128 Or mlngInteger > 127 Then Throw New InvalidCastException("[IOS4-0019]")
                     Case IOS4DataTypeIDEnum.INT16
                         ' CShort and CInt round fractional text to the nearest whole number,
                         ' ties to even: "2.5" stores 2 and "3.5" stores 4. Text past the
@@ -385,10 +385,10 @@ Public Class DataObject
                         malngInteger(lngArrayIndex) = Math.Abs(CInt(CBool(value)))
 
                     Case IOS4DataTypeIDEnum.INT8
-                        ' As in the single-value case, the element already holds the value
+                        ' As in the single-value case, the element keeps its old value
                         ' when the INT8 range check throws.
+                        If CShort(value) < -128 Or CShort(value) > 127 Then Throw New InvalidCastException("[IOS4-0038]")
                         malngInteger(lngArrayIndex) = CShort(value)
-                        If malngInteger(lngArrayIndex) < -128 Or malngInteger(lngArrayIndex) > 127 Then Throw New InvalidCastException("[IOS4-0038]")
                     Case IOS4DataTypeIDEnum.INT16
                         malngInteger(lngArrayIndex) = CShort(value)
                     Case IOS4DataTypeIDEnum.INT32
