@@ -57,12 +57,15 @@ Public Class Main
             ' Each pass reads the whole file with its own reader, so the stream is rewound
             ' between passes. Order matters: duplication copies tags that are already loaded
             ' and checks that both devices exist.
-            Me.LoadDevicesFromXML(filestrm)
-            filestrm.Seek(0, SeekOrigin.Begin)
-            Me.LoadTagsFromXML(filestrm)
-            filestrm.Seek(0, SeekOrigin.Begin)
-            Me.LoadDeviceTagDuplicationFromXML(filestrm)
-            filestrm.Close()
+            Try
+                Me.LoadDevicesFromXML(filestrm)
+                filestrm.Seek(0, SeekOrigin.Begin)
+                Me.LoadTagsFromXML(filestrm)
+                filestrm.Seek(0, SeekOrigin.Begin)
+                Me.LoadDeviceTagDuplicationFromXML(filestrm)
+            Finally
+                filestrm.Close()
+            End Try
         End If
     End Sub
 
