@@ -431,6 +431,7 @@ Public Class RWRequestQueue
     CancelAllUnstartedRequestsInSubqueue(mQ_Unscheduled)
     CancelAllUnstartedRequestsInSubqueue(mQ_Scheduled)
     CancelAllUnstartedRequestsInSubqueue(mQ_HMI)
+    CancelAllUnstartedRequestsInSubqueue(mQ_TimeSensitive)
     '
     'Its possible the GUI needs to be updated
     RaiseQUpdatedEvent()
