@@ -40,7 +40,7 @@ Friend Class UtilityMethods
     lngRetVal = APIShellExecute(hWnd:=vhWnd, lpOperation:=strOperation, lpFile:=strFile, lpParameters:=strLpParameters, lpDirectory:=strLpDirectory, nShowCmd:=1)
 
     'Return values greater than 32 indicate success
-    Return (lngRetVal >= 32)
+    Return (lngRetVal > 32)
   End Function
   '
   <DllImport("shell32.dll", EntryPoint:="ShellExecute", CharSet:=CharSet.Auto, SetLastError:=True)> _
