@@ -59,7 +59,7 @@ Public Class HMIEditBox
         Else
             intButtonSize = mintTextBoxHeight
         End If
-        Me.Height = mintTextBoxHeight
+        Me.Height = intButtonSize
 
         pnlDisplay.Location = New Point(0, 0)
         pnlDisplay.Size = New Size(Me.Width, Me.Height)
@@ -153,7 +153,7 @@ Public Class HMIEditBox
         Else
             intButtonSize = mintTextBoxHeight
         End If
-        Me.Height = mintTextBoxHeight
+        Me.Height = intButtonSize
 
         pnlDisplay.Location = New Point(0, 0)
         pnlDisplay.Size = New Size(Me.Width, Me.Height)
@@ -249,9 +249,9 @@ Public Class HMIEditBox
                     Else
                         Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Warning, "HMI-0006", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
                     End If
-                    mioTagToRead = Nothing
                     mblnMsgRaised = True
                 End If
+                mioTagToRead = Nothing
             End If
         End Set
     End Property
@@ -274,9 +274,9 @@ Public Class HMIEditBox
                     Else
                         Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.Warning, "HMI-0007", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
                     End If
-                    mioTagToWrite = Nothing
                     mblnMsgRaised = True
                 End If
+                mioTagToWrite = Nothing
             End If
         End Set
     End Property
@@ -375,8 +375,11 @@ Public Class HMIEditBox
                     ' If turning it off fails, the keyboard is not started, no message is shown,
                     ' and the edit panel still opens.
                     If Wow64DisableWow64FsRedirection(lngWow64FsValue) Then
-                        System.Diagnostics.Process.Start(osk)
-                        Wow64EnableWow64FsRedirection(lngWow64FsValue)
+                        Try
+                            System.Diagnostics.Process.Start(osk)
+                        Finally
+                            Wow64EnableWow64FsRedirection(lngWow64FsValue)
+                        End Try
                     End If
                 Else
                     AppActivate(ProcList(0).Id)
@@ -707,7 +710,7 @@ Public Class HMIEditBox
                             strMsg = String.Format(strMsg, mioTagToWrite.ResultMin, mioTagToWrite.ResultMax)
                             ' DefaultButton2 makes No the default, so pressing Enter on the prompt
                             ' rejects the out-of-range value.
-                            If MsgBox(strMsg, MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
+                            If MsgBox(strMsg, MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                                 Return True
                             Else
                                 Return False
