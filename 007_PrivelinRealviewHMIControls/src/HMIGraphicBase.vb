@@ -136,7 +136,7 @@ Public Class HMIGraphicBase
         For Each activeList As List(Of HMIActiveConditionDefinition) In mdicActiveConditions.Values
             If activeList IsNot Nothing Then
                 For Each Condition As HMIActiveConditionDefinition In activeList
-                    If Condition IsNot Nothing Then
+                    If Condition IsNot Nothing AndAlso Condition.TagDefinitions IsNot Nothing Then
                         For Each TagDefinition As HMIActiveTagDefinition In Condition.TagDefinitions
                             If TagDefinition IsNot Nothing Then
                                 TagDefinition.TagToRead = HMIControlUtilities.SwapTagPrefix(sourcePrefix, targetPrefix, TagDefinition.TagToRead)
@@ -225,7 +225,7 @@ Public Class HMIGraphicBase
         For Each activeList As List(Of HMIActiveConditionDefinition) In mdicActiveConditions.Values
             If activeList IsNot Nothing Then
                 For Each Condition As HMIActiveConditionDefinition In activeList
-                    If Condition IsNot Nothing Then
+                    If Condition IsNot Nothing AndAlso Condition.TagDefinitions IsNot Nothing Then
                         ' Several conditions may share a tag; they share one entry and one event
                         ' handler.
                         For Each TagDefinition As HMIActiveTagDefinition In Condition.TagDefinitions
