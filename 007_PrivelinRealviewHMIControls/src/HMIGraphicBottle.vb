@@ -271,6 +271,7 @@ Public Class HMIGraphicBottle
             rectfBound.Y = rectfBound.Y - 1
             grph.DrawString(Me.Text, Me.Font, mOutlineBrush, rectfBound, str)
         End If
+        str.Dispose()
 
     End Sub
 
@@ -529,6 +530,7 @@ System.ComponentModel.Description("Tag name to read from")> _
         Set(ByVal value As String)
 
             mstrTagToRead = value
+            mioTagToRead = Nothing
             If mstrTagToRead <> "" Then
                 ' With no IOS set, only the name is stored; the IOS setter resolves it later.
                 If Not Me.IOS Is Nothing Then
@@ -561,6 +563,7 @@ System.ComponentModel.Description("Tag name to write to")> _
         Set(ByVal value As String)
 
             mstrTagToWrite = value
+            mioTagToWrite = Nothing
             ' A blank name is looked up too, so a visible control with no write tag reports the
             ' HMI-0074 warning.
             If Not Me.IOS Is Nothing Then
