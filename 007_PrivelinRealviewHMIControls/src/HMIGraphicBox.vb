@@ -274,6 +274,7 @@ Public Class HMIGraphicBox
         vBruu.Dispose()
         GraphicPath.Dispose()
         RegionPath.Dispose()
+        SF.Dispose()
 
     End Sub
 
