@@ -70,6 +70,18 @@ Public Class HMIGraphicGauge
 
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            mOutlineBrush.Dispose()
+            mInsideBrush.Dispose()
+            mPen.Dispose()
+            For Each disposable As IDisposable In mPathOutline
+                disposable.Dispose()
+            Next
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
 #End Region
 
 #Region " Public Properties "
