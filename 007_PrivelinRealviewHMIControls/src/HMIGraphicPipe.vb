@@ -136,6 +136,12 @@ Public Class HMIGraphicPipe
         Set(ByVal Value As HMIPipeGraphicType)
             'Value will be different
             'Clean out the old paths in case we had more than we will need on this type.
+            For Each oldPath As GraphicsPath In mPathOutline
+                If oldPath IsNot Nothing Then oldPath.Dispose()
+            Next
+            For Each oldPath As GraphicsPath In mPathInterior
+                If oldPath IsNot Nothing Then oldPath.Dispose()
+            Next
             Select Case Me.mintGraphicType
                 ' The old type still decides which slots to release, so this runs before
                 ' mintGraphicType changes.
@@ -321,9 +327,11 @@ Public Class HMIGraphicPipe
                 Else
                     'Show first inactive color or leave at default
                     If Me.mActiveStates.Count > 1 Then
-                        ' In the off phase with only one active condition, the colour stays at
-                        ' InactiveColor; InactiveFlashColor is consulted only in Flash.
+                        ' In the off phase with only one active condition, InactiveFlashColor is
+                        ' used when set, as in Flash; otherwise the colour stays at InactiveColor.
                         clrTemp = Me.mActiveStates(1).Color
+                    ElseIf Not (Me.InactiveFlashColor = Nothing) Then
+                        clrTemp = Me.InactiveFlashColor
                     End If
                 End If
             End If
