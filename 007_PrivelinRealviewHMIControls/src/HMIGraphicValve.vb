@@ -271,6 +271,7 @@ Public Class HMIGraphicValve
                 If MyBase.IOS.Tags.Contains(Value) Then
                     mioTagToWrite = MyBase.IOS.Tags.Item(Value)
                 Else
+                    mioTagToWrite = Nothing
                     If Me.Visible Then
                         ' A blank name is only a warning. An unknown name is a field error.
                         If Value = "" Then

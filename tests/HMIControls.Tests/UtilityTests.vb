@@ -30,6 +30,19 @@ Public Class UtilityTests
             ClickOn(bottle)
             Assert.Equal("12", Fetch(ios, "U2.Command"))
             Assert.Equal("0", Fetch(ios, "U1.Command"))
+
+            ' Moved while hidden onto names the server lacks, the controls let go of their old tags.
+            Put(ios, "U2.Command", "0")
+            inner.Visible = False
+            HMIControlUtilities.ChangeTagnamePrefixesForChildControls(frm.Controls, "U2.", "U3.")
+            inner.Visible = True
+            ClickOn(valve)
+            ClickOn(bottle)
+            ClickOn(box.EditButton)
+            box.EditBox.Text = "5"
+            PressKey(box.EditBox, ChrW(13))
+            Assert.Equal("0", Fetch(ios, "U2.Command"))
+            Assert.Equal("20", Fetch(ios, "U2.Flow"))
         End Using
     End Sub
 
