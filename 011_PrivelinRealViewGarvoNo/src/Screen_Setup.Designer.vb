@@ -709,8 +709,8 @@ Partial Class Screen_Setup
         Me.HmiEditBox9.PopupKeyboard = False
         Me.HmiEditBox9.Size = New System.Drawing.Size(84, 22)
         Me.HmiEditBox9.TabIndex = 93
-        Me.HmiEditBox9.TagNameToRead = "T.Stack.Control.CalMM"
-        Me.HmiEditBox9.TagNameToWrite = "T.Stack.Control.CalMM"
+        Me.HmiEditBox9.TagNameToRead = "T.SCR.Control.CalMM"
+        Me.HmiEditBox9.TagNameToWrite = "T.SCR.Control.CalMM"
         Me.HmiEditBox9.WriteButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.HmiEditBox9.WriteButton.ImageIndex = 1
         Me.HmiEditBox9.WriteButton.Location = New System.Drawing.Point(40, 0)
@@ -933,8 +933,8 @@ Partial Class Screen_Setup
         Me.HmiLatchButton1.ResetValueToWrite = ""
         Me.HmiLatchButton1.Size = New System.Drawing.Size(100, 24)
         Me.HmiLatchButton1.TabIndex = 40
-        Me.HmiLatchButton1.TagNameToRead = "T.Stack.Control.AutoCalEnable"
-        Me.HmiLatchButton1.TagNameToWrite = "T.Stack.Control.AutoCalEnable"
+        Me.HmiLatchButton1.TagNameToRead = "T.SCR.Control.AutoCalEnable"
+        Me.HmiLatchButton1.TagNameToWrite = "T.SCR.Control.AutoCalEnable"
         Me.HmiLatchButton1.Text = "**Disabled**"
         Me.HmiLatchButton1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.HmiLatchButton1.TextForFalseValue = "**Disabled**"
@@ -1004,8 +1004,8 @@ Partial Class Screen_Setup
         Me.HmiEditBox15.PopupKeyboard = False
         Me.HmiEditBox15.Size = New System.Drawing.Size(84, 22)
         Me.HmiEditBox15.TabIndex = 36
-        Me.HmiEditBox15.TagNameToRead = "T.Stack.Control.CalHH"
-        Me.HmiEditBox15.TagNameToWrite = "T.Stack.Control.CalHH"
+        Me.HmiEditBox15.TagNameToRead = "T.SCR.Control.CalHH"
+        Me.HmiEditBox15.TagNameToWrite = "T.SCR.Control.CalHH"
         Me.HmiEditBox15.WriteButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.HmiEditBox15.WriteButton.ImageIndex = 1
         Me.HmiEditBox15.WriteButton.Location = New System.Drawing.Point(40, 0)
@@ -1068,8 +1068,8 @@ Partial Class Screen_Setup
         Me.HmiEditBox16.PopupKeyboard = False
         Me.HmiEditBox16.Size = New System.Drawing.Size(84, 22)
         Me.HmiEditBox16.TabIndex = 34
-        Me.HmiEditBox16.TagNameToRead = "T.Stack.Control.BackflushInterval"
-        Me.HmiEditBox16.TagNameToWrite = "T.Stack.Control.BackflushInterval"
+        Me.HmiEditBox16.TagNameToRead = "T.SCR.Control.BackflushInterval"
+        Me.HmiEditBox16.TagNameToWrite = "T.SCR.Control.BackflushInterval"
         Me.HmiEditBox16.WriteButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.HmiEditBox16.WriteButton.ImageIndex = 1
         Me.HmiEditBox16.WriteButton.Location = New System.Drawing.Point(40, 0)

@@ -169,6 +169,15 @@ Public Class ProgramJobs
             Pump(1500)
             Assert.Equal("42.5", ReadPlc("T.Stack.NH3InjManual.Value"))
             Assert.Equal("42.5", box.DisplayBox.Text)
+
+            ' The SCR Inlet group of Setup sets the SCR analyzer's auto cal, not the Stack's.
+            Dim scrMinute As HMIEditBox = Find(Of HMIEditBox)(ShowTab(f, "Setup"), "HmiEditBox9")
+            Pump(500)
+            Click(scrMinute.EditButton)
+            scrMinute.EditBox.Text = "30"
+            Click(scrMinute.WriteButton)
+            Pump(1500)
+            Assert.Equal("30", ReadPlc("T.SCR.Control.CalMM"))
         Finally
             f.Close()
             File.Delete(ArgConfigPath)
