@@ -264,8 +264,7 @@ Public Class HMIGraphicGauge
     End Sub
 
     ''' <summary>
-    ''' Same colour rules as Flash, except that the off phase with one condition uses InactiveColor,
-    ''' not InactiveFlashColor, until the next Flash call.
+    ''' Same colour rules as Flash.
     ''' </summary>
     Private Sub HMIGraphicPipe_ActiveStatesReadComplete(ByVal sender As HMIGraphicBase, ByVal activeList As System.Collections.Generic.List(Of HMIActiveConditionDefinition)) Handles Me.ActiveStatesReadComplete
 
@@ -284,6 +283,8 @@ Public Class HMIGraphicGauge
                     col = mActiveStates(0).Color
                 ElseIf mActiveStates.Count > 1 Then
                     col = mActiveStates(1).Color
+                ElseIf (Me.InactiveFlashColor <> Nothing) Then
+                    col = MyBase.InactiveFlashColor
                 End If
             End If
         End If
