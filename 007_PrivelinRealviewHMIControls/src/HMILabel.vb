@@ -99,9 +99,9 @@ Public Class HMILabel
                         Else
                             MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0010", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
                         End If
-                        mioTagToRead = Nothing
                         mblnMsgRaised = True
                     End If
+                    mioTagToRead = Nothing
                 End If
 
             End If

@@ -168,9 +168,9 @@ Public Class HMILatchButton
                         Else
                             MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0016", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
                         End If
-                        mioTagToRead = Nothing
                         mblnMsgRaised = True
                     End If
+                    mioTagToRead = Nothing
                 End If
 
             End If
@@ -194,9 +194,9 @@ Public Class HMILatchButton
                         Else
                             MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0017", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
                         End If
-                        mioTagToWrite = Nothing
                         mblnMsgRaised = True
                     End If
+                    mioTagToWrite = Nothing
                 End If
 
             End If

@@ -171,9 +171,9 @@ Public Class HMITimeLabel
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
                             MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0028", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(0) + " in " + Me.Name + ".")
-                            mioTagToRead(HMIControlTimeTagIndices.Year) = Nothing
                             mblnMsgRaised(0) = True
                         End If
+                        mioTagToRead(HMIControlTimeTagIndices.Year) = Nothing
                     End If
                 Else
                     mioTagToRead(HMIControlTimeTagIndices.Year) = Nothing
@@ -219,9 +219,9 @@ Public Class HMITimeLabel
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
                             MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0029", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(1) + " in " + Me.Name + ".")
-                            mioTagToRead(HMIControlTimeTagIndices.Month) = Nothing
                             mblnMsgRaised(1) = True
                         End If
+                        mioTagToRead(HMIControlTimeTagIndices.Month) = Nothing
                     End If
                 Else
                     mioTagToRead(HMIControlTimeTagIndices.Month) = Nothing
@@ -265,9 +265,9 @@ Public Class HMITimeLabel
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
                             MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0030", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(2) + " in " + Me.Name + ".")
-                            mioTagToRead(HMIControlTimeTagIndices.Day) = Nothing
                             mblnMsgRaised(2) = True
                         End If
+                        mioTagToRead(HMIControlTimeTagIndices.Day) = Nothing
                     End If
                 Else
                     mioTagToRead(HMIControlTimeTagIndices.Day) = Nothing
@@ -311,9 +311,9 @@ Public Class HMITimeLabel
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
                             MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0031", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(3) + " in " + Me.Name + ".")
-                            mioTagToRead(HMIControlTimeTagIndices.Hour) = Nothing
                             mblnMsgRaised(3) = True
                         End If
+                        mioTagToRead(HMIControlTimeTagIndices.Hour) = Nothing
                     End If
                 Else
                     mioTagToRead(HMIControlTimeTagIndices.Hour) = Nothing
@@ -356,9 +356,9 @@ Public Class HMITimeLabel
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
                             MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0032", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(4) + " in " + Me.Name + ".")
-                            mioTagToRead(HMIControlTimeTagIndices.Minute) = Nothing
                             mblnMsgRaised(4) = True
                         End If
+                        mioTagToRead(HMIControlTimeTagIndices.Minute) = Nothing
                     End If
                 Else
                     mioTagToRead(HMIControlTimeTagIndices.Minute) = Nothing
@@ -401,9 +401,9 @@ Public Class HMITimeLabel
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
                             MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0033", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(5) + " in " + Me.Name + ".")
-                            mioTagToRead(HMIControlTimeTagIndices.Second) = Nothing
                             mblnMsgRaised(5) = True
                         End If
+                        mioTagToRead(HMIControlTimeTagIndices.Second) = Nothing
                     End If
                 Else
                     mioTagToRead(HMIControlTimeTagIndices.Second) = Nothing

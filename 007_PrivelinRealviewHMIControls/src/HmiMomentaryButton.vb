@@ -187,8 +187,9 @@ Public Class HMIMomentaryButton
 
             'Update information based on name.
             mstrTagToRead = Value
+            mioTagToRead = Nothing
             ' The lookup is skipped for an empty name or when no server is set. In that case
-            ' mioTagToRead keeps whatever it held before.
+            ' no tag is resolved until the IOS setter looks the name up.
             If mstrTagToRead <> "" AndAlso miosServer IsNot Nothing Then
 
                 If miosServer.Tags.Contains(Value) Then
@@ -201,7 +202,6 @@ Public Class HMIMomentaryButton
                         MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0024", HMIControlUtilities.GetParentTab(Me) & _
                                                     "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
                     End If
-                    mioTagToRead = Nothing
                     mblnMsgRaised = True
                 End If
 
@@ -221,6 +221,7 @@ Public Class HMIMomentaryButton
 
             'Update information based on name.
             mstrTagToWrite = Value
+            mioTagToWrite = Nothing
             ' Unlike TagNameToRead, an empty name is still looked up here, so a blank write tag
             ' can raise the Operational message.
             If miosServer IsNot Nothing Then
@@ -235,7 +236,6 @@ Public Class HMIMomentaryButton
                         MessageRaising.RaiseMessage(MessageCategoryEnum.Warning, "HMI-0025", HMIControlUtilities.GetParentTab(Me) & _
                                                     "Attempting to use the undefined tag " & Value & " in " & Me.Name & ".")
                     End If
-                    mioTagToWrite = Nothing
                     mblnMsgRaised = True
                 End If
 
