@@ -89,6 +89,27 @@ Public Class HMIGraphicBottle
         mPathValveOutline(2) = New Drawing2D.GraphicsPath
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            mOutlineBrush.Dispose()
+            mPen.Dispose()
+            mPathValveStem.Dispose()
+            For Each disposable As IDisposable In mValveBrush
+                disposable.Dispose()
+            Next
+            For Each disposable As IDisposable In mPathBottleOutline
+                disposable.Dispose()
+            Next
+            For Each disposable As IDisposable In mPathValveOutline
+                disposable.Dispose()
+            Next
+            For Each disposable As IDisposable In mPathValveInside
+                disposable.Dispose()
+            Next
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     <System.ComponentModel.Category("Appearance")> _
     <System.ComponentModel.Description("The orientation of the bottle graphic")> _
     Public Overrides Property Orientation() As HMIGraphicOrientation

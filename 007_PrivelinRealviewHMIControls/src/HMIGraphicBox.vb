@@ -101,6 +101,13 @@ Public Class HMIGraphicBox
 
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            mBrshInside.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
 #End Region
 
 #Region " Public Properties "

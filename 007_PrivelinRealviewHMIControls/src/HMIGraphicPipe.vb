@@ -106,6 +106,21 @@ Public Class HMIGraphicPipe
         grph.Dispose()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            mOutlineBrush.Dispose()
+            mInteriorBrush.Dispose()
+            mPen.Dispose()
+            For Each disposable As IDisposable In mPathOutline
+                disposable.Dispose()
+            Next
+            For Each disposable As IDisposable In mPathInterior
+                disposable.Dispose()
+            Next
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
 #End Region
 
 #Region "Properties"

@@ -133,6 +133,18 @@ Public Class HMIGraphicProbe
             mPathOutline(i) = New GraphicsPath
         Next
     End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            mOutlineBrush.Dispose()
+            mInteriorBrush.Dispose()
+            mPen.Dispose()
+            For Each disposable As IDisposable In mPathOutline
+                disposable.Dispose()
+            Next
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
 #End Region
 
 #Region "Private Methods"

@@ -138,6 +138,19 @@ Public Class HMIGraphicPump
         grph.Dispose()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            mOutlineBrush.Dispose()
+            mPumpBrush.Dispose()
+            mPen.Dispose()
+            mPathPump.Dispose()
+            For Each disposable As IDisposable In mPathOutline
+                disposable.Dispose()
+            Next
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
 #End Region
 
 #Region "Private Methods"

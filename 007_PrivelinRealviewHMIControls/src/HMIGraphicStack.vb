@@ -134,6 +134,21 @@ Public Class HMIGraphicStack
         SetSmokePoints()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            mOutlineBrush.Dispose()
+            mInteriorBrush.Dispose()
+            mPen.Dispose()
+            For Each disposable As IDisposable In mPathOutline
+                disposable.Dispose()
+            Next
+            For Each disposable As IDisposable In mPathSmoke
+                disposable.Dispose()
+            Next
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
 #End Region
 
 #Region "Private Methods"

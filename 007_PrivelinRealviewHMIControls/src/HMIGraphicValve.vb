@@ -87,6 +87,24 @@ Public Class HMIGraphicValve
         grph.Dispose()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            mOutlineBrush.Dispose()
+            mPen.Dispose()
+            mPathInterior.Dispose()
+            For Each disposable As IDisposable In mValveBrush
+                disposable.Dispose()
+            Next
+            For Each disposable As IDisposable In mPathOutline
+                disposable.Dispose()
+            Next
+            For Each disposable As IDisposable In mPathValve
+                disposable.Dispose()
+            Next
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     <System.ComponentModel.Browsable(False)> _
     Public Overrides Property IOS() As IOS4.Main
         Get
