@@ -31,8 +31,8 @@ Friend Class UtilityMethods
 		' A Nothing operation makes ShellExecute use the file's default verb in its associated
 		' application.
 		Handle = UtilityMethods.APIShellExecute(hwnd, Operation, filename, Parameters, Directory, SW_SHOW)
-		' Results below 32 are ShellExecute error codes and yield False.
-		Return (Handle >= 32&)
+		' Results of 32 and below are ShellExecute error codes and yield False.
+		Return (Handle > 32&)
 	End Function
 
 End Class

@@ -27,6 +27,6 @@ Friend Class UtilityMethods
             Nothing, _
             Nothing, _
             1)
-        Return Result >= 32
+        Return Result > 32
     End Function
 End Class

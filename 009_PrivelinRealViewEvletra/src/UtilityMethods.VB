@@ -12,7 +12,7 @@ Friend Class UtilityMethods
 
     Public Shared Function OpenFileWithApp(ByVal filename As String, Optional ByVal hwnd As Integer = 0) As Boolean
         Dim retVal As Integer = UtilityMethods.APIShellExecute(hwnd, vbNullString, filename, vbNullString, vbNullString, 1)
-        Return (retVal >= 32)
+        Return (retVal > 32)
     End Function
 End Class
 
