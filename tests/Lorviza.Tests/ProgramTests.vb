@@ -7,7 +7,7 @@ Imports Privelin.RealView.Lorviza
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' The jobs of 004 as a user does them: the program's MainForm with the shipped IOS4Config.xml named on its command line, against
+''' The jobs of Lorviza as a user does them: the program's MainForm with the shipped IOS4Config.xml named on its command line, against
 ''' the PLC stand-in (stubs/CommControls) whose memory is preloaded from a file.
 ''' </summary>
 Public Class ProgramTests
