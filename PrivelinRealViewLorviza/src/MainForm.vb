@@ -194,12 +194,12 @@ Public Class MainForm
 
     Try
 
-      Dim mTabControl As TabControl
-      mTabControl = CType(sender, TabControl)
+      Dim theTabControl As TabControl
+      theTabControl = CType(sender, TabControl)
 
       ' Each tab page is expected to hold its screen as its first control. An empty page, or no
       ' selected tab, throws here; the error is reported below instead of escaping the event.
-      mActiveScreen = mTabControl.SelectedTab.Controls(0)
+      mActiveScreen = theTabControl.SelectedTab.Controls(0)
 
       If Not mIsInitializing Then
         RefreshActiveScreen()
@@ -291,8 +291,8 @@ Public Class MainForm
     theTabPage.Controls.Add(theAlarmStatusScreen)
     ScreenTabControl.TabPages.Add(theTabPage)
 
-    Dim theAnalyzerScreen As Screen_Analyzer = New Screen_Analyzer
-    With theAnalyzerScreen
+    Dim theNOxLowScreen As Screen_Analyzer = New Screen_Analyzer
+    With theNOxLowScreen
       .Location = New System.Drawing.Point(0, 0)
       .Text = "Stack NOx/L"
       .TabText = "Stack NOx/L"
@@ -304,12 +304,12 @@ Public Class MainForm
       .SetCGALinearityDisplay(CGALinearityDisplayEnum.None)
       .IOS = Me.IOS
     End With
-    theTabPage = New TabPage(theAnalyzerScreen.TabText)
-    theTabPage.Controls.Add(theAnalyzerScreen)
+    theTabPage = New TabPage(theNOxLowScreen.TabText)
+    theTabPage.Controls.Add(theNOxLowScreen)
     ScreenTabControl.TabPages.Add(theTabPage)
 
-    Dim theScreen_Analyzer2 As Screen_Analyzer = New Screen_Analyzer
-    With theScreen_Analyzer2
+    Dim theNOxHighScreen As Screen_Analyzer = New Screen_Analyzer
+    With theNOxHighScreen
       .Location = New System.Drawing.Point(0, 0)
       .Text = "Stack NOx/H"
       .TabText = "Stack NOx/H"
@@ -319,12 +319,12 @@ Public Class MainForm
       .SetCGALinearityDisplay(CGALinearityDisplayEnum.StandardLinearity)
       .IOS = Me.IOS
     End With
-    theTabPage = New TabPage(theScreen_Analyzer2.TabText)
-    theTabPage.Controls.Add(theScreen_Analyzer2)
+    theTabPage = New TabPage(theNOxHighScreen.TabText)
+    theTabPage.Controls.Add(theNOxHighScreen)
     ScreenTabControl.TabPages.Add(theTabPage)
 
-    Dim theScreen_Analyzer3 As Screen_Analyzer = New Screen_Analyzer
-    With theScreen_Analyzer3
+    Dim theCOLowScreen As Screen_Analyzer = New Screen_Analyzer
+    With theCOLowScreen
       .Location = New System.Drawing.Point(0, 0)
       .Text = "Stack CO/L"
       .MeasUnits = "ppm"
@@ -333,12 +333,12 @@ Public Class MainForm
       .SetCGALinearityDisplay(CGALinearityDisplayEnum.CGA)
       .IOS = Me.IOS
     End With
-    theTabPage = New TabPage(theScreen_Analyzer3.TabText)
-    theTabPage.Controls.Add(theScreen_Analyzer3)
+    theTabPage = New TabPage(theCOLowScreen.TabText)
+    theTabPage.Controls.Add(theCOLowScreen)
     ScreenTabControl.TabPages.Add(theTabPage)
 
-    Dim theScreen_Analyzer4 As Screen_Analyzer = New Screen_Analyzer
-    With theScreen_Analyzer4
+    Dim theCOHighScreen As Screen_Analyzer = New Screen_Analyzer
+    With theCOHighScreen
       .Location = New System.Drawing.Point(0, 0)
       .Text = "Stack CO/H"
       .MeasUnits = "ppm"
@@ -349,12 +349,12 @@ Public Class MainForm
       .LinearityControl_StartButton.Enabled = False
       .IOS = Me.IOS
     End With
-    theTabPage = New TabPage(theScreen_Analyzer4.TabText)
-    theTabPage.Controls.Add(theScreen_Analyzer4)
+    theTabPage = New TabPage(theCOHighScreen.TabText)
+    theTabPage.Controls.Add(theCOHighScreen)
     ScreenTabControl.TabPages.Add(theTabPage)
 
-    Dim theAnalyzerScreen3 As Screen_Analyzer = New Screen_Analyzer
-    With theAnalyzerScreen3
+    Dim theO2Screen As Screen_Analyzer = New Screen_Analyzer
+    With theO2Screen
       .Location = New System.Drawing.Point(0, 0)
       .Text = "Stack O2"
       .MeasUnits = "%"
@@ -362,8 +362,8 @@ Public Class MainForm
       .ChangeTagnamePrefixes("T.", strUnit)
       .IOS = Me.IOS
     End With
-    theTabPage = New TabPage(theAnalyzerScreen3.TabText)
-    theTabPage.Controls.Add(theAnalyzerScreen3)
+    theTabPage = New TabPage(theO2Screen.TabText)
+    theTabPage.Controls.Add(theO2Screen)
     ScreenTabControl.TabPages.Add(theTabPage)
 
 
