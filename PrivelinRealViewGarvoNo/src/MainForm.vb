@@ -285,7 +285,7 @@ Public Class MainForm
         ' The designer already sets SelectedIndex to 0, so this may not raise
         ' SelectedIndexChanged. The active screen is therefore set and refreshed directly.
         ScreenTabControl.SelectedIndex = 0
-        mActiveScreen = CType(ScreenTabControl.TabPages(0).Controls(0), Screen_Overview)
+        mActiveScreen = ScreenTabControl.TabPages(0).Controls(0)
 
         Me.RefreshActiveScreen()
 
