@@ -266,7 +266,7 @@ Public Class HMIGraphicGauge
     ''' <summary>
     ''' Same colour rules as Flash.
     ''' </summary>
-    Private Sub HMIGraphicPipe_ActiveStatesReadComplete(ByVal sender As HMIGraphicBase, ByVal activeList As System.Collections.Generic.List(Of HMIActiveConditionDefinition)) Handles Me.ActiveStatesReadComplete
+    Private Sub HMIGraphicGauge_ActiveStatesReadComplete(ByVal sender As HMIGraphicBase, ByVal activeList As System.Collections.Generic.List(Of HMIActiveConditionDefinition)) Handles Me.ActiveStatesReadComplete
 
         mActiveStates = activeList
 

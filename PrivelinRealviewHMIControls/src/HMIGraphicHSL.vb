@@ -140,7 +140,7 @@ Public Class HMIGraphicHSL
     ''' <summary>
     ''' OnPaint builds all shapes from the current size, so invalidating is enough.
     ''' </summary>
-    Private Sub HMIGraphicBox_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
+    Private Sub HMIGraphicHSL_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
         Invalidate()
     End Sub
 
@@ -210,7 +210,7 @@ Public Class HMIGraphicHSL
     ''' its colour. A flashing one alternates with the second condition's colour, or with
     ''' InactiveColor when there is no second.
     ''' </summary>
-    Private Sub HMIGraphicBox_ActiveStatesReadComplete(ByVal sender As HMIGraphicBase, ByVal activeList As System.Collections.Generic.List(Of HMIActiveConditionDefinition)) Handles Me.ActiveStatesReadComplete
+    Private Sub HMIGraphicHSL_ActiveStatesReadComplete(ByVal sender As HMIGraphicBase, ByVal activeList As System.Collections.Generic.List(Of HMIActiveConditionDefinition)) Handles Me.ActiveStatesReadComplete
 
         mActiveStates = activeList
 
