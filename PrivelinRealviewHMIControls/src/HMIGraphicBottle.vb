@@ -258,7 +258,7 @@ Public Class HMIGraphicBottle
     Private Sub PaintPaths(ByVal grph As Graphics)
         Dim lngLooper As Int32
         Dim rectfBound As RectangleF = Nothing
-        Dim str As New StringFormat
+        Dim SF As New StringFormat
 
         If mblnShowValves Then
 
@@ -283,16 +283,16 @@ Public Class HMIGraphicBottle
 
         If Me.mblnShowText Then
             rectfBound = mPathBottleOutline(0).GetBounds
-            str.Alignment = StringAlignment.Center
-            str.LineAlignment = StringAlignment.Center
+            SF.Alignment = StringAlignment.Center
+            SF.LineAlignment = StringAlignment.Center
             ' Text always runs vertically, whatever the orientation. It is centred in the bounds
             ' of the bottle outline only, so it never lands on the valve.
-            str.FormatFlags = StringFormatFlags.DirectionVertical
+            SF.FormatFlags = StringFormatFlags.DirectionVertical
             rectfBound.X = rectfBound.X - 1
             rectfBound.Y = rectfBound.Y - 1
-            grph.DrawString(Me.Text, Me.Font, mOutlineBrush, rectfBound, str)
+            grph.DrawString(Me.Text, Me.Font, mOutlineBrush, rectfBound, SF)
         End If
-        str.Dispose()
+        SF.Dispose()
 
     End Sub
 

@@ -145,11 +145,11 @@ Public Class HMIGraphicBox
         End Get
         Set(ByVal value As Drawing.Color)
 
-            Dim actCol As Color = MyBase.InactiveColor
+            Dim prevFill As Color = MyBase.InactiveColor
             MyBase.InactiveColor = value
 
             'if we aren't active, change the inner brush color
-            If actCol.Equals(mcolCurrentColor) Then
+            If prevFill.Equals(mcolCurrentColor) Then
                 mcolCurrentColor = value
                 Invalidate()
             End If
@@ -256,8 +256,8 @@ Public Class HMIGraphicBox
 
         Dim GraphicPath As New GraphicsPath
         Dim RegionPath As New GraphicsPath
-        Dim vBruu As New System.Drawing.SolidBrush(OutlineColor)
-        Dim vPen As New System.Drawing.Pen(vBruu, OutlineWidth)
+        Dim outlineBrush As New System.Drawing.SolidBrush(OutlineColor)
+        Dim vPen As New System.Drawing.Pen(outlineBrush, OutlineWidth)
 
         GraphicPath.AddLines(New Point() {New Point(OutlineWidthOffsetBig, OutlineWidthOffsetBig), New Point(Width - OutlineWidthOffsetSmall, OutlineWidthOffsetBig), New Point(Width - OutlineWidthOffsetSmall, Height - OutlineWidthOffsetSmall), New Point(OutlineWidthOffsetBig, Height - OutlineWidthOffsetSmall), New Point(OutlineWidthOffsetBig, OutlineWidthOffsetBig)})
         GraphicPath.CloseFigure()
@@ -273,12 +273,12 @@ Public Class HMIGraphicBox
         SF.FormatFlags = FormatFlags
 
         'draw the text in the outline color
-        e.Graphics.DrawString(Text, Font, vBruu, rect, SF)
+        e.Graphics.DrawString(Text, Font, outlineBrush, rect, SF)
 
         ' Pen, brush and paths are created on every paint, so they are released here each
         ' time.
         vPen.Dispose()
-        vBruu.Dispose()
+        outlineBrush.Dispose()
         GraphicPath.Dispose()
         RegionPath.Dispose()
         SF.Dispose()

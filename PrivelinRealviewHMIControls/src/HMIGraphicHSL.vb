@@ -124,9 +124,9 @@ Public Class HMIGraphicHSL
         Set(ByVal value As Drawing.Color)
             ' The fill brush is not changed here. A new inactive colour appears from the next
             ' read-complete with no active condition.
-            Dim actCol As Color = MyBase.InactiveColor
+            Dim prevFill As Color = MyBase.InactiveColor
             MyBase.InactiveColor = value
-            If actCol.Equals(mcolCurrentColor) Then
+            If prevFill.Equals(mcolCurrentColor) Then
                 mcolCurrentColor = value
                 Invalidate()
             End If
@@ -157,8 +157,8 @@ Public Class HMIGraphicHSL
         'create the paths
         Dim GraphicPath As New GraphicsPath
         Dim RegionPath As New GraphicsPath
-        Dim vBruu As New System.Drawing.SolidBrush(OutlineColor)
-        Dim vPen As New System.Drawing.Pen(vBruu, OutlineWidth)
+        Dim outlineBrush As New System.Drawing.SolidBrush(OutlineColor)
+        Dim vPen As New System.Drawing.Pen(outlineBrush, OutlineWidth)
 
         ' With Height 60 and OutlineWidth 2, both offsets are 1, and the upper bar spans y 8 to 18
         ' and x 1 to Width-2.
@@ -199,7 +199,7 @@ Public Class HMIGraphicHSL
 
 
         vPen.Dispose()
-        vBruu.Dispose()
+        outlineBrush.Dispose()
         GraphicPath.Dispose()
         RegionPath.Dispose()
 

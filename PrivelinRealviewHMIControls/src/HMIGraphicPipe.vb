@@ -522,10 +522,10 @@ Public Class HMIGraphicPipe
         lngOffset1 = CInt(Math.Floor(lngOffset / 2))
         lngOffset2 = CInt(Math.Ceiling(lngOffset / 2))
 
-        ' reset1 and set1 mark the one-third and two-thirds lines, rounded outward: a 31 by 31
-        ' control gives reset1 (10, 10) and set1 (21, 21).
-        Dim reset1 As Point = New Point(CInt(Math.Floor(lngWidth / 3)), CInt(Math.Floor(lngHeight / 3)))
-        Dim set1 As Point = New Point(CInt(Math.Ceiling(2 * lngWidth / 3)), CInt(Math.Ceiling(2 * lngHeight / 3)))
+        ' ptOneThird and ptTwoThirds mark the one-third and two-thirds lines, rounded outward: a 31 by 31
+        ' control gives ptOneThird (10, 10) and ptTwoThirds (21, 21).
+        Dim ptOneThird As Point = New Point(CInt(Math.Floor(lngWidth / 3)), CInt(Math.Floor(lngHeight / 3)))
+        Dim ptTwoThirds As Point = New Point(CInt(Math.Ceiling(2 * lngWidth / 3)), CInt(Math.Ceiling(2 * lngHeight / 3)))
 
 
         Dim pt1, pt2 As Point
@@ -533,14 +533,14 @@ Public Class HMIGraphicPipe
             Case HMIGraphicOrientation.LeftToRight
                 'Left/Bottom approach in/out
                 pt1 = New Point(0, lngOffset1)
-                pt2 = New Point(reset1.X, lngOffset1)
+                pt2 = New Point(ptOneThird.X, lngOffset1)
                 mPathOutline(0).AddLine(pt1, pt2)
                 'Curve
                 pt1 = pt2
                 ' GDI+ measures arc angles clockwise from the positive x axis because y grows
                 ' downwards. So 270 is the top of the ellipse, and a sweep of 90 ends at its
                 ' right side.
-                pt2 = New Point(lngWidth - lngOffset2, set1.Y)
+                pt2 = New Point(lngWidth - lngOffset2, ptTwoThirds.Y)
                 'NOTE:
                 'Radius is confusing when drawing a quarter circle.
                 'To keep things easy, we pretend we are drawing a whole circle,
@@ -553,7 +553,7 @@ Public Class HMIGraphicPipe
                 'We just recalculate a simular upper right circle and start its rectangle
                 'off the left side of the control just enough to get the same curve.
                 '
-                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathOutline(0).AddArc(New Rectangle(-reset1.X, lngOffset1, pt2.X + reset1.X, 2 * set1.Y), 270, 90)
+                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathOutline(0).AddArc(New Rectangle(-ptOneThird.X, lngOffset1, pt2.X + ptOneThird.X, 2 * ptTwoThirds.Y), 270, 90)
                 'Top/Right approach in/out
                 pt1 = pt2
                 pt2 = New Point(pt2.X, lngHeight)
@@ -562,12 +562,12 @@ Public Class HMIGraphicPipe
 
                 ' The inner wall is inset by half the pen width, so its stroke ends at the
                 ' one-third line bounding the pipe band.
-                pt1 = New Point(0, reset1.Y - lngOffset2)
-                pt2 = New Point(reset1.X, pt1.Y)
+                pt1 = New Point(0, ptOneThird.Y - lngOffset2)
+                pt2 = New Point(ptOneThird.X, pt1.Y)
                 mPathOutline(1).AddLine(pt1, pt2)
                 'Curve
                 pt1 = pt2
-                pt2 = New Point(set1.X + lngOffset1, set1.Y)
+                pt2 = New Point(ptTwoThirds.X + lngOffset1, ptTwoThirds.Y)
                 If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathOutline(1).AddArc(New Rectangle(-CInt(lngOffset), pt1.Y, pt2.X + CInt(lngOffset), lngHeight - pt1.Y + 2 * CInt(lngOffset)), 270, 90)
                 'Top/Right approach in/out
                 pt1 = pt2
@@ -580,12 +580,12 @@ Public Class HMIGraphicPipe
                 ' The interior figure retraces the outer wall, crosses the open bottom end,
                 ' returns along the inner wall and closes across the open left end. It must
                 ' stay one continuous loop to fill correctly.
-                pt2 = New Point(reset1.X, lngOffset1)
+                pt2 = New Point(ptOneThird.X, lngOffset1)
                 mPathInterior(0).AddLine(pt1, pt2)
                 'Curve
                 pt1 = pt2
-                pt2 = New Point(lngWidth - lngOffset2, set1.Y)
-                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathInterior(0).AddArc(New Rectangle(-reset1.X, lngOffset1, pt2.X + reset1.X, 2 * set1.Y), 270, 90)
+                pt2 = New Point(lngWidth - lngOffset2, ptTwoThirds.Y)
+                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathInterior(0).AddArc(New Rectangle(-ptOneThird.X, lngOffset1, pt2.X + ptOneThird.X, 2 * ptTwoThirds.Y), 270, 90)
                 'Close up Sides
                 pt1 = pt2
                 pt2 = New Point(pt2.X, lngHeight)
@@ -594,15 +594,15 @@ Public Class HMIGraphicPipe
                 'Open end of outside edges
                 'Right top fitting
                 pt1 = pt2
-                pt2 = New Point(set1.X + lngOffset1, lngHeight)
+                pt2 = New Point(ptTwoThirds.X + lngOffset1, lngHeight)
                 mPathInterior(0).AddLine(pt1, pt2)
                 'Up right side
                 pt1 = pt2
-                pt2 = New Point(pt1.X, set1.Y)
+                pt2 = New Point(pt1.X, ptTwoThirds.Y)
                 mPathInterior(0).AddLine(pt1, pt2)
                 'Open end inside curve
                 pt1 = pt2
-                pt2 = New Point(reset1.X, reset1.Y - lngOffset2)
+                pt2 = New Point(ptOneThird.X, ptOneThird.Y - lngOffset2)
                 ' The negative sweep runs from the right of the ellipse back up to its top,
                 ' the direction the figure is travelling. GraphicsPath joins consecutive
                 ' segments of a figure with straight lines, so a forward sweep would make the
@@ -623,12 +623,12 @@ Public Class HMIGraphicPipe
             Case HMIGraphicOrientation.TopToBottom
                 'Right/Top approach in/out
                 pt1 = New Point(lngWidth - lngOffset2, 0)
-                pt2 = New Point(pt1.X, reset1.Y)
+                pt2 = New Point(pt1.X, ptOneThird.Y)
                 mPathOutline(0).AddLine(pt1, New Point(pt2.X, pt2.Y + CInt(lngOffset)))
                 'Curve
                 pt1 = pt2
-                pt2 = New Point(reset1.X, lngHeight - lngOffset2)
-                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathOutline(0).AddArc(New Rectangle(-reset1.X, -reset1.Y, pt1.X + reset1.X, pt2.Y + reset1.Y), 0, 90)
+                pt2 = New Point(ptOneThird.X, lngHeight - lngOffset2)
+                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathOutline(0).AddArc(New Rectangle(-ptOneThird.X, -ptOneThird.Y, pt1.X + ptOneThird.X, pt2.Y + ptOneThird.Y), 0, 90)
                 'Left/Botom approach in/out
                 pt1 = pt2
                 pt2 = New Point(0, pt1.Y)
@@ -636,12 +636,12 @@ Public Class HMIGraphicPipe
 
 
                 'Left/Bottom approach in/out
-                pt1 = New Point(set1.X + lngOffset1, 0)
-                pt2 = New Point(pt1.X, reset1.Y + CInt(lngOffset))
+                pt1 = New Point(ptTwoThirds.X + lngOffset1, 0)
+                pt2 = New Point(pt1.X, ptOneThird.Y + CInt(lngOffset))
                 mPathOutline(1).AddLine(pt1, New Point(pt2.X, pt2.Y + CInt(lngOffset)))
                 'Curve
                 pt1 = pt2
-                pt2 = New Point(reset1.X, set1.Y + lngOffset1)
+                pt2 = New Point(ptOneThird.X, ptTwoThirds.Y + lngOffset1)
                 If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathOutline(1).AddArc(New Rectangle(-CInt(lngOffset), 0, pt1.X + CInt(lngOffset), pt2.Y), 0, 90)
                 'Top/Right approach in/out
                 pt1 = pt2
@@ -651,30 +651,30 @@ Public Class HMIGraphicPipe
                 'Closed End of pipe open sides
                 'Close left side of pipe
                 pt1 = New Point(lngWidth - lngOffset2, 0)
-                pt2 = New Point(pt1.X, reset1.Y)
+                pt2 = New Point(pt1.X, ptOneThird.Y)
                 mPathInterior(0).AddLine(pt1, pt2)
 
                 'Curve
                 pt1 = pt2
-                pt2 = New Point(set1.X, lngHeight - lngOffset2)
-                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathInterior(0).AddArc(New Rectangle(-reset1.X, -reset1.Y, pt1.X + reset1.X, pt2.Y + reset1.Y), 0, 90)
+                pt2 = New Point(ptTwoThirds.X, lngHeight - lngOffset2)
+                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathInterior(0).AddArc(New Rectangle(-ptOneThird.X, -ptOneThird.Y, pt1.X + ptOneThird.X, pt2.Y + ptOneThird.Y), 0, 90)
                 'Left/Botom approach in/out
                 pt1 = pt2
                 pt2 = New Point(0, pt1.Y)
                 mPathInterior(0).AddLine(pt1, pt2)
                 'Close Bottom Half
                 pt1 = pt2
-                pt2 = New Point(pt1.X, set1.Y + lngOffset1)
+                pt2 = New Point(pt1.X, ptTwoThirds.Y + lngOffset1)
                 mPathInterior(0).AddLine(pt1, pt2)
 
                 'Open end of outside edges
                 'Left Top fitting
                 pt1 = pt2
-                pt2 = New Point(reset1.X, pt1.Y)
+                pt2 = New Point(ptOneThird.X, pt1.Y)
                 mPathInterior(0).AddLine(pt1, pt2)
                 'Up left side
                 pt1 = pt2
-                pt2 = New Point(set1.X + lngOffset1, reset1.Y)
+                pt2 = New Point(ptTwoThirds.X + lngOffset1, ptOneThird.Y)
                 If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathInterior(0).AddArc(New Rectangle(0, 0, pt2.X, pt1.Y), 90, -90)
                 'Lower Right
                 pt1 = pt2
@@ -689,12 +689,12 @@ Public Class HMIGraphicPipe
             Case HMIGraphicOrientation.RightToLeft
                 'Left/Botom approach in/out
                 pt1 = New Point(lngOffset1, 0)
-                pt2 = New Point(pt1.X, reset1.Y)
+                pt2 = New Point(pt1.X, ptOneThird.Y)
                 mPathOutline(0).AddLine(pt1, pt2)
                 'Curve
                 pt1 = pt2
-                pt2 = New Point(set1.X, lngHeight - lngOffset2)
-                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathOutline(0).AddArc(New Rectangle(lngOffset1, -reset1.Y, 2 * set1.X + lngOffset1, pt2.Y + reset1.Y), 180, -90)
+                pt2 = New Point(ptTwoThirds.X, lngHeight - lngOffset2)
+                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathOutline(0).AddArc(New Rectangle(lngOffset1, -ptOneThird.Y, 2 * ptTwoThirds.X + lngOffset1, pt2.Y + ptOneThird.Y), 180, -90)
                 'Right/Top approach in/out
                 pt1 = pt2
                 pt2 = New Point(lngWidth, pt1.Y)
@@ -702,12 +702,12 @@ Public Class HMIGraphicPipe
 
 
                 'Right/Top approach in/out
-                pt1 = New Point(reset1.X - lngOffset2, 0)
-                pt2 = New Point(pt1.X, reset1.Y)
+                pt1 = New Point(ptOneThird.X - lngOffset2, 0)
+                pt2 = New Point(pt1.X, ptOneThird.Y)
                 mPathOutline(1).AddLine(pt1, pt2)
                 'Curve
                 pt1 = pt2
-                pt2 = New Point(set1.X, set1.Y + lngOffset1)
+                pt2 = New Point(ptTwoThirds.X, ptTwoThirds.Y + lngOffset1)
                 If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathOutline(1).AddArc(New Rectangle(pt1.X, 0, CInt(lngWidth - pt1.X), pt2.Y), 180, -90)
                 'Left/Botom approach in/out
                 pt1 = New Point(pt2.X - CInt(lngOffset), pt2.Y)
@@ -717,30 +717,30 @@ Public Class HMIGraphicPipe
                 'Closed End of pipe open sides
                 'Close left side of pipe
                 pt1 = New Point(lngOffset1, 0)
-                pt2 = New Point(pt1.X, reset1.Y)
+                pt2 = New Point(pt1.X, ptOneThird.Y)
                 mPathInterior(0).AddLine(pt1, pt2)
 
                 'Curve
                 pt1 = pt2
-                pt2 = New Point(set1.X, lngHeight - lngOffset2)
-                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathInterior(0).AddArc(New Rectangle(lngOffset1, -reset1.Y, 2 * set1.X + lngOffset1, pt2.Y + reset1.Y), 180, -90)
+                pt2 = New Point(ptTwoThirds.X, lngHeight - lngOffset2)
+                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathInterior(0).AddArc(New Rectangle(lngOffset1, -ptOneThird.Y, 2 * ptTwoThirds.X + lngOffset1, pt2.Y + ptOneThird.Y), 180, -90)
                 'Left/Botom approach in/out
                 pt1 = pt2
                 pt2 = New Point(lngWidth, pt1.Y)
                 mPathInterior(0).AddLine(pt1, pt2)
                 'Close Bottom Half
                 pt1 = pt2
-                pt2 = New Point(pt1.X, set1.Y + lngOffset1)
+                pt2 = New Point(pt1.X, ptTwoThirds.Y + lngOffset1)
                 mPathInterior(0).AddLine(pt1, pt2)
 
                 'Open end of outside edges
                 'Right Top fitting
                 pt1 = pt2
-                pt2 = New Point(set1.X, pt1.Y)
+                pt2 = New Point(ptTwoThirds.X, pt1.Y)
                 mPathInterior(0).AddLine(pt1, pt2)
                 'Up left side
                 pt1 = pt2
-                pt2 = New Point(reset1.X - lngOffset2, reset1.Y)
+                pt2 = New Point(ptOneThird.X - lngOffset2, ptOneThird.Y)
                 If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathInterior(0).AddArc(New Rectangle(pt2.X, 0, CInt(lngWidth - pt2.X), pt1.Y), 90, 90)
                 'Lower Right
                 pt1 = pt2
@@ -755,24 +755,24 @@ Public Class HMIGraphicPipe
             Case HMIGraphicOrientation.BottomToTop
                 'Left/Bottom approach in/out
                 pt1 = New Point(lngOffset1, lngHeight)
-                pt2 = New Point(pt1.X, set1.Y)
+                pt2 = New Point(pt1.X, ptTwoThirds.Y)
                 mPathOutline(0).AddLine(pt1, pt2)
                 'Curve
                 pt1 = pt2
-                pt2 = New Point(set1.X, lngOffset1)
-                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathOutline(0).AddArc(New Rectangle(0, pt2.Y, 2 * set1.X, 2 * set1.Y), 180, 90)
+                pt2 = New Point(ptTwoThirds.X, lngOffset1)
+                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathOutline(0).AddArc(New Rectangle(0, pt2.Y, 2 * ptTwoThirds.X, 2 * ptTwoThirds.Y), 180, 90)
                 'Right/Top approach in/out
                 pt1 = pt2
                 pt2 = New Point(lngWidth, lngOffset1)
                 mPathOutline(0).AddLine(pt1, pt2)
 
                 'Right/Top approach in/out
-                pt1 = New Point(reset1.X - lngOffset2, lngHeight)
-                pt2 = New Point(pt1.X, set1.Y)
+                pt1 = New Point(ptOneThird.X - lngOffset2, lngHeight)
+                pt2 = New Point(pt1.X, ptTwoThirds.Y)
                 mPathOutline(1).AddLine(pt1, pt2)
                 'Curve
                 pt1 = pt2
-                pt2 = New Point(set1.X, reset1.Y - lngOffset2)
+                pt2 = New Point(ptTwoThirds.X, ptOneThird.Y - lngOffset2)
                 If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathOutline(1).AddArc(New Rectangle(pt1.X, pt2.Y, lngWidth - pt1.X, lngHeight - pt2.Y), 180, 90)
                 'Left/Botom approach in/out
                 pt1 = pt2
@@ -782,30 +782,30 @@ Public Class HMIGraphicPipe
                 'Closed End of pipe open sides
                 'Close left side of pipe
                 pt1 = New Point(lngOffset1, lngHeight)
-                pt2 = New Point(pt1.X, set1.Y)
+                pt2 = New Point(pt1.X, ptTwoThirds.Y)
                 mPathInterior(0).AddLine(pt1, pt2)
 
                 'Curve
                 pt1 = pt2
-                pt2 = New Point(set1.X, lngOffset1)
-                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathInterior(0).AddArc(New Rectangle(pt1.X, pt2.Y, 2 * set1.X, 2 * set1.Y), 180, 90)
+                pt2 = New Point(ptTwoThirds.X, lngOffset1)
+                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathInterior(0).AddArc(New Rectangle(pt1.X, pt2.Y, 2 * ptTwoThirds.X, 2 * ptTwoThirds.Y), 180, 90)
                 'Left/Botom approach in/out
                 pt1 = pt2
                 pt2 = New Point(lngWidth, pt1.Y)
                 mPathInterior(0).AddLine(pt1, pt2)
                 'Close Bottom Half
                 pt1 = pt2
-                pt2 = New Point(pt1.X, reset1.Y - lngOffset2)
+                pt2 = New Point(pt1.X, ptOneThird.Y - lngOffset2)
                 mPathInterior(0).AddLine(pt1, pt2)
 
                 'Open end of outside edges
                 'Right Bottom fitting
                 pt1 = pt2
-                pt2 = New Point(set1.X, pt1.Y)
+                pt2 = New Point(ptTwoThirds.X, pt1.Y)
                 mPathInterior(0).AddLine(pt1, pt2)
                 'Up right side
                 pt1 = pt2
-                pt2 = New Point(reset1.X - lngOffset2, set1.Y)
+                pt2 = New Point(ptOneThird.X - lngOffset2, ptTwoThirds.Y)
                 If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathInterior(0).AddArc(New Rectangle(pt2.X, pt1.Y, lngWidth - pt2.X, lngHeight - pt1.Y), 270, -90)
                 'Lower Right
                 pt1 = pt2
@@ -838,78 +838,78 @@ Public Class HMIGraphicPipe
         lngOffset2 = CInt(Math.Ceiling(lngOffset / 2))
 
         'Reset to one third/two thirds of the dimensions
-        Dim reset1 As Point = New Point(CInt(Math.Floor(lngWidth / 3)), CInt(Math.Floor(lngHeight / 3)))
-        Dim set1 As Point = New Point(CInt(Math.Ceiling(2 * lngWidth / 3)), CInt(Math.Ceiling(2 * lngHeight / 3)))
+        Dim ptOneThird As Point = New Point(CInt(Math.Floor(lngWidth / 3)), CInt(Math.Floor(lngHeight / 3)))
+        Dim ptTwoThirds As Point = New Point(CInt(Math.Ceiling(2 * lngWidth / 3)), CInt(Math.Ceiling(2 * lngHeight / 3)))
 
-        ' Walls on the top or left of a band sit at reset1 plus offset1, and walls on the
-        ' bottom or right at set1 minus offset2, which keeps each stroke inside the filled
+        ' Walls on the top or left of a band sit at ptOneThird plus offset1, and walls on the
+        ' bottom or right at ptTwoThirds minus offset2, which keeps each stroke inside the filled
         ' band. A height of 30 with pen width 2 puts the through band's walls at y 11 and y
         ' 19.
         Select Case Me.Orientation
             Case HMIGraphicOrientation.LeftToRight
                 'Left Side of thick pipe
-                mPathOutline(0).AddLine(New Point(0, reset1.Y + lngOffset1), New Point(lngWidth, reset1.Y + lngOffset1))
+                mPathOutline(0).AddLine(New Point(0, ptOneThird.Y + lngOffset1), New Point(lngWidth, ptOneThird.Y + lngOffset1))
                 'Left side of thin pipe
-                mPathOutline(1).AddLine(New Point(0, set1.Y - lngOffset2), New Point(reset1.X + lngOffset1, set1.Y - lngOffset2))
+                mPathOutline(1).AddLine(New Point(0, ptTwoThirds.Y - lngOffset2), New Point(ptOneThird.X + lngOffset1, ptTwoThirds.Y - lngOffset2))
                 'Down side of thin pipe
-                mPathOutline(1).AddLine(New Point(reset1.X + lngOffset1, set1.Y - lngOffset2), New Point(reset1.X + lngOffset1, lngHeight))
+                mPathOutline(1).AddLine(New Point(ptOneThird.X + lngOffset1, ptTwoThirds.Y - lngOffset2), New Point(ptOneThird.X + lngOffset1, lngHeight))
                 'Right Top fitting
-                mPathOutline(2).AddLine(New Point(set1.X - lngOffset2, lngHeight), New Point(set1.X - lngOffset2, set1.Y - lngOffset2))
+                mPathOutline(2).AddLine(New Point(ptTwoThirds.X - lngOffset2, lngHeight), New Point(ptTwoThirds.X - lngOffset2, ptTwoThirds.Y - lngOffset2))
                 'Right bottom fitting
-                mPathOutline(2).AddLine(New Point(set1.X - lngOffset2, set1.Y - lngOffset2), New Point(lngWidth, set1.Y - lngOffset2))
+                mPathOutline(2).AddLine(New Point(ptTwoThirds.X - lngOffset2, ptTwoThirds.Y - lngOffset2), New Point(lngWidth, ptTwoThirds.Y - lngOffset2))
 
                 'Interior of thick pipe
-                mPathInterior(0).AddRectangle(New Rectangle(0, reset1.Y, lngWidth, set1.Y - reset1.Y))
+                mPathInterior(0).AddRectangle(New Rectangle(0, ptOneThird.Y, lngWidth, ptTwoThirds.Y - ptOneThird.Y))
                 'Interior of thin pipe
-                mPathInterior(1).AddRectangle(New Rectangle(reset1.X, set1.Y, set1.X - reset1.X, lngHeight - set1.Y))
+                mPathInterior(1).AddRectangle(New Rectangle(ptOneThird.X, ptTwoThirds.Y, ptTwoThirds.X - ptOneThird.X, lngHeight - ptTwoThirds.Y))
             Case HMIGraphicOrientation.TopToBottom
                 'Left Side of thick pipe
-                mPathOutline(0).AddLine(New Point(set1.X - lngOffset2, 0), New Point(set1.X - lngOffset2, lngHeight))
+                mPathOutline(0).AddLine(New Point(ptTwoThirds.X - lngOffset2, 0), New Point(ptTwoThirds.X - lngOffset2, lngHeight))
                 'Left side of thin pipe
-                mPathOutline(1).AddLine(New Point(reset1.X + lngOffset1, 0), New Point(reset1.X + lngOffset1, reset1.Y + lngOffset1))
+                mPathOutline(1).AddLine(New Point(ptOneThird.X + lngOffset1, 0), New Point(ptOneThird.X + lngOffset1, ptOneThird.Y + lngOffset1))
                 'Down side of thin pipe
-                mPathOutline(1).AddLine(New Point(reset1.X + lngOffset1, reset1.Y + lngOffset1), New Point(0, reset1.Y + lngOffset1))
+                mPathOutline(1).AddLine(New Point(ptOneThird.X + lngOffset1, ptOneThird.Y + lngOffset1), New Point(0, ptOneThird.Y + lngOffset1))
                 'Right Top fitting
-                mPathOutline(2).AddLine(New Point(0, set1.Y - lngOffset2), New Point(reset1.X + lngOffset1, set1.Y - lngOffset2))
+                mPathOutline(2).AddLine(New Point(0, ptTwoThirds.Y - lngOffset2), New Point(ptOneThird.X + lngOffset1, ptTwoThirds.Y - lngOffset2))
                 'Right bottom fitting
-                mPathOutline(2).AddLine(New Point(reset1.X + lngOffset1, set1.Y - lngOffset2), New Point(reset1.X + lngOffset1, lngHeight))
+                mPathOutline(2).AddLine(New Point(ptOneThird.X + lngOffset1, ptTwoThirds.Y - lngOffset2), New Point(ptOneThird.X + lngOffset1, lngHeight))
 
                 'Interior of thick pipe
-                mPathInterior(0).AddRectangle(New Rectangle(reset1.X, 0, set1.X - reset1.X, lngHeight))
+                mPathInterior(0).AddRectangle(New Rectangle(ptOneThird.X, 0, ptTwoThirds.X - ptOneThird.X, lngHeight))
                 'Interior of thin pipe
-                mPathInterior(1).AddRectangle(New Rectangle(0, reset1.Y, reset1.X, set1.Y - reset1.Y))
+                mPathInterior(1).AddRectangle(New Rectangle(0, ptOneThird.Y, ptOneThird.X, ptTwoThirds.Y - ptOneThird.Y))
             Case HMIGraphicOrientation.RightToLeft
                 'Left Side of thick pipe
-                mPathOutline(0).AddLine(New Point(0, set1.Y - lngOffset2), New Point(lngWidth, set1.Y - lngOffset2))
+                mPathOutline(0).AddLine(New Point(0, ptTwoThirds.Y - lngOffset2), New Point(lngWidth, ptTwoThirds.Y - lngOffset2))
                 'Left side of thin pipe
-                mPathOutline(1).AddLine(New Point(0, reset1.Y + lngOffset1), New Point(reset1.X + lngOffset1, reset1.Y + lngOffset1))
+                mPathOutline(1).AddLine(New Point(0, ptOneThird.Y + lngOffset1), New Point(ptOneThird.X + lngOffset1, ptOneThird.Y + lngOffset1))
                 'Down side of thin pipe
-                mPathOutline(1).AddLine(New Point(reset1.X + lngOffset1, reset1.Y + lngOffset1), New Point(reset1.X + lngOffset1, 0))
+                mPathOutline(1).AddLine(New Point(ptOneThird.X + lngOffset1, ptOneThird.Y + lngOffset1), New Point(ptOneThird.X + lngOffset1, 0))
                 'Right Top fitting
-                mPathOutline(2).AddLine(New Point(set1.X - lngOffset2, 0), New Point(set1.X - lngOffset2, reset1.Y + lngOffset1))
+                mPathOutline(2).AddLine(New Point(ptTwoThirds.X - lngOffset2, 0), New Point(ptTwoThirds.X - lngOffset2, ptOneThird.Y + lngOffset1))
                 'Right bottom fitting
-                mPathOutline(2).AddLine(New Point(set1.X - lngOffset2, reset1.Y + lngOffset1), New Point(lngWidth, reset1.Y + lngOffset1))
+                mPathOutline(2).AddLine(New Point(ptTwoThirds.X - lngOffset2, ptOneThird.Y + lngOffset1), New Point(lngWidth, ptOneThird.Y + lngOffset1))
 
                 'Interior of thick pipe
-                mPathInterior(0).AddRectangle(New Rectangle(0, reset1.Y, lngWidth, set1.Y - reset1.Y))
+                mPathInterior(0).AddRectangle(New Rectangle(0, ptOneThird.Y, lngWidth, ptTwoThirds.Y - ptOneThird.Y))
                 'Interior of thin pipe
-                mPathInterior(1).AddRectangle(New Rectangle(reset1.X, 0, set1.X - reset1.X, reset1.Y))
+                mPathInterior(1).AddRectangle(New Rectangle(ptOneThird.X, 0, ptTwoThirds.X - ptOneThird.X, ptOneThird.Y))
             Case HMIGraphicOrientation.BottomToTop
                 'Left Side of thick pipe
-                mPathOutline(0).AddLine(New Point(reset1.X + lngOffset1, 0), New Point(reset1.X + lngOffset1, lngHeight))
+                mPathOutline(0).AddLine(New Point(ptOneThird.X + lngOffset1, 0), New Point(ptOneThird.X + lngOffset1, lngHeight))
                 'Left side of thin pipe
-                mPathOutline(1).AddLine(New Point(set1.X - lngOffset2, 0), New Point(set1.X - lngOffset2, reset1.Y + lngOffset1))
+                mPathOutline(1).AddLine(New Point(ptTwoThirds.X - lngOffset2, 0), New Point(ptTwoThirds.X - lngOffset2, ptOneThird.Y + lngOffset1))
                 'Down side of thin pipe
-                mPathOutline(1).AddLine(New Point(set1.X - lngOffset2, reset1.Y + lngOffset1), New Point(lngWidth, reset1.Y + lngOffset1))
+                mPathOutline(1).AddLine(New Point(ptTwoThirds.X - lngOffset2, ptOneThird.Y + lngOffset1), New Point(lngWidth, ptOneThird.Y + lngOffset1))
                 'Right Top fitting
-                mPathOutline(2).AddLine(New Point(lngWidth, set1.Y - lngOffset2), New Point(set1.X - lngOffset2, set1.Y - lngOffset2))
+                mPathOutline(2).AddLine(New Point(lngWidth, ptTwoThirds.Y - lngOffset2), New Point(ptTwoThirds.X - lngOffset2, ptTwoThirds.Y - lngOffset2))
                 'Right bottom fitting
-                mPathOutline(2).AddLine(New Point(set1.X - lngOffset2, set1.Y - lngOffset2), New Point(set1.X - lngOffset2, lngHeight))
+                mPathOutline(2).AddLine(New Point(ptTwoThirds.X - lngOffset2, ptTwoThirds.Y - lngOffset2), New Point(ptTwoThirds.X - lngOffset2, lngHeight))
 
                 'Interior of thick pipe
-                mPathInterior(0).AddRectangle(New Rectangle(reset1.X, 0, set1.X - reset1.X, lngHeight))
+                mPathInterior(0).AddRectangle(New Rectangle(ptOneThird.X, 0, ptTwoThirds.X - ptOneThird.X, lngHeight))
                 'Interior of thin pipe
-                mPathInterior(1).AddRectangle(New Rectangle(set1.X, reset1.Y, lngWidth - set1.X, set1.Y - reset1.Y))
+                mPathInterior(1).AddRectangle(New Rectangle(ptTwoThirds.X, ptOneThird.Y, lngWidth - ptTwoThirds.X, ptTwoThirds.Y - ptOneThird.Y))
         End Select
     End Sub
 
@@ -924,25 +924,25 @@ Public Class HMIGraphicPipe
         Dim lngHeight As Integer = Me.Height
         Dim lngOffset1 As Integer = CInt(Math.Floor(lngOffset / 2))
         Dim lngOffset2 As Integer = CInt(Math.Ceiling(lngOffset / 2))
-        Dim reset1 As Point = New Point(CInt(Math.Floor(lngWidth / 3)), CInt(Math.Floor(lngHeight / 3)))
-        Dim set1 As Point = New Point(CInt(Math.Ceiling(2 * lngWidth / 3)), CInt(Math.Ceiling(2 * lngHeight / 3)))
+        Dim ptOneThird As Point = New Point(CInt(Math.Floor(lngWidth / 3)), CInt(Math.Floor(lngHeight / 3)))
+        Dim ptTwoThirds As Point = New Point(CInt(Math.Ceiling(2 * lngWidth / 3)), CInt(Math.Ceiling(2 * lngHeight / 3)))
 
         'Upper Left
-        mPathOutline(0).AddLine(New Point(0, reset1.Y + lngOffset1), New Point(reset1.X + lngOffset1, reset1.Y + lngOffset1))
-        mPathOutline(0).AddLine(New Point(reset1.X + lngOffset1, reset1.Y + lngOffset1), New Point(reset1.X + lngOffset1, 0))
+        mPathOutline(0).AddLine(New Point(0, ptOneThird.Y + lngOffset1), New Point(ptOneThird.X + lngOffset1, ptOneThird.Y + lngOffset1))
+        mPathOutline(0).AddLine(New Point(ptOneThird.X + lngOffset1, ptOneThird.Y + lngOffset1), New Point(ptOneThird.X + lngOffset1, 0))
         'Upper Right
-        mPathOutline(1).AddLine(New Point(set1.X - lngOffset2, 0), New Point(set1.X - lngOffset2, reset1.Y + lngOffset1))
-        mPathOutline(1).AddLine(New Point(set1.X - lngOffset2, reset1.Y + lngOffset1), New Point(lngWidth, reset1.Y + lngOffset1))
+        mPathOutline(1).AddLine(New Point(ptTwoThirds.X - lngOffset2, 0), New Point(ptTwoThirds.X - lngOffset2, ptOneThird.Y + lngOffset1))
+        mPathOutline(1).AddLine(New Point(ptTwoThirds.X - lngOffset2, ptOneThird.Y + lngOffset1), New Point(lngWidth, ptOneThird.Y + lngOffset1))
         'Lower Right
-        mPathOutline(2).AddLine(New Point(lngWidth, set1.Y - lngOffset2), New Point(set1.X - lngOffset2, set1.Y - lngOffset2))
-        mPathOutline(2).AddLine(New Point(set1.X - lngOffset2, set1.Y - lngOffset2), New Point(set1.X - lngOffset2, lngHeight))
+        mPathOutline(2).AddLine(New Point(lngWidth, ptTwoThirds.Y - lngOffset2), New Point(ptTwoThirds.X - lngOffset2, ptTwoThirds.Y - lngOffset2))
+        mPathOutline(2).AddLine(New Point(ptTwoThirds.X - lngOffset2, ptTwoThirds.Y - lngOffset2), New Point(ptTwoThirds.X - lngOffset2, lngHeight))
         'Lower Left
-        mPathOutline(3).AddLine(New Point(reset1.X + lngOffset1, lngHeight), New Point(reset1.X + lngOffset1, set1.Y - lngOffset2))
-        mPathOutline(3).AddLine(New Point(reset1.X + lngOffset1, set1.Y - lngOffset2), New Point(0, set1.Y - lngOffset2))
+        mPathOutline(3).AddLine(New Point(ptOneThird.X + lngOffset1, lngHeight), New Point(ptOneThird.X + lngOffset1, ptTwoThirds.Y - lngOffset2))
+        mPathOutline(3).AddLine(New Point(ptOneThird.X + lngOffset1, ptTwoThirds.Y - lngOffset2), New Point(0, ptTwoThirds.Y - lngOffset2))
 
-        mPathInterior(0).AddRectangle(New Rectangle(reset1.X, 0, set1.X - reset1.X, lngHeight))
-        mPathInterior(1).AddRectangle(New Rectangle(0, reset1.Y, set1.X - reset1.X, set1.Y - reset1.Y))
-        mPathInterior(2).AddRectangle(New Rectangle(set1.X, reset1.Y, lngWidth - set1.X, set1.Y - reset1.Y))
+        mPathInterior(0).AddRectangle(New Rectangle(ptOneThird.X, 0, ptTwoThirds.X - ptOneThird.X, lngHeight))
+        mPathInterior(1).AddRectangle(New Rectangle(0, ptOneThird.Y, ptTwoThirds.X - ptOneThird.X, ptTwoThirds.Y - ptOneThird.Y))
+        mPathInterior(2).AddRectangle(New Rectangle(ptTwoThirds.X, ptOneThird.Y, lngWidth - ptTwoThirds.X, ptTwoThirds.Y - ptOneThird.Y))
     End Sub
 
     ''' <summary>

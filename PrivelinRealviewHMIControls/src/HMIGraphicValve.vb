@@ -239,10 +239,10 @@ Public Class HMIGraphicValve
             ' Only brushes still showing the previous inactive colour are switched. A branch
             ' coloured by an active condition keeps its colour until the next read. A branch whose
             ' active colour equals the old inactive colour is switched as well.
-            Dim ololdValue As Color = MyBase.InactiveColor
+            Dim clrOld As Color = MyBase.InactiveColor
             MyBase.InactiveColor = Value
             For k As Integer = 0 To 2
-                If ololdValue.Equals(mValveBrush(k).Color) Then
+                If clrOld.Equals(mValveBrush(k).Color) Then
                     mValveBrush(k).Color = Value
                 End If
             Next
@@ -380,8 +380,8 @@ Public Class HMIGraphicValve
         ' Each branch is a triangle with its apex at lHalf and its base on one edge, running from
         ' the quarter point to the three-quarter point. Outline triangles use the inset edge. Fill
         ' triangles in mPathValve use the true edge, 0 or lWidth/lHeight.
-        Dim mPathStart As Point
-        Dim mPathEnd As Point
+        Dim ptStart As Point
+        Dim ptEnd As Point
         Select Case Me.Orientation
 
             ' Worked example for 100 x 80 with pen width 2. The left outline is
@@ -390,57 +390,57 @@ Public Class HMIGraphicValve
             ' gap shows between stem and box.
             Case HMIGraphicOrientation.LeftToRight
                 'left
-                mPathStart = New Point(lMidW1, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lMidW1, l3Quarter.Y)
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lMidW1, l1Quarter.Y)
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(lMidW1, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lMidW1, l3Quarter.Y)
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lMidW1, l1Quarter.Y)
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
                 mPathOutline(0).CloseFigure()
 
                 'right
-                mPathStart = New Point(lWidth - lMidW2, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lWidth - lMidW2, l3Quarter.Y)
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(mPathStart.X, l1Quarter.Y)
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(lWidth - lMidW2, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lWidth - lMidW2, l3Quarter.Y)
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(ptStart.X, l1Quarter.Y)
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
                 mPathOutline(1).CloseFigure()
 
                 'middle
-                mPathStart = lHalf
-                mPathEnd = New Point(mPathStart.X, 3 * lHeight \ 8 - 1)
-                Me.mPathOutline(2).AddLine(mPathStart, mPathEnd)
+                ptStart = lHalf
+                ptEnd = New Point(ptStart.X, 3 * lHeight \ 8 - 1)
+                Me.mPathOutline(2).AddLine(ptStart, ptEnd)
                 mPathOutline(2).CloseFigure()
 
                 'left
-                mPathStart = New Point(0, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(0, l3Quarter.Y)
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(0, l1Quarter.Y)
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(0, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(0, l3Quarter.Y)
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(0, l1Quarter.Y)
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
                 mPathValve(0).CloseFigure()
 
                 'right
-                mPathStart = New Point(lWidth, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lWidth, l3Quarter.Y)
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(mPathEnd.X, l1Quarter.Y)
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(lWidth, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lWidth, l3Quarter.Y)
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(ptEnd.X, l1Quarter.Y)
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
                 mPathValve(1).CloseFigure()
 
                 'center
@@ -449,58 +449,58 @@ Public Class HMIGraphicValve
             ' 1, one pixel past the box's left edge at 5 * lWidth \ 8.
             Case HMIGraphicOrientation.TopToBottom
                 'left
-                mPathStart = New Point(l1Quarter.X, lMidW1)
-                mPathEnd = lHalf
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, lMidW1)
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, mPathEnd.Y)
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(l1Quarter.X, lMidW1)
+                ptEnd = lHalf
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, lMidW1)
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, ptEnd.Y)
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
                 mPathOutline(0).CloseFigure()
 
                 'right
-                mPathStart = New Point(l1Quarter.X, lHeight - lMidW2)
-                mPathEnd = lHalf
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, lHeight - lMidW2)
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, mPathStart.Y)
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(l1Quarter.X, lHeight - lMidW2)
+                ptEnd = lHalf
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, lHeight - lMidW2)
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, ptStart.Y)
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
                 mPathOutline(1).CloseFigure()
 
                 'middle
-                mPathStart = lHalf
-                mPathEnd = New Point(5 * lWidth \ 8 + 1, mPathStart.Y)
-                Me.mPathOutline(2).AddLine(mPathStart, mPathEnd)
+                ptStart = lHalf
+                ptEnd = New Point(5 * lWidth \ 8 + 1, ptStart.Y)
+                Me.mPathOutline(2).AddLine(ptStart, ptEnd)
                 mPathOutline(2).CloseFigure()
 
                 'left
-                mPathStart = New Point(l1Quarter.X, 0)
-                mPathEnd = lHalf
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, 0)
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, 0)
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(l1Quarter.X, 0)
+                ptEnd = lHalf
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, 0)
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, 0)
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
                 mPathValve(0).CloseFigure()
 
                 'right
-                mPathStart = New Point(l1Quarter.X, lHeight)
-                mPathEnd = lHalf
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, lHeight)
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, mPathStart.Y)
+                ptStart = New Point(l1Quarter.X, lHeight)
+                ptEnd = lHalf
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, lHeight)
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, ptStart.Y)
 
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
                 mPathValve(1).CloseFigure()
 
                 'center
@@ -512,57 +512,57 @@ Public Class HMIGraphicValve
             ' sits below centre.
             Case HMIGraphicOrientation.RightToLeft
                 'left
-                mPathStart = New Point(lMidW1, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lMidW1, l3Quarter.Y)
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lMidW1, l1Quarter.Y)
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(lMidW1, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lMidW1, l3Quarter.Y)
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lMidW1, l1Quarter.Y)
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
                 mPathOutline(1).CloseFigure()
 
                 'right
-                mPathStart = New Point(lWidth - lMidW2, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lWidth - lMidW2, l3Quarter.Y)
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(mPathStart.X, l1Quarter.Y)
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(lWidth - lMidW2, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lWidth - lMidW2, l3Quarter.Y)
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(ptStart.X, l1Quarter.Y)
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
                 mPathOutline(0).CloseFigure()
 
                 'middle
-                mPathStart = lHalf
-                mPathEnd = New Point(mPathStart.X, 5 * lHeight \ 8 + 1)
-                Me.mPathOutline(2).AddLine(mPathStart, mPathEnd)
+                ptStart = lHalf
+                ptEnd = New Point(ptStart.X, 5 * lHeight \ 8 + 1)
+                Me.mPathOutline(2).AddLine(ptStart, ptEnd)
                 mPathOutline(2).CloseFigure()
 
                 'left
-                mPathStart = New Point(0, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(0, l3Quarter.Y)
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(0, l1Quarter.Y)
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(0, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(0, l3Quarter.Y)
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(0, l1Quarter.Y)
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
                 mPathValve(1).CloseFigure()
 
                 'right
-                mPathStart = New Point(lWidth, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lWidth, l3Quarter.Y)
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(mPathEnd.X, l1Quarter.Y)
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(lWidth, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lWidth, l3Quarter.Y)
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(ptEnd.X, l1Quarter.Y)
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
                 mPathValve(0).CloseFigure()
 
                 'center
@@ -573,58 +573,58 @@ Public Class HMIGraphicValve
             ' right edge (36 against 37 for a width of 100).
             Case HMIGraphicOrientation.BottomToTop
                 'left
-                mPathStart = New Point(l1Quarter.X, lMidW1)
-                mPathEnd = lHalf
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, lMidW1)
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, mPathEnd.Y)
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(l1Quarter.X, lMidW1)
+                ptEnd = lHalf
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, lMidW1)
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, ptEnd.Y)
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
                 mPathOutline(1).CloseFigure()
 
                 'right
-                mPathStart = New Point(l1Quarter.X, lHeight - lMidW2)
-                mPathEnd = lHalf
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, lHeight - lMidW2)
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, mPathStart.Y)
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(l1Quarter.X, lHeight - lMidW2)
+                ptEnd = lHalf
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, lHeight - lMidW2)
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, ptStart.Y)
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
                 mPathOutline(0).CloseFigure()
 
                 'middle
-                mPathStart = lHalf
-                mPathEnd = New Point(3 * lWidth \ 8 - 1, mPathStart.Y)
-                Me.mPathOutline(2).AddLine(mPathStart, mPathEnd)
+                ptStart = lHalf
+                ptEnd = New Point(3 * lWidth \ 8 - 1, ptStart.Y)
+                Me.mPathOutline(2).AddLine(ptStart, ptEnd)
                 mPathOutline(2).CloseFigure()
 
                 'left
-                mPathStart = New Point(l1Quarter.X, 0)
-                mPathEnd = lHalf
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, 0)
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, 0)
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(l1Quarter.X, 0)
+                ptEnd = lHalf
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, 0)
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, 0)
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
                 mPathValve(1).CloseFigure()
 
                 'right
-                mPathStart = New Point(l1Quarter.X, lHeight)
-                mPathEnd = lHalf
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, lHeight)
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, mPathStart.Y)
+                ptStart = New Point(l1Quarter.X, lHeight)
+                ptEnd = lHalf
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, lHeight)
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, ptStart.Y)
 
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
                 mPathValve(0).CloseFigure()
 
                 'center
@@ -647,86 +647,86 @@ Public Class HMIGraphicValve
         Dim lHalf As Point = New Point(CType(Math.Floor(lWidth / 2), Integer), CType(Math.Floor(lHeight / 2), Integer))
         Dim l3Quarter As Point = New Point(CType(Math.Ceiling(3 * lWidth / 4), Integer), CType(Math.Ceiling(3 * lHeight / 4), Integer))
 
-        Dim mPathStart As Point
-        Dim mPathEnd As Point
+        Dim ptStart As Point
+        Dim ptEnd As Point
         Select Case Me.Orientation
             Case HMIGraphicOrientation.LeftToRight
                 'left
-                mPathStart = New Point(lMidW1, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lMidW1, l3Quarter.Y)
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lMidW1, l1Quarter.Y)
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(lMidW1, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lMidW1, l3Quarter.Y)
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lMidW1, l1Quarter.Y)
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
                 mPathOutline(0).CloseFigure()
 
                 'right
-                mPathStart = New Point(lWidth - lMidW2, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lWidth - lMidW2, l3Quarter.Y)
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(mPathStart.X, l1Quarter.Y)
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(lWidth - lMidW2, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lWidth - lMidW2, l3Quarter.Y)
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(ptStart.X, l1Quarter.Y)
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
                 mPathOutline(1).CloseFigure()
 
                 'bottom
-                mPathStart = New Point(l1Quarter.X, lHeight - lMidW2)
-                mPathEnd = lHalf
-                Me.mPathOutline(2).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, lHeight - lMidW2)
-                Me.mPathOutline(2).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, mPathStart.Y)
-                Me.mPathOutline(2).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(l1Quarter.X, lHeight - lMidW2)
+                ptEnd = lHalf
+                Me.mPathOutline(2).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, lHeight - lMidW2)
+                Me.mPathOutline(2).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, ptStart.Y)
+                Me.mPathOutline(2).AddLine(ptStart, ptEnd)
                 mPathOutline(2).CloseFigure()
 
                 'middle
-                mPathStart = lHalf
-                mPathEnd = New Point(mPathStart.X, 3 * lHeight \ 8 - 1)
-                Me.mPathOutline(3).AddLine(mPathStart, mPathEnd)
+                ptStart = lHalf
+                ptEnd = New Point(ptStart.X, 3 * lHeight \ 8 - 1)
+                Me.mPathOutline(3).AddLine(ptStart, ptEnd)
                 mPathOutline(3).CloseFigure()
 
                 'left
-                mPathStart = New Point(0, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(0, l3Quarter.Y)
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(0, l1Quarter.Y)
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(0, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(0, l3Quarter.Y)
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(0, l1Quarter.Y)
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
                 mPathValve(0).CloseFigure()
 
                 'right
-                mPathStart = New Point(lWidth, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lWidth, l3Quarter.Y)
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(mPathEnd.X, l1Quarter.Y)
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(lWidth, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lWidth, l3Quarter.Y)
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(ptEnd.X, l1Quarter.Y)
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
                 mPathValve(1).CloseFigure()
 
                 'bottom
-                mPathStart = New Point(l1Quarter.X, lHeight)
-                mPathEnd = lHalf
-                Me.mPathValve(2).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, lHeight)
-                Me.mPathValve(2).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, mPathStart.Y)
-                Me.mPathValve(2).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(l1Quarter.X, lHeight)
+                ptEnd = lHalf
+                Me.mPathValve(2).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, lHeight)
+                Me.mPathValve(2).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, ptStart.Y)
+                Me.mPathValve(2).AddLine(ptStart, ptEnd)
                 mPathValve(2).CloseFigure()
 
                 'center
@@ -734,82 +734,82 @@ Public Class HMIGraphicValve
             ' The third branch goes on the left edge, opposite the box on the right.
             Case HMIGraphicOrientation.TopToBottom
                 'left
-                mPathStart = New Point(l1Quarter.X, lMidW1)
-                mPathEnd = lHalf
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, lMidW1)
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, mPathEnd.Y)
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(l1Quarter.X, lMidW1)
+                ptEnd = lHalf
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, lMidW1)
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, ptEnd.Y)
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
                 mPathOutline(0).CloseFigure()
 
                 'right
-                mPathStart = New Point(l1Quarter.X, lHeight - lMidW2)
-                mPathEnd = lHalf
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, lHeight - lMidW2)
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, mPathStart.Y)
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(l1Quarter.X, lHeight - lMidW2)
+                ptEnd = lHalf
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, lHeight - lMidW2)
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, ptStart.Y)
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
                 mPathOutline(1).CloseFigure()
 
                 'bottom
-                mPathStart = New Point(lMidW1, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathOutline(2).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lMidW1, l3Quarter.Y)
-                Me.mPathOutline(2).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(mPathStart.X, l1Quarter.Y)
-                Me.mPathOutline(2).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(lMidW1, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathOutline(2).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lMidW1, l3Quarter.Y)
+                Me.mPathOutline(2).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(ptStart.X, l1Quarter.Y)
+                Me.mPathOutline(2).AddLine(ptStart, ptEnd)
                 mPathOutline(2).CloseFigure()
 
                 'middle
-                mPathStart = lHalf
-                mPathEnd = New Point(5 * lWidth \ 8 + 1, mPathStart.Y)
-                Me.mPathOutline(3).AddLine(mPathStart, mPathEnd)
+                ptStart = lHalf
+                ptEnd = New Point(5 * lWidth \ 8 + 1, ptStart.Y)
+                Me.mPathOutline(3).AddLine(ptStart, ptEnd)
                 mPathOutline(3).CloseFigure()
 
                 'left
-                mPathStart = New Point(l1Quarter.X, 0)
-                mPathEnd = lHalf
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, 0)
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, 0)
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(l1Quarter.X, 0)
+                ptEnd = lHalf
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, 0)
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, 0)
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
                 mPathValve(0).CloseFigure()
 
                 'right
-                mPathStart = New Point(l1Quarter.X, lHeight)
-                mPathEnd = lHalf
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, lHeight)
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, mPathStart.Y)
+                ptStart = New Point(l1Quarter.X, lHeight)
+                ptEnd = lHalf
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, lHeight)
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, ptStart.Y)
 
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
                 mPathValve(1).CloseFigure()
 
                 'bottom
-                mPathStart = New Point(0, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathValve(2).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(0, l3Quarter.Y)
-                Me.mPathValve(2).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(0, l1Quarter.Y)
-                Me.mPathValve(2).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(0, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathValve(2).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(0, l3Quarter.Y)
+                Me.mPathValve(2).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(0, l1Quarter.Y)
+                Me.mPathValve(2).AddLine(ptStart, ptEnd)
                 mPathValve(2).CloseFigure()
 
                 'center
@@ -819,81 +819,81 @@ Public Class HMIGraphicValve
             ' and 1 are swapped as in the two-way layout.
             Case HMIGraphicOrientation.RightToLeft
                 'left
-                mPathStart = New Point(lMidW1, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lMidW1, l3Quarter.Y)
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lMidW1, l1Quarter.Y)
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(lMidW1, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lMidW1, l3Quarter.Y)
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lMidW1, l1Quarter.Y)
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
                 mPathOutline(1).CloseFigure()
 
                 'right
-                mPathStart = New Point(lWidth - lMidW2, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lWidth - lMidW2, l3Quarter.Y)
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(mPathStart.X, l1Quarter.Y)
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(lWidth - lMidW2, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lWidth - lMidW2, l3Quarter.Y)
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(ptStart.X, l1Quarter.Y)
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
                 mPathOutline(0).CloseFigure()
 
                 'bottom
-                mPathStart = New Point(l1Quarter.X, lMidW1)
-                mPathEnd = lHalf
-                Me.mPathOutline(2).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, lMidW1)
-                Me.mPathOutline(2).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, lMidW1)
-                Me.mPathOutline(2).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(l1Quarter.X, lMidW1)
+                ptEnd = lHalf
+                Me.mPathOutline(2).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, lMidW1)
+                Me.mPathOutline(2).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, lMidW1)
+                Me.mPathOutline(2).AddLine(ptStart, ptEnd)
                 mPathOutline(2).CloseFigure()
 
                 'middle
-                mPathStart = lHalf
-                mPathEnd = New Point(mPathStart.X, 5 * lHeight \ 8 + 1)
-                Me.mPathOutline(3).AddLine(mPathStart, mPathEnd)
+                ptStart = lHalf
+                ptEnd = New Point(ptStart.X, 5 * lHeight \ 8 + 1)
+                Me.mPathOutline(3).AddLine(ptStart, ptEnd)
                 mPathOutline(3).CloseFigure()
 
                 'left
-                mPathStart = New Point(0, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(0, l3Quarter.Y)
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(0, l1Quarter.Y)
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(0, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(0, l3Quarter.Y)
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(0, l1Quarter.Y)
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
                 mPathValve(1).CloseFigure()
 
                 'right
-                mPathStart = New Point(lWidth, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lWidth, l3Quarter.Y)
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(mPathEnd.X, l1Quarter.Y)
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(lWidth, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lWidth, l3Quarter.Y)
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(ptEnd.X, l1Quarter.Y)
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
                 mPathValve(0).CloseFigure()
 
                 'bottom
-                mPathStart = New Point(l1Quarter.X, 0)
-                mPathEnd = lHalf
-                Me.mPathValve(2).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, 0)
-                Me.mPathValve(2).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, 0)
-                Me.mPathValve(2).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(l1Quarter.X, 0)
+                ptEnd = lHalf
+                Me.mPathValve(2).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, 0)
+                Me.mPathValve(2).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, 0)
+                Me.mPathValve(2).AddLine(ptStart, ptEnd)
                 mPathValve(2).CloseFigure()
 
                 'center
@@ -902,82 +902,82 @@ Public Class HMIGraphicValve
             ' The third branch goes on the right edge, opposite the box on the left.
             Case HMIGraphicOrientation.BottomToTop
                 'left
-                mPathStart = New Point(l1Quarter.X, lMidW1)
-                mPathEnd = lHalf
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, lMidW1)
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, mPathEnd.Y)
-                Me.mPathOutline(1).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(l1Quarter.X, lMidW1)
+                ptEnd = lHalf
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, lMidW1)
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, ptEnd.Y)
+                Me.mPathOutline(1).AddLine(ptStart, ptEnd)
                 mPathOutline(1).CloseFigure()
 
                 'right
-                mPathStart = New Point(l1Quarter.X, lHeight - lMidW2)
-                mPathEnd = lHalf
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, lHeight - lMidW2)
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, mPathStart.Y)
-                Me.mPathOutline(0).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(l1Quarter.X, lHeight - lMidW2)
+                ptEnd = lHalf
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, lHeight - lMidW2)
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, ptStart.Y)
+                Me.mPathOutline(0).AddLine(ptStart, ptEnd)
                 mPathOutline(0).CloseFigure()
 
                 'bottom
-                mPathStart = New Point(lWidth - lMidW2, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathOutline(2).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lWidth - lMidW2, l3Quarter.Y)
-                Me.mPathOutline(2).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(mPathStart.X, l1Quarter.Y)
-                Me.mPathOutline(2).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(lWidth - lMidW2, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathOutline(2).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lWidth - lMidW2, l3Quarter.Y)
+                Me.mPathOutline(2).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(ptStart.X, l1Quarter.Y)
+                Me.mPathOutline(2).AddLine(ptStart, ptEnd)
                 mPathOutline(2).CloseFigure()
 
                 'middle
-                mPathStart = lHalf
-                mPathEnd = New Point(3 * lWidth \ 8 - 1, mPathStart.Y)
-                Me.mPathOutline(3).AddLine(mPathStart, mPathEnd)
+                ptStart = lHalf
+                ptEnd = New Point(3 * lWidth \ 8 - 1, ptStart.Y)
+                Me.mPathOutline(3).AddLine(ptStart, ptEnd)
                 mPathOutline(3).CloseFigure()
 
                 'left
-                mPathStart = New Point(l1Quarter.X, 0)
-                mPathEnd = lHalf
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, 0)
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, 0)
-                Me.mPathValve(1).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(l1Quarter.X, 0)
+                ptEnd = lHalf
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, 0)
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, 0)
+                Me.mPathValve(1).AddLine(ptStart, ptEnd)
                 mPathValve(1).CloseFigure()
 
                 'right
-                mPathStart = New Point(l1Quarter.X, lHeight)
-                mPathEnd = lHalf
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l3Quarter.X, lHeight)
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(l1Quarter.X, mPathStart.Y)
+                ptStart = New Point(l1Quarter.X, lHeight)
+                ptEnd = lHalf
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l3Quarter.X, lHeight)
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(l1Quarter.X, ptStart.Y)
 
-                Me.mPathValve(0).AddLine(mPathStart, mPathEnd)
+                Me.mPathValve(0).AddLine(ptStart, ptEnd)
                 mPathValve(0).CloseFigure()
 
                 'bottom
-                mPathStart = New Point(lWidth, l1Quarter.Y)
-                mPathEnd = lHalf
-                Me.mPathValve(2).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lWidth, l3Quarter.Y)
-                Me.mPathValve(2).AddLine(mPathStart, mPathEnd)
-                mPathStart = mPathEnd
-                mPathEnd = New Point(lWidth, l1Quarter.Y)
-                Me.mPathValve(2).AddLine(mPathStart, mPathEnd)
+                ptStart = New Point(lWidth, l1Quarter.Y)
+                ptEnd = lHalf
+                Me.mPathValve(2).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lWidth, l3Quarter.Y)
+                Me.mPathValve(2).AddLine(ptStart, ptEnd)
+                ptStart = ptEnd
+                ptEnd = New Point(lWidth, l1Quarter.Y)
+                Me.mPathValve(2).AddLine(ptStart, ptEnd)
                 mPathValve(2).CloseFigure()
 
                 'center

@@ -343,7 +343,7 @@ Public Class HMILatchButton
 
         ' Both tags must be resolved. With only a read tag, nothing is shown.
         If Not mioTagToWrite Is Nothing AndAlso Not mioTagToRead Is Nothing Then
-            Dim strTemp As String
+            Dim strTagValue As String
 
             ' Starts from the current caption, so a value that is not recognised keeps the present
             ' state. When the true and false texts are equal, as by default, this starts True.
@@ -352,21 +352,21 @@ Public Class HMILatchButton
             ' While a click's write is still pending, the write tag's value is used. This stops
             ' the button from flipping back to the old read value before the write lands.
             If Not mioTagToWrite.IsWritePending Then
-                strTemp = mioTagToRead.Value
+                strTagValue = mioTagToRead.Value
             Else
-                strTemp = mioTagToWrite.Value
+                strTagValue = mioTagToWrite.Value
             End If
 
             ' Numeric strings go through CBool: zero gives False and any other number gives True,
             ' e.g. "2" or "-1".
-            If IsNumeric(strTemp) Then
-                blnVal = CBool(strTemp)
+            If IsNumeric(strTagValue) Then
+                blnVal = CBool(strTagValue)
             Else
                 ' Case-insensitive ON/YES/TRUE and OFF/NO/FALSE. Any other text leaves the value
                 ' taken from the caption.
-                If strTemp.ToUpper = "ON" OrElse strTemp.ToUpper = "YES" OrElse strTemp.ToUpper = "TRUE" Then
+                If strTagValue.ToUpper = "ON" OrElse strTagValue.ToUpper = "YES" OrElse strTagValue.ToUpper = "TRUE" Then
                     blnVal = True
-                ElseIf strTemp.ToUpper = "OFF" OrElse strTemp.ToUpper = "NO" OrElse strTemp.ToUpper = "FALSE" Then
+                ElseIf strTagValue.ToUpper = "OFF" OrElse strTagValue.ToUpper = "NO" OrElse strTagValue.ToUpper = "FALSE" Then
                     blnVal = False
                 End If
             End If

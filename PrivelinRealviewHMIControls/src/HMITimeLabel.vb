@@ -764,13 +764,13 @@ Public Class HMITimeLabel
                 If lioTimeTag IsNot Nothing Then
                     lblnError = (lblnError OrElse lioTimeTag.HasReadError) 'Check for any error
                     If IsNumeric(lioTimeTag.Value) Then
-                        Dim lintYYMMDD As Integer
-                        lintYYMMDD = CType(lioTimeTag.Value, Integer)
+                        Dim lintMMDD As Integer
+                        lintMMDD = CType(lioTimeTag.Value, Integer)
                         If mblnUseMMDD Then
-                            lintCurrentTime(HMIControlTimeTagIndices.Month) = lintYYMMDD \ 100
-                            lintCurrentTime(HMIControlTimeTagIndices.Day) = lintYYMMDD Mod 100
+                            lintCurrentTime(HMIControlTimeTagIndices.Month) = lintMMDD \ 100
+                            lintCurrentTime(HMIControlTimeTagIndices.Day) = lintMMDD Mod 100
                         Else
-                            lintCurrentTime(HMIControlTimeTagIndices.Month) = lintYYMMDD
+                            lintCurrentTime(HMIControlTimeTagIndices.Month) = lintMMDD
                         End If
                     End If
                 End If
