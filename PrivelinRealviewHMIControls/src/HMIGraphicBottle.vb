@@ -180,7 +180,7 @@ Public Class HMIGraphicBottle
         Set(ByVal Value As Int32)
             MyBase.OutlineWidth = Value
             ' The pen width sets the edge insets, so the paths are rebuilt, not just repainted.
-            mPen.Width = CSng(Value)
+            mPen.Width = Value
             SetPaths()
             Me.Invalidate()
         End Set

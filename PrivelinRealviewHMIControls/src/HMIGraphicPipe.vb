@@ -607,7 +607,7 @@ Public Class HMIGraphicPipe
                 ' the direction the figure is travelling. GraphicsPath joins consecutive
                 ' segments of a figure with straight lines, so a forward sweep would make the
                 ' fill cross itself.
-                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathInterior(0).AddArc(New Rectangle(0, pt2.Y, pt1.X, CInt(lngHeight - pt2.Y)), 0, -90)
+                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathInterior(0).AddArc(New Rectangle(0, pt2.Y, pt1.X, lngHeight - pt2.Y), 0, -90)
 
                 'Left side of inside curve back to start
                 pt1 = pt2
@@ -708,7 +708,7 @@ Public Class HMIGraphicPipe
                 'Curve
                 pt1 = pt2
                 pt2 = New Point(ptTwoThirds.X, ptTwoThirds.Y + lngOffset1)
-                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathOutline(1).AddArc(New Rectangle(pt1.X, 0, CInt(lngWidth - pt1.X), pt2.Y), 180, -90)
+                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathOutline(1).AddArc(New Rectangle(pt1.X, 0, lngWidth - pt1.X, pt2.Y), 180, -90)
                 'Left/Botom approach in/out
                 pt1 = New Point(pt2.X - CInt(lngOffset), pt2.Y)
                 pt2 = New Point(lngWidth, pt1.Y)
@@ -741,7 +741,7 @@ Public Class HMIGraphicPipe
                 'Up left side
                 pt1 = pt2
                 pt2 = New Point(ptOneThird.X - lngOffset2, ptOneThird.Y)
-                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathInterior(0).AddArc(New Rectangle(pt2.X, 0, CInt(lngWidth - pt2.X), pt1.Y), 90, 90)
+                If Not lngWidth <= 0 AndAlso Not lngHeight <= 0 Then mPathInterior(0).AddArc(New Rectangle(pt2.X, 0, lngWidth - pt2.X, pt1.Y), 90, 90)
                 'Lower Right
                 pt1 = pt2
                 pt2 = New Point(pt1.X, 0)

@@ -58,7 +58,7 @@ Public Class HMIGraphicValve
         ' Brush and pen start from the base colour and width. The OutlineColor and OutlineWidth
         ' overrides keep them in step afterwards.
         mOutlineBrush = New SolidBrush(Me.OutlineColor)
-        mPen = New System.Drawing.Pen(Me.OutlineColor, CType(Me.OutlineWidth, Single))
+        mPen = New System.Drawing.Pen(Me.OutlineColor, Me.OutlineWidth)
 
         ' Three brushes regardless of valve type, so the read handler can always index 0 To 2.
         ReDim mValveBrush(0 To 2)
@@ -361,7 +361,7 @@ Public Class HMIGraphicValve
         Next
     End Sub
     Private Sub SetTwoWayPaths()
-        Dim lineWidth As Single = CType(mPen.Width, Single)
+        Dim lineWidth As Single = mPen.Width
         Dim lWidth As Integer = Me.Width
         Dim lHeight As Integer = Me.Height
 
@@ -637,7 +637,7 @@ Public Class HMIGraphicValve
     ''' actuator box. The stem moves to outline index 3.
     ''' </summary>
     Private Sub SetThreeWayPaths()
-        Dim lineWidth As Single = CType(mPen.Width, Single)
+        Dim lineWidth As Single = mPen.Width
         Dim lWidth As Integer = Me.Width
         Dim lHeight As Integer = Me.Height
 

@@ -37,7 +37,7 @@ Public Class HMITimeLabel
     Private mioTagToRead(5) As Privelin.IOS4.ITag
 
     'Temp Array holding the Tag names specified in the property window
-    Private mstrTagToRead(5) As String
+    Private mstrTagToRead(HMIControlTimeTagIndices.Second) As String
 
     'Array holding signals indicating that the refresh process for the respective Tag is completed
     Private mblnRefreshComplete(5) As Boolean
@@ -52,7 +52,7 @@ Public Class HMITimeLabel
     Private mblnUseYYYYMMDD As Boolean
 
     'Array holding signals indicating if the missing tag / not used tag has already raise a message
-    Private mblnMsgRaised(5) As Boolean
+    Private mblnMsgRaised(HMIControlTimeTagIndices.Second) As Boolean
 
 #End Region
 
@@ -170,8 +170,8 @@ Public Class HMITimeLabel
                     Else
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
-                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0028", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(0) + " in " + Me.Name + ".")
-                            mblnMsgRaised(0) = True
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0028", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(HMIControlTimeTagIndices.Year) + " in " + Me.Name + ".")
+                            mblnMsgRaised(HMIControlTimeTagIndices.Year) = True
                         End If
                         mioTagToRead(HMIControlTimeTagIndices.Year) = Nothing
                     End If
@@ -218,8 +218,8 @@ Public Class HMITimeLabel
                     Else
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
-                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0029", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(1) + " in " + Me.Name + ".")
-                            mblnMsgRaised(1) = True
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0029", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(HMIControlTimeTagIndices.Month) + " in " + Me.Name + ".")
+                            mblnMsgRaised(HMIControlTimeTagIndices.Month) = True
                         End If
                         mioTagToRead(HMIControlTimeTagIndices.Month) = Nothing
                     End If
@@ -264,8 +264,8 @@ Public Class HMITimeLabel
                     Else
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
-                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0030", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(2) + " in " + Me.Name + ".")
-                            mblnMsgRaised(2) = True
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0030", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(HMIControlTimeTagIndices.Day) + " in " + Me.Name + ".")
+                            mblnMsgRaised(HMIControlTimeTagIndices.Day) = True
                         End If
                         mioTagToRead(HMIControlTimeTagIndices.Day) = Nothing
                     End If
@@ -310,8 +310,8 @@ Public Class HMITimeLabel
                     Else
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
-                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0031", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(3) + " in " + Me.Name + ".")
-                            mblnMsgRaised(3) = True
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0031", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(HMIControlTimeTagIndices.Hour) + " in " + Me.Name + ".")
+                            mblnMsgRaised(HMIControlTimeTagIndices.Hour) = True
                         End If
                         mioTagToRead(HMIControlTimeTagIndices.Hour) = Nothing
                     End If
@@ -355,8 +355,8 @@ Public Class HMITimeLabel
                     Else
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
-                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0032", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(4) + " in " + Me.Name + ".")
-                            mblnMsgRaised(4) = True
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0032", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(HMIControlTimeTagIndices.Minute) + " in " + Me.Name + ".")
+                            mblnMsgRaised(HMIControlTimeTagIndices.Minute) = True
                         End If
                         mioTagToRead(HMIControlTimeTagIndices.Minute) = Nothing
                     End If
@@ -400,8 +400,8 @@ Public Class HMITimeLabel
                     Else
                         If Me.Visible Then
                             'Catch if the VB user wants to use a non-existent tag
-                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0033", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(5) + " in " + Me.Name + ".")
-                            mblnMsgRaised(5) = True
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0033", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(HMIControlTimeTagIndices.Second) + " in " + Me.Name + ".")
+                            mblnMsgRaised(HMIControlTimeTagIndices.Second) = True
                         End If
                         mioTagToRead(HMIControlTimeTagIndices.Second) = Nothing
                     End If
@@ -642,7 +642,7 @@ Public Class HMITimeLabel
                 ElseIf miosServer IsNot Nothing Then
                     If Not mblnMsgRaised(HMIControlTimeTagIndex) And Me.Visible Then
                         If mstrTagToRead(HMIControlTimeTagIndex) = "" Then
-                            MessageRaising.RaiseMessage(MessageCategoryEnum.InfoOnly, "HMI-0079", HMIControlUtilities.GetParentTab(Me) + "Tag in " + Me.Name + "- " + CType(HMIControlTimeTagIndex, HMIControlTimeTagIndices).ToString + " field is blank.")
+                            MessageRaising.RaiseMessage(MessageCategoryEnum.InfoOnly, "HMI-0079", HMIControlUtilities.GetParentTab(Me) + "Tag in " + Me.Name + "- " + HMIControlTimeTagIndex.ToString + " field is blank.")
                         Else
                             'Catch if the VB user wants to use a non-existent tag
                             MessageRaising.RaiseMessage(MessageCategoryEnum.Error, "HMI-0039", HMIControlUtilities.GetParentTab(Me) & "Attempting to use the undefined tag " + mstrTagToRead(HMIControlTimeTagIndex) + " in " + Me.Name + ".")
@@ -727,10 +727,10 @@ Public Class HMITimeLabel
 
         Try
             'Initialize the current time register with default time associated with empty source tag keywords
-            lintCurrentTime(HMIControlTimeTagIndices.Year) = CType(Date.MinValue, Date).Year
+            lintCurrentTime(HMIControlTimeTagIndices.Year) = Date.MinValue.Year
 
             If mblnUseYYYYMMDD Then
-                lintCurrentTime(HMIControlTimeTagIndices.Year) = CType(Date.MinValue, Date).Day
+                lintCurrentTime(HMIControlTimeTagIndices.Year) = Date.MinValue.Day
             End If
 
             'Get the Year tag
@@ -752,9 +752,9 @@ Public Class HMITimeLabel
 
             If Not mblnUseYYYYMMDD Then
                 'Initialize the current time register with default time associated with empty source tag keywords
-                lintCurrentTime(HMIControlTimeTagIndices.Month) = CType(Date.MinValue, Date).Month
+                lintCurrentTime(HMIControlTimeTagIndices.Month) = Date.MinValue.Month
                 If mblnUseMMDD Then
-                    lintCurrentTime(HMIControlTimeTagIndices.Month) = CType(Date.MinValue, Date).Day
+                    lintCurrentTime(HMIControlTimeTagIndices.Month) = Date.MinValue.Day
                 End If
 
                 'Function the MonthTag
@@ -780,7 +780,7 @@ Public Class HMITimeLabel
                     lioTimeTag = mioTagToRead(HMIControlTimeTagIndices.Day)
 
                     'Initialize the current time register with default time associated with empty source tag keywords
-                    lintCurrentTime(HMIControlTimeTagIndices.Day) = CType(Date.MinValue, Date).Day
+                    lintCurrentTime(HMIControlTimeTagIndices.Day) = Date.MinValue.Day
                     'Process the Day Tag Value
                     If lioTimeTag IsNot Nothing Then
                         lblnError = (lblnError OrElse lioTimeTag.HasReadError) 'Check for any error
@@ -792,9 +792,9 @@ Public Class HMITimeLabel
             End If
 
             'Initialize the current time register with default time associated with empty source tag keywords
-            lintCurrentTime(HMIControlTimeTagIndices.Hour) = CType(Date.MinValue, Date).Hour
+            lintCurrentTime(HMIControlTimeTagIndices.Hour) = Date.MinValue.Hour
             If mblnUseHHMM Then
-                lintCurrentTime(HMIControlTimeTagIndices.Minute) = CType(Date.MinValue, Date).Minute
+                lintCurrentTime(HMIControlTimeTagIndices.Minute) = Date.MinValue.Minute
             End If
 
             'Function the Hour Tag
@@ -820,7 +820,7 @@ Public Class HMITimeLabel
                 lioTimeTag = mioTagToRead(HMIControlTimeTagIndices.Minute)
 
                 'Initialize the current time register with default time associated with empty source tag keywords
-                lintCurrentTime(HMIControlTimeTagIndices.Minute) = CType(Date.MinValue, Date).Minute
+                lintCurrentTime(HMIControlTimeTagIndices.Minute) = Date.MinValue.Minute
                 'Process the Minute Tag Value
                 If lioTimeTag IsNot Nothing Then
                     lblnError = (lblnError OrElse lioTimeTag.HasReadError) 'Check for any error
@@ -834,7 +834,7 @@ Public Class HMITimeLabel
             lioTimeTag = mioTagToRead(HMIControlTimeTagIndices.Second)
 
             'Initialize the current time register with default time associated with empty source tag keywords
-            lintCurrentTime(HMIControlTimeTagIndices.Second) = CType(Date.MinValue, Date).Second
+            lintCurrentTime(HMIControlTimeTagIndices.Second) = Date.MinValue.Second
             'Process the Second Tag Value
             If lioTimeTag IsNot Nothing Then
                 lblnError = (lblnError OrElse lioTimeTag.HasReadError) 'Check for any error
