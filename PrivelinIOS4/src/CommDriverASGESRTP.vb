@@ -250,10 +250,10 @@ HandleUnexpectedError:
                         Return False
                     End If
 
-                    ' Size limits per type: BIT and INT16 up to MODBUS_MAXREAD, INT32 and REAL up
+                    ' Size limits per type: BIT and INT16 up to clngASGESRTP_Int16_MaxQty, INT32 and REAL up
                     ' to twice that, INT8 up to 16 times that.
-                    If .Data.ArraySize > MODBUS_MAXREAD Then
-                        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0343b", "Maximum " & MODBUS_MAXREAD & " words can be read in one transaction; " & .Data.ArraySize & " is too large (Requestor=" & .Requestor & "; Address=""" & .DataAddress & """)")
+                    If .Data.ArraySize > clngASGESRTP_Int16_MaxQty Then
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0343b", "Maximum " & clngASGESRTP_Int16_MaxQty & " words can be read in one transaction; " & .Data.ArraySize & " is too large (Requestor=" & .Requestor & "; Address=""" & .DataAddress & """)")
                         .SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                         Return False
                     End If
@@ -268,8 +268,8 @@ HandleUnexpectedError:
                     End Select
 
                 Case IOS4DataTypeIDEnum.INT16
-                    If objRequest.Data.ArraySize > MODBUS_MAXREAD Then
-                        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0343", "Maximum " & MODBUS_MAXREAD & " words can be read in one transaction; " & objRequest.Data.ArraySize & " is too large (Requestor=" & objRequest.Requestor & "; Address=""" & objRequest.DataAddress & """)")
+                    If objRequest.Data.ArraySize > clngASGESRTP_Int16_MaxQty Then
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0343", "Maximum " & clngASGESRTP_Int16_MaxQty & " words can be read in one transaction; " & objRequest.Data.ArraySize & " is too large (Requestor=" & objRequest.Requestor & "; Address=""" & objRequest.DataAddress & """)")
                         objRequest.SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                         Return False
                     End If
@@ -284,8 +284,8 @@ HandleUnexpectedError:
                     End Select
 
                 Case IOS4DataTypeIDEnum.INT32, IOS4DataTypeIDEnum.REAL
-                    If .Data.ArraySize > MODBUS_MAXREAD * 2 Then
-                        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0345", "maximum " & (MODBUS_MAXREAD * 2) & " dwords can be read in one transaction; " & .Data.ArraySize & " is too large (Requestor=" & .Requestor & "; Address=""" & .DataAddress & """)")
+                    If .Data.ArraySize > clngASGESRTP_Int16_MaxQty * 2 Then
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0345", "maximum " & (clngASGESRTP_Int16_MaxQty * 2) & " dwords can be read in one transaction; " & .Data.ArraySize & " is too large (Requestor=" & .Requestor & "; Address=""" & .DataAddress & """)")
                         .SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                         Return False
                     End If
@@ -302,8 +302,8 @@ HandleUnexpectedError:
                 Case IOS4DataTypeIDEnum.INT8
                     ' INT8 is the only type accepted for %M and %T. Its values are packed as
                     ' single bits, 16 to a word, when written.
-                    If .Data.ArraySize > MODBUS_MAXREAD * 16 Then
-                        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0347", "maximum " & (MODBUS_MAXREAD * 16) & " bits can be read in one transaction; " & .Data.ArraySize & " is too large (Requestor=" & .Requestor & "; Address=""" & .DataAddress & """)")
+                    If .Data.ArraySize > clngASGESRTP_Int16_MaxQty * 16 Then
+                        MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0347", "maximum " & (clngASGESRTP_Int16_MaxQty * 16) & " bits can be read in one transaction; " & .Data.ArraySize & " is too large (Requestor=" & .Requestor & "; Address=""" & .DataAddress & """)")
                         .SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                         Return False
                     End If

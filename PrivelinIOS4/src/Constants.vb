@@ -35,18 +35,17 @@ Public Module Const_IOS4
    Public Const cCommDriverName_ASGESRTP As String = "ASGESRTP"
    'Actual manual says Max Datacount is 1968 for a 90/70 PLC (TCP), but for now we will go
    '500(word). The (byte)divisor for LanguageIdenfier Int16 is 1.984 -> 1015 53eee_ch10.pdf)
-   Public Const clngASGESTRP_Int16_MaxQty As Integer = 500
-   Public Const MODBUS_MAXREAD As Integer = clngASGESTRP_Int16_MaxQty
+   Public Const clngASGESRTP_Int16_MaxQty As Integer = 500
    ''' <summary>
    ''' Each limit fills 1000 bytes: 500 x 2, 250 x 4 and 8000 bits / 8.
    ''' </summary>
-   Public Const clngASGESTRP_Int32_MaxQty As Integer = 250
-   Public Const clngASGESTRP_Float32_MaxQty As Integer = 250
-   Public Const clngASGESTRP_Bit_MaxQty As Integer = 8000                                    'stgASGESRTP uses Encode7 for it's backup address encoding (2^31), so MaxAddressDistance = 4 * 2147483648 = 8589934592 bits
+   Public Const clngASGESRTP_Int32_MaxQty As Integer = 250
+   Public Const clngASGESRTP_Float32_MaxQty As Integer = 250
+   Public Const clngASGESRTP_Bit_MaxQty As Integer = 8000                                    'stgASGESRTP uses Encode7 for it's backup address encoding (2^31), so MaxAddressDistance = 4 * 2147483648 = 8589934592 bits
    '
    ' Actual manual says Max for 90/70 PLC (TCP) is 1600(bytes) but since the comm buffer adds 32 bytes to the 1000 std databytes, we will make that our hard max(desired).
    ' The (byte)divisor for LanguageIdenfier Bit is 0.2501 -> 2168 53eee_ch14.pdf)   
-   Public Const clngASGESTRP_MaxPacketSize As Integer = 1000
+   Public Const clngASGESRTP_MaxPacketSize As Integer = 1000
    '
    '- Special names
    Public Const cQNameForInvalidRequests As String = "FAULTQUEUE"
