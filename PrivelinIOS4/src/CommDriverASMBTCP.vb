@@ -213,13 +213,13 @@ ErrorHandler:
         Dim i As Integer
         Dim str As String
         Dim intEqual As Integer
-        Dim strConnectionType As String
+        Dim strParamName As String
         Dim strParamValue As String
         Dim strIP As String = ""
         Dim bIP As Boolean
         Dim bFN As Boolean
         ' Zero means no PORT was given.
-        Dim strPort As Long
+        Dim lngPort As Long
         Dim lngNode As Long
 
         ' A non-numeric PORT, NODE or timeout fails its implicit conversion and lands here, so the
@@ -243,7 +243,7 @@ ErrorHandler:
 
         For i = LBound(strSubStr) To UBound(strSubStr)
             str = strSubStr(i)
-            strConnectionType = ""
+            strParamName = ""
             strParamValue = ""
 
             '       Find '=' and convert to parameter name and value
@@ -251,7 +251,7 @@ ErrorHandler:
             intEqual = InStr(str, "=")
 
             If intEqual Then
-                strConnectionType = UCase$(Trim(Left(str, intEqual - 1)))
+                strParamName = UCase$(Trim(Left(str, intEqual - 1)))
                 strParamValue = UCase$(Trim(Mid$(str, intEqual + 1)))
             Else
                 ' Without "=" the name stays empty, so Case Else below also warns; the item is
@@ -259,14 +259,14 @@ ErrorHandler:
                 RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0266", "Can't parse substring """ & str & """ in connection string """ & strConnection & """ " & "(Requestor=" & strRequestor & ")")
             End If
 
-            Select Case strConnectionType
+            Select Case strParamName
 
                 Case "IP"
                     strIP = strParamValue
                     bIP = True
 
                 Case "PORT"
-                    strPort = strParamValue
+                    lngPort = strParamValue
 
                 Case "FUNCTION"
                     strFunction = strParamValue
@@ -283,7 +283,7 @@ ErrorHandler:
                     lngTransactionTimeout = strParamValue
 
                 Case Else
-                    RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0267", "Connection string item """ & strConnectionType & """ does not apply to comm driver 'ASMBTCP' " & "(Requestor=" & strRequestor & ")")
+                    RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0267", "Connection string item """ & strParamName & """ does not apply to comm driver 'ASMBTCP' " & "(Requestor=" & strRequestor & ")")
 
             End Select
         Next i
@@ -313,8 +313,8 @@ ErrorHandler:
         '   Delimit for OCX
         '   ------------------------------------------------------
 
-        If strPort Then
-            strIP_Port_Node = strIP & "," & strPort & "," & lngNode
+        If lngPort Then
+            strIP_Port_Node = strIP & "," & lngPort & "," & lngNode
         Else
             strIP_Port_Node = strIP & ",," & lngNode
         End If
@@ -551,11 +551,11 @@ ErrorHandler:
 
     End Sub
     ''' <summary>
-    ''' Returns "1" when bit number int of value is set: ReturnBit(3, 8) is "1" and ReturnBit(0, 8)
+    ''' Returns "1" when bit number bitIndex of value is set: ReturnBit(3, 8) is "1" and ReturnBit(0, 8)
     ''' is "0".
     ''' </summary>
-    Private Function ReturnBit(ByVal int As Integer, ByVal value As Short) As String
-        If (value And (2 ^ int)) > 0 Then
+    Private Function ReturnBit(ByVal bitIndex As Integer, ByVal value As Short) As String
+        If (value And (2 ^ bitIndex)) > 0 Then
             Return "1"
         Else
             Return "0"

@@ -249,7 +249,7 @@ Public Class RWRequestQueue
     '
   End Sub
   '
-  Private Sub mtmrCheckQueue_Tick(ByVal eventSender As Object, ByVal eventArgs As System.EventArgs) Handles mCheckQueueTimer.Tick
+  Private Sub mCheckQueueTimer_Tick(ByVal eventSender As Object, ByVal eventArgs As System.EventArgs) Handles mCheckQueueTimer.Tick
     '---------------------------------------------------------
 
     '-Do not take action if we are stopped.
