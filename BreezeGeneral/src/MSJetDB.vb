@@ -29,7 +29,7 @@ Public Class MSJetDB
         ' See http://www.microsoft.com/technet/scriptcenter/resources/officetips/common/ofadox2.mspx
 
         Dim cat As ADOX.Catalog
-        Dim cn As String
+        Dim connectionString As String
 
         ' A semicolon would end the Data Source value and start another connection-string
         ' keyword, so such names are refused before the string is built.
@@ -46,13 +46,13 @@ Public Class MSJetDB
         filename = CheckForInjection(filename)
 
         ' Example: "C:\x.mdb" gives "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=C:\x.mdb".
-        cn = cJetDbProvider & "; Data Source=" & filename
+        connectionString = cJetDbProvider & "; Data Source=" & filename
 
         Try
             ' Create and assign a new Catalog object
             cat = New ADOX.Catalog()
             ' Create the new MS Access database using the connection string
-            cat.Create(cn)
+            cat.Create(connectionString)
 
         Catch ex As Exception
             MessageRaising.RaiseMessage( _
@@ -80,7 +80,7 @@ Public Class MSJetDB
     ''' <returns>Returns the database connection if successful, else Nothing.</returns>
     ''' <remarks></remarks>
     Public Shared Function OpenDB(ByVal filename As String) As System.Data.IDbConnection
-        Dim cn As String
+        Dim connectionString As String
         Dim dbConnection As System.Data.IDbConnection
 
         If filename.IndexOf(";"c) <> -1 Then
@@ -94,12 +94,12 @@ Public Class MSJetDB
 
         filename = CheckForInjection(filename)
 
-        cn = cJetDbProvider & "; Data Source=" & filename
+        connectionString = cJetDbProvider & "; Data Source=" & filename
 
         ' On success the caller owns the open connection and must close it. On failure Nothing
         ' is returned.
         Try
-            dbConnection = New System.Data.OleDb.OleDbConnection(cn)
+            dbConnection = New System.Data.OleDb.OleDbConnection(connectionString)
             dbConnection.Open()
 
         Catch ex As Exception
