@@ -33,7 +33,7 @@ Partial Class CommDriverASABTCP
             For i = 0 To .ArraySize - 1
                 Select Case .DataTypeID
                     Case IOS4DataTypeIDEnum.BOOL
-                        .Item(i) = If(CBool(mDevice.GetDataBitM(i)), "1", "0")
+                        .Item(i) = If(mDevice.GetDataBitM(i), "1", "0")
                     Case IOS4DataTypeIDEnum.INT8
                         intCode = mDevice.GetDataByteM(i)
                         .Item(i) = If(intCode > 127, intCode - 256, intCode)

@@ -335,9 +335,9 @@ Partial Class CommDriverASABTCP
                     request.SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                     Return False
                 End If
-                If request.Data.ArraySize > 120 Then
+                If request.Data.ArraySize > clngASABTCP_SLC5_Int16_MaxQty Then
                     Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0064", _
-                        "Too many words were requested for one transaction; max " & 120 & " words can be read from a SLC5 in one transaction.", _
+                        "Too many words were requested for one transaction; max " & clngASABTCP_SLC5_Int16_MaxQty & " words can be read from a SLC5 in one transaction.", _
                         "Requestor=" & request.Requestor, _
                         "Words=" & request.Data.ArraySize, _
                         "CommDriver=ASABTCP")
@@ -355,9 +355,9 @@ Partial Class CommDriverASABTCP
                     request.SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                     Return False
                 End If
-                If request.Data.ArraySize > 60 Then
+                If request.Data.ArraySize > clngASABTCP_SLC5_Float_MaxQty Then
                     Breeze.General.MessageRaising.RaiseMessage(Breeze.General.MessageCategoryEnum.IOS4Error, "IOS4-0066", _
-                        "Too many floats/reals were requested for one transaction; max " & 60 & " floats/reals can be read from a SLC5 in one transaction.", _
+                        "Too many floats/reals were requested for one transaction; max " & clngASABTCP_SLC5_Float_MaxQty & " floats/reals can be read from a SLC5 in one transaction.", _
                         "Requestor=" & request.Requestor, _
                         "Floats/reals=" & request.Data.ArraySize, _
                         "CommDriver=ASABTCP")
@@ -430,7 +430,7 @@ Partial Class CommDriverASABTCP
                         ' Bits above 15 fall outside the word and are rejected.
                         If intBitNumber <= 14 Then
                             'Bits 0-14 
-                            shthexMask = CShort(CInt(1) << intBitNumber)
+                            shthexMask = CShort(1 << intBitNumber)
                         ElseIf intBitNumber = 15 Then
                             'Bit 15 ... sign problem...
                             shthexMask = Short.MinValue
@@ -560,7 +560,7 @@ Partial Class CommDriverASABTCP
             If .IsString = True Then
                 ' For strings, MemQty is ArraySize times the character count of the type
                 ' (LOGIXSTRINGnn), as the writes below set it.
-                mDevice.MemQty = CShort(CInt(.ArraySize) * CInt(Mid(.DataTypeName, Len("LOGIXSTRING") + 1)))
+                mDevice.MemQty = CShort(.ArraySize * CInt(Mid(.DataTypeName, Len("LOGIXSTRING") + 1)))
             Else
                 mDevice.MemQty = CShort(.ArraySize)
             End If

@@ -357,8 +357,8 @@ ErrorHandler:
         Select Case objRequest.Data.DataTypeID
             Case IOS4DataTypeIDEnum.INT16
                 ' 100 words pass and 101 are rejected; BIT requests have no size limit here.
-                If objRequest.Data.ArraySize > 100 Then
-                    RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0079", "Maximum " & 100 & " words can be read in one transaction; " & objRequest.Data.ArraySize & " is too large " & "(Requestor=" & objRequest.Requestor & "; Address=""" & objRequest.DataAddress & """)")
+                If objRequest.Data.ArraySize > cASMBTCP_Int16_MaxQty Then
+                    RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0079", "Maximum " & cASMBTCP_Int16_MaxQty & " words can be read in one transaction; " & objRequest.Data.ArraySize & " is too large " & "(Requestor=" & objRequest.Requestor & "; Address=""" & objRequest.DataAddress & """)")
                     objRequest.SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
                     Exit Function
                 End If
