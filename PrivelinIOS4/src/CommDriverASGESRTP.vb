@@ -250,8 +250,8 @@ HandleUnexpectedError:
                         Return False
                     End If
 
-                    ' Size limits per type: BIT and INT16 up to clngASGESRTP_Int16_MaxQty, INT32 and REAL up
-                    ' to twice that, INT8 up to 16 times that.
+                    ' Size limits per type: BIT and INT16 up to clngASGESRTP_Int16_MaxQty, INT32 and
+                    ' REAL up to twice that, INT8 up to 16 times that.
                     If .Data.ArraySize > clngASGESRTP_Int16_MaxQty Then
                         MessageRaising.RaiseMessage(MessageCategoryEnum.IOS4Error, "IOS4-0343b", "Maximum " & clngASGESRTP_Int16_MaxQty & " words can be read in one transaction; " & .Data.ArraySize & " is too large (Requestor=" & .Requestor & "; Address=""" & .DataAddress & """)")
                         .SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)

@@ -342,10 +342,10 @@ Public Class HMIGraphicPipe
                 Else
                     'Show first inactive color or leave at default
                     If Me.mActiveStates.Count > 1 Then
-                        ' In the off phase with only one active condition, InactiveFlashColor is
-                        ' used when set, as in Flash; otherwise the colour stays at InactiveColor.
                         clrTemp = Me.mActiveStates(1).Color
                     ElseIf Not (Me.InactiveFlashColor = Nothing) Then
+                        ' In the off phase with only one active condition, InactiveFlashColor is
+                        ' used when set, as in Flash; otherwise the colour stays at InactiveColor.
                         clrTemp = Me.InactiveFlashColor
                     End If
                 End If
