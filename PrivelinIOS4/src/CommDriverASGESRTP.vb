@@ -416,6 +416,8 @@ HandleUnexpectedError:
                                         mDevice.SetDataBitM(lngBit, .Data.Item(0))
                                     Else
                                         Console.WriteLine("DonetMDNetSupport.CommDriverASABTCP." & strThisProcedureName & ": ERROR: %R request should have only one bit value(Requestor=" & objRequest.Requestor & ")")
+                                        .SetState(RWRequest.RWRequestStateEnum.Done_BadSetup)
+                                        Return False
                                     End If
                                 End If
                         End Select

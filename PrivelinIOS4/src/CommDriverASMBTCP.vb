@@ -431,7 +431,7 @@ ErrorHandler:
                 objRequest.SetState(Done_BadSetup)
                 Return False
             End If
-            If (strFunction = "INPUTCOIL") Then
+            If (strFunction = "INPUTCOIL" Or strFunction = "INPUTREGISTER") Then
                 RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0096", "Can not write to input registers(" & objRequest.DataAddress & ").")
                 objRequest.SetState(Done_BadSetup)
                 Return False
@@ -448,12 +448,17 @@ ErrorHandler:
                 End Select
             Else
                 Dim i As Long
-                ' Array data is copied only for INT16, one word per index from 0 to ArraySize - 1.
+                ' Array data is copied only for INT16, one word per index from 0 to ArraySize - 1;
+                ' BIT arrays would go as holding registers, so they are refused.
                 Select Case objRequest.Data.DataTypeID
                     Case IOS4DataTypeIDEnum.INT16
                         For i = 0 To objRequest.Data.ArraySize - 1
                             mDevice.SetDataWordM(i, CShort(objRequest.Data(i)))
                         Next i
+                    Case IOS4DataTypeIDEnum.BIT
+                        RaiseMessage(MessageCategoryEnum.IOS4Warning, "IOS4-0085", "Can not write single bits to word address(" & objRequest.DataAddress & ").")
+                        objRequest.SetState(Done_BadSetup)
+                        Return False
 
                 End Select
 

@@ -99,11 +99,20 @@ Public Class IOS4JobTests
         Return New RWRequest("test", run.Main.Devices.Item(device), address, New DataObject(IOS4DataTypeIDEnum.INT16, size > 1, size))
     End Function
 
+    Private Shared Function Write(run As IOS4Run, device As String, address As String, type As IOS4DataTypeIDEnum, ParamArray values() As String) As RWRequest
+        Dim data As New DataObject(type, values.Length > 1, values.Length)
+        For i As Integer = 0 To values.Length - 1
+            data(i) = values(i)
+        Next
+        Return run.Run(New RWRequest("test", run.Main.Devices.Item(device), address, data, RWRequest.RWRequestPriorityEnum.Unscheduled, RWRequest.RWRequestTypeEnum.Write))
+    End Function
+
     <Fact>
     Public Sub RequestsThatCannotRun_EndWithTheirStateAndMessage_AndTheQueueGoesOn()
         Dim unknownDriver As String = IOS4Run.SLC.Replace(">SLC<", ">X<").Replace("ASABTCP", "FOO")
         Dim down As String = IOS4Run.MBH.Replace(">MBH<", ">Down<").Replace("127.0.0.1", "nowhere.invalid")
-        Using run As New IOS4Run(Config(IOS4Run.GE, IOS4Run.SLC, IOS4Run.MBH, unknownDriver, down))
+        Dim inputs As String = IOS4Run.MBH.Replace(">MBH<", ">MBI<").Replace("HoldingRegister", "InputRegister")
+        Using run As New IOS4Run(Config(IOS4Run.GE, IOS4Run.SLC, IOS4Run.MBH, unknownDriver, down, inputs))
             Assert.Equal(Done_BadSetup, run.Run(Request(run, "X", "N7:0")).State)
             Assert.True(run.HasMessage("IOS4-0044"))
             Assert.Equal(Done_BadSetup, run.Run(Request(run, "GE1", "%Rxx")).State)
@@ -114,6 +123,12 @@ Public Class IOS4JobTests
             Assert.Equal(Done_BadSetup, run.Run(Request(run, "MBH", "40001", 101)).State)
             Assert.True(run.HasMessage("IOS4-0079"))
             Assert.Equal(Done_Success, run.Run(Request(run, "MBH", "40001", 100)).State)
+            ' Writes the device cannot take: input registers, and bit arrays on word-only paths.
+            Assert.Equal(Done_BadSetup, Write(run, "MBI", "30001", IOS4DataTypeIDEnum.INT16, "5").State)
+            Assert.True(run.HasMessage("IOS4-0096"))
+            Assert.Equal(Done_BadSetup, Write(run, "MBH", "40020", IOS4DataTypeIDEnum.BIT, "1", "1").State)
+            Assert.True(run.HasMessage("IOS4-0085"))
+            Assert.Equal(Done_BadSetup, Write(run, "GE1", "%R7 Bit01", IOS4DataTypeIDEnum.BIT, "1", "1").State)
             Assert.Equal(Done_IOFailed, run.Run(Request(run, "MBH", "abc")).State)
             Assert.True(run.HasMessage("IOS4-0024"))
 
