@@ -59,6 +59,7 @@ Public Class HMILatchButton
         ' Read Tags
         miosServer = ios
         mstrTagToRead = strReadTag
+        mstrTagToWrite = strWriteTag
         If Not miosServer Is Nothing Then
 
             If miosServer.Tags.Contains(strReadTag) Then
@@ -76,7 +77,6 @@ Public Class HMILatchButton
             End If
 
             ' Write Tags
-            mstrTagToWrite = strWriteTag
             If miosServer.Tags.Contains(strWriteTag) Then
                 mioTagToWrite = miosServer.Tags.Item(strWriteTag)
             Else
@@ -400,10 +400,10 @@ Public Class HMILatchButton
     ''' <summary>
     ''' Writes the reset value once and then stops, which makes the timer one-shot. The reset is
     ''' written whatever state the button shows, and the next completed read brings the display back
-    ''' in line.
+    ''' in line. A write tag gone since the click (server cleared or lacking it) gets nothing.
     ''' </summary>
     Private Sub mResetTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles mResetTimer.Tick
-        mioTagToWrite.Write(mstrResetWriteValue, RWRequest.RWRequestPriorityEnum.highPriority)
+        If Not mioTagToWrite Is Nothing Then mioTagToWrite.Write(mstrResetWriteValue, RWRequest.RWRequestPriorityEnum.highPriority)
         mResetTimer.Stop()
     End Sub
 End Class

@@ -66,6 +66,7 @@ Public Class HMIMomentaryButton
 
         miosServer = ios
         mstrTagToRead = strReadTag
+        mstrTagToWrite = strWriteTag
 
         If miosServer IsNot Nothing Then
 
@@ -89,7 +90,6 @@ Public Class HMIMomentaryButton
                 mblnMsgRaised = True
             End If
 
-            mstrTagToWrite = strWriteTag
             If miosServer.Tags.Contains(strWriteTag) Then
                 mioTagToWrite = miosServer.Tags.Item(strWriteTag)
             Else
@@ -394,12 +394,13 @@ Public Class HMIMomentaryButton
     End Sub
 
     ''' <summary>
-    ''' Writes the reset value once, then stops until the next click arms the timer again.
+    ''' Writes the reset value once, then stops until the next click arms the timer again. A write
+    ''' tag gone since the click (server cleared or lacking it) gets nothing.
     ''' </summary>
     Private Sub mResetTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) _
     Handles mResetTimer.Tick
 
-        mioTagToWrite.Write(mstrResetWriteValue, RWRequest.RWRequestPriorityEnum.High)
+        If mioTagToWrite IsNot Nothing Then mioTagToWrite.Write(mstrResetWriteValue, RWRequest.RWRequestPriorityEnum.High)
         mResetTimer.Stop()
 
     End Sub

@@ -27,6 +27,17 @@ Public Class ButtonTests
             Assert.True(PumpUntil(Function() btn.Text = "Running"), btn.Text)
             Assert.True(btn.Checked)
         End Using
+        ' Made in code before the server is there, which comes later; the server goes again
+        ' before the reset falls due, so the reset writes nothing.
+        Dim made As New HMILatchButton(Nothing, "Latch.Status", "Latch.Command", "Running", "Stopped", "3", "4", True, "8", 100)
+        Using frm As Form = ShowOnForm(made)
+            made.IOS = ios
+            ClickOn(made)
+            made.IOS = Nothing
+            Pump(300)
+            made.IOS = ios
+            Assert.Equal("3", Fetch(ios, "Latch.Command"))
+        End Using
     End Sub
 
     <Fact>
@@ -43,6 +54,12 @@ Public Class ButtonTests
             btn.RefreshData()
             Assert.True(PumpUntil(Function() btn.Text = "On"), btn.Text)
             Assert.True(PumpUntil(Function() Fetch(ios, "Momentary.Command") = "0"))
+        End Using
+        Dim made As New HMIMomentaryButton(Nothing, "Momentary.Command", "Momentary.Command", "On", "2")
+        Using frm As Form = ShowOnForm(made)
+            made.IOS = ios
+            made.PerformClick()
+            Assert.Equal("2", Fetch(ios, "Momentary.Command"))
         End Using
     End Sub
 
