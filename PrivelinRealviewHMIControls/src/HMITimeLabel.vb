@@ -36,6 +36,9 @@ Public Class HMITimeLabel
     'Temp Array holding valid Date Time Tags reference object
     Private mioTagToRead(5) As Privelin.IOS4.ITag
 
+    'Array holding the Tags that SetHandlers last gave the ReadComplete handlers
+    Private mioTagHandled(5) As Privelin.IOS4.ITag
+
     'Temp Array holding the Tag names specified in the property window
     Private mstrTagToRead(HMIControlTimeTagIndices.Second) As String
 
@@ -425,6 +428,18 @@ Public Class HMITimeLabel
 
     'Assigns method handler for the respective tags
     Private Sub SetHandlers()
+        'First take them off the tags they were last added to, so none is added twice or stays on a replaced tag
+        For Each lioTag As Privelin.IOS4.ITag In mioTagHandled
+            If lioTag IsNot Nothing Then
+                RemoveHandler lioTag.ReadComplete, AddressOf YearTagReadComplete
+                RemoveHandler lioTag.ReadComplete, AddressOf MonthTagReadComplete
+                RemoveHandler lioTag.ReadComplete, AddressOf DayTagReadComplete
+                RemoveHandler lioTag.ReadComplete, AddressOf HourTagReadComplete
+                RemoveHandler lioTag.ReadComplete, AddressOf MinuteTagReadComplete
+                RemoveHandler lioTag.ReadComplete, AddressOf SecondTagReadComplete
+            End If
+        Next
+        mioTagHandled = CType(mioTagToRead.Clone(), Privelin.IOS4.ITag())
         Dim HMIControlTimeTagIndex As HMIControlTimeTagIndices
         For HMIControlTimeTagIndex = HMIControlTimeTagIndices.Year To HMIControlTimeTagIndices.Second
             If mioTagToRead(HMIControlTimeTagIndex) IsNot Nothing Then

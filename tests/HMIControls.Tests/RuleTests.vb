@@ -108,6 +108,10 @@ Public Class RuleTests
             lbl.IOS = ios
             lbl.ChangeTagnamePrefixes("U1.", "U2.")
             Assert.True(PumpUntil(Function() lbl.Text = "2024-02-29"), lbl.Text)
+            ' Once off a tag, the label no longer answers that tag's reads.
+            lbl.ChangeTagnamePrefixes("U2.", "U9.")
+            Fetch(ios, "U1.Date")
+            Assert.Equal("2024-02-29", lbl.Text)
         End Using
     End Sub
 
